@@ -1,0 +1,39 @@
+Namespace ICU质控软件
+Public Class DBOperation
+    Shared Function DBOperate(ByVal SQLString As String) As DataTable
+        Try
+            Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath + "\database\ICU.mdb"
+            Dim dbConn As New OleDb.OleDbConnection(strConn)
+            Dim dbCommand As New OleDb.OleDbCommand(SQLString, dbConn)
+            dbCommand.CommandType = CommandType.Text
+            With dbCommand
+
+                ' InStr returns the match position, and any nonzero position counts as True. A
+                ' statement that starts with a space gives an empty first word, which InStr also
+                ' counts as a match.
+                If InStr("INSERT,DELETE,UPDATE", SQLString.Split(" ")(0).ToUpper) Then
+                    If dbConn.State <> ConnectionState.Open Then dbConn.Open()
+                    .ExecuteNonQuery()
+                    If dbConn.State Then dbConn.Close()
+                    Return Nothing
+                Else
+                    Dim dbSet As New DataSet
+                    Dim dbAdapter As New OleDb.OleDbDataAdapter
+                    ' Renames the adapter's default table so the result can be read back as TEMP.
+                    dbAdapter.TableMappings.Add("Table", "TEMP")
+                    dbAdapter.SelectCommand = dbCommand
+                    If dbConn.State <> ConnectionState.Open Then dbConn.Open()
+                    .ExecuteNonQuery()
+                    If dbConn.State Then dbConn.Close()
+                    dbAdapter.Fill(dbSet)
+                    Return dbSet.Tables("TEMP")
+                End If
+
+            End With
+
+        Catch
+            Return Nothing
+        End Try
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace Sunny.UI.Demo
+Partial Class APACHE
+    Inherits UIPage
+
+    Friend WithEvents BTLB As UILabel
+    Friend WithEvents XbCB As UIComboBox
+    Friend WithEvents NlTB As UITextBox
+    Friend WithEvents ChTB As UITextBox
+    Friend WithEvents ChLabel As UILabel
+    Friend WithEvents NlLabel As UILabel
+    Friend WithEvents XbLabel As UILabel
+    Friend WithEvents ZyhTB As UITextBox
+    Friend WithEvents ZyhLabel As UILabel
+    Friend WithEvents XmTB As UITextBox
+    Friend WithEvents XMLabel As UILabel
+    Friend WithEvents UiGroupBox1 As UIGroupBox
+    Friend WithEvents UiGroupBox3 As UIGroupBox
+    Friend WithEvents UiGroupBox4 As UIGroupBox
+    Friend WithEvents UiLabel1 As UILabel
+    Friend WithEvents PgrqDTP As UIDatePicker
+    Friend WithEvents NlfTB As UITextBox
+    Friend WithEvents UiLabel2 As UILabel
+    Friend WithEvents Grid As unvell.ReoGrid.ReoGridControl
+    Friend WithEvents TTB As UITextBox
+    Friend WithEvents UiLabel3 As UILabel
+    Friend WithEvents UiLabel6 As UILabel
+    Friend WithEvents UiLabel5 As UILabel
+    Friend WithEvents MapTB As UITextBox
+    Friend WithEvents UiLabel7 As UILabel
+    Friend WithEvents SbpTB As UITextBox
+    Friend WithEvents DbpTB As UITextBox
+    Friend WithEvents UiLabel8 As UILabel
+    Friend WithEvents UiLabel9 As UILabel
+    Friend WithEvents UiLabel10 As UILabel
+    Friend WithEvents PTB As UITextBox
+    Friend WithEvents UiLabel11 As UILabel
+    Friend WithEvents UiLabel12 As UILabel
+    Friend WithEvents RTB As UITextBox
+    Friend WithEvents UiLabel13 As UILabel
+    Friend WithEvents UiLabel15 As UILabel
+    Friend WithEvents PhTB As UITextBox
+    Friend WithEvents UiLabel16 As UILabel
+    Friend WithEvents Hco3TB As UITextBox
+    Friend WithEvents UiLabel17 As UILabel
+    Friend WithEvents UiLabel14 As UILabel
+    Friend WithEvents Pao2TB As UITextBox
+    Friend WithEvents UiLabel18 As UILabel
+    Friend WithEvents Do2TB As UITextBox
+    Friend WithEvents UiLabel19 As UILabel
+    Friend WithEvents UiLabel20 As UILabel
+    Friend WithEvents NaTB As UITextBox
+    Friend WithEvents UiLabel21 As UILabel
+    Friend WithEvents UiLabel22 As UILabel
+    Friend WithEvents KTB As UITextBox
+    Friend WithEvents UiLabel23 As UILabel
+    Friend WithEvents UiLabel24 As UILabel
+    Friend WithEvents CrTB As UITextBox
+    Friend WithEvents UiLabel25 As UILabel
+    Friend WithEvents ArfCB As UICheckBox
+    Friend WithEvents UiLabel26 As UILabel
+    Friend WithEvents WbcTB As UITextBox
+    Friend WithEvents UiLabel27 As UILabel
+    Friend WithEvents UiLabel28 As UILabel
+    Friend WithEvents HCTTB As UITextBox
+    Friend WithEvents UiLabel29 As UILabel
+    Friend WithEvents UiLabel30 As UILabel
+    Friend WithEvents UiLabel31 As UILabel
+    Friend WithEvents UiLabel32 As UILabel
+    Friend WithEvents UiLabel33 As UILabel
+End Class
+End Namespace
