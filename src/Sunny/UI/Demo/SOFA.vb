@@ -438,6 +438,15 @@ Public Class SOFA
     End Sub
 
     Private Sub FhButton_Click(sender As Object, e As EventArgs) Handles FhButton.Click
+        ' 取消 leaves update mode without saving: the button goes back to insert, the form is
+        ' cleared and S2 reopens.
+        If FhButton.Text = "取消" Then
+            BcButton.Text = "保存"
+            FhButton.Visible = False
+            fk()
+            S2.ShowDialog()
+            Exit Sub
+        End If
         ' Returns the total only when all six systems are scored. Otherwise, after confirmation,
         ' it closes without returning anything.
         If TB1.Text = "" Or TB4.Text = "" Or TB2.Text = "" Or

@@ -305,12 +305,12 @@ Public Class 镇痛镇静
         Return True
     End Function
     Sub Fk()
-        Dim cleartxts() As UITextBox = {HC3TB, XmTB, ZyhTB, NlTB, ChTB, cpotTB, cpot1TB, cpot2TB, cpot3TB, cpot4TB, cpot5TB, bpsTB, bps1TB, bps2TB, bps3TB, bps4TB, nrsTB, rassTB, sasTB}
-        For Each txt As UITextBox In cleartxts
-            txt.Text = ""
-        Next
         Dim cleartxts2() As UIComboTreeView = {cpot1CTV, cpot2CTV, cpot3CTV, cpot4CTV, cpot5CTV, bps1CTV, bps2CTV, bps3CTV, bps4CTV, nrsCTV, rassCTV, sasCTV}
         For Each txt As UIComboTreeView In cleartxts2
+            txt.Text = ""
+        Next
+        Dim cleartxts() As UITextBox = {HC3TB, XmTB, ZyhTB, NlTB, ChTB, cpotTB, cpot1TB, cpot2TB, cpot3TB, cpot4TB, cpot5TB, bpsTB, bps1TB, bps2TB, bps3TB, bps4TB, nrsTB, rassTB, sasTB}
+        For Each txt As UITextBox In cleartxts
             txt.Text = ""
         Next
         XbCB.SelectedIndex = 0

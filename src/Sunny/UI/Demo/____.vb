@@ -278,19 +278,19 @@ FOUR分,FOURE,FOURM,FOURB,FOURR,
 
 
     ''' <summary>
-    ''' Resets every entry box, including the hidden HC3TB. It also sets sex back to the first item
-    ''' and the time to now.
+    ''' Resets every entry box, including the hidden HC3TB. The drop-downs are cleared first, since
+    ''' their TextChanged writes the totals. It also sets sex back to the first item and the time to now.
     ''' </summary>
     Public Sub Fk()
-        Dim tb As UITextBox() = New UITextBox() {
-            HC3TB, XmTB, ZyhTB, NlTB, ChTB, gcsTB, gcs1TB, gcs2TB, gcs3TB, fourTB, four1TB, four2TB, four3TB, four4TB}
-        For Each textBox As UITextBox In tb
-            textBox.Text = ""
-        Next
         Dim CTV As UIComboTreeView() = New UIComboTreeView() {
                             gcs1CTV, gcs2CTV, gcs3CTV, four1CTV, four2CTV, four3CTV, four4CTV}
         For Each CTV1 As UIComboTreeView In CTV
             CTV1.Text = ""
+        Next
+        Dim tb As UITextBox() = New UITextBox() {
+            HC3TB, XmTB, ZyhTB, NlTB, ChTB, gcsTB, gcs1TB, gcs2TB, gcs3TB, fourTB, four1TB, four2TB, four3TB, four4TB}
+        For Each textBox As UITextBox In tb
+            textBox.Text = ""
         Next
         XbCB.SelectedIndex = 0
         PgrqDTP.Value = Now()

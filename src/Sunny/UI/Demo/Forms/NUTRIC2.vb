@@ -65,6 +65,7 @@ Public Class NUTRIC2
     End Sub
     Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         DGV1.DataSource = LoadClass1() '筛选出符合条件的信息
+        RowIndex = 0
         ZsLB.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
     End Sub
     ''' <summary>

@@ -5,8 +5,8 @@ Imports System.Drawing.Printing
 
 Namespace Sunny.UI.Demo.Forms
 ''' <summary>
-''' Query screen over the SOFA评分 table. The edit, print and export handlers read controls of the
-''' SOFA form, so they rely on the instance built with the SOFA constructor.
+''' Query screen over the SOFA评分 table. Edit loads the row into the SOFA form that built this
+''' screen, or into a new SOFA form when another page built it.
 ''' </summary>
 Public Class S2
     Dim SOFA As SOFA
@@ -108,6 +108,7 @@ Public Class S2
     End Sub
     Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         DGV1.DataSource = LoadClass1()
+        RowIndex = 0
         ZsLB.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
     End Sub
 
@@ -287,6 +288,7 @@ Public Class S2
     Private Sub XgButton_Click(sender As Object, e As EventArgs) Handles XgButton.Click
         If RowIndex >= 0 And DGV1.Rows.Count > 0 Then
             If DGV1.Rows(RowIndex).Cells("用户名").Value = yhm Or qx = "管理员" Then
+                If SOFA Is Nothing Then SOFA = New SOFA()
                 SOFA.Show()
                 SOFA.XmTB.Text = ""
                 SOFA.ZyhTB.Text = ""
@@ -427,7 +429,7 @@ Public Class S2
     ''' <summary>
     ''' Fills the SOFA template sheet from the selected row and opens a print preview. Each organ
     ''' has a five-row block: HX at D6, NX at I6, GZ at D14, XH at I14, ZS at D22, SZ at I22. Column
-    ''' 11 goes to C28, column 4 to G30, and A1 takes YyTB from the SOFA form.
+    ''' 11 goes to C28, column 4 to G30, and A1 takes the hospital name from Home.
     ''' </summary>
     Private Sub DyButton_Click(sender As Object, e As EventArgs) Handles DyButton.Click
         '检测系统是否已安装打印机
@@ -438,7 +440,7 @@ Public Class S2
         Dim sheet As Worksheet = grid.CurrentWorksheet
         ' With no usable row the template is previewed as it stands.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 Then '查询
-            sheet.SetCellData(New CellPosition("A1"), SOFA.YyTB.Text)
+            sheet.SetCellData(New CellPosition("A1"), H.YyTB.Text)
             sheet.SetCellData(New CellPosition("B3"), DGV1.Rows(RowIndex).Cells(0).Value)
             sheet.SetCellData(New CellPosition("E3"), DGV1.Rows(RowIndex).Cells(1).Value)
             sheet.SetCellData(New CellPosition("G3"), DGV1.Rows(RowIndex).Cells(2).Value & "岁")

@@ -60,6 +60,7 @@ Public Class 意识评估2
     End Function
     Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         DGV1.DataSource = LoadClass1()
+        RowIndex = 0
         ZsLB.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
     End Sub
     Dim RowIndex As Integer
