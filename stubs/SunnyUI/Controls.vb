@@ -299,6 +299,13 @@ Namespace Global.Sunny.UI
     Public Class UIToolTip
         Inherits ToolTip
         Public Property Font As Font
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As System.ComponentModel.IContainer)
+            MyBase.New(container)
+        End Sub
     End Class
 
 End Namespace
