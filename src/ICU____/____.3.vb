@@ -302,8 +302,8 @@ APACHEII评分 ='" & TextBox4.Text & "',R ='" & TextBox5.Text & "',SOFA ='" & Te
             MsgBox("更新成功", MsgBoxStyle.Exclamation, "消息框")
             Dim dt2 As DataTable = DBOperate(Str2)
             Dim dt3 As DataTable = DBOperate(Str3)
-            查询.jbxxDGV.DataSource = 查询.Jbxx()
-            查询.SxButton.PerformClick()
+            查询.jbxxDGV.DataSource = 查询.JbxxCX()
+            查询.CxButton.PerformClick()
             Me.Close()
         End If
     End Sub
