@@ -1,6 +1,6 @@
 Namespace ICU质控软件
-Public Class DBOperation
-    Shared Function DBOperate(ByVal SQLString As String) As DataTable
+Public Module DBOperation
+    Function DBOperate(ByVal SQLString As String) As DataTable
         Try
             Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath + "\database\ICU.mdb"
             Dim dbConn As New OleDb.OleDbConnection(strConn)
@@ -35,5 +35,5 @@ Public Class DBOperation
             Return Nothing
         End Try
     End Function
-End Class
+End Module
 End Namespace
