@@ -5,8 +5,8 @@
 set -euo pipefail
 here=$(cd "$(dirname "$0")/.." && pwd)
 root=${BUILD_ROOT:-$here/build}
-dotnet build "$here/tests/Tests.vbproj" -p:BuildRoot="$root" -nologo -v:q
+dotnet build "$here/tests/Tests.vbproj" -p:BuildRoot="$root" -nologo -v:q -clp:ErrorsOnly
 out="$root/bin/Tests/Debug/net48"
 cp -n "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"/ 2>/dev/null || true
 cd "$out"
-MONO_IOMAP=all xvfb-run -a mono xunit.console.exe Tests.dll -parallel none -noshadow "$@"
+MONO_IOMAP=all timeout 45m xvfb-run -a mono xunit.console.exe Tests.dll -parallel none -noshadow "$@"

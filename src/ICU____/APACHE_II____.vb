@@ -41,7 +41,7 @@ Public Class APACHE_II评分查询
         ' The print template comes from resources into the hidden grid; DyButton_Click fills this
         ' same sheet on each print.
         Using stream As System.IO.MemoryStream = New System.IO.MemoryStream(My.Resources.DYtemplate)
-            grid.Load(stream, unvell.ReoGrid.IO.FileFormat.Excel2007)
+            grid.Load(stream, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
         End Using
         ' 统计 runs only when Form1's BBCheckBox is checked; otherwise the trial notice Label11 is
         ' shown and the band boxes keep their designer values.

@@ -198,13 +198,15 @@ Namespace Global.Sunny.UI
             tab.Controls.Add(page)
             MainTabControl.TabPages.Add(tab)
             pages(index) = tab
-            page.Show()
         End Sub
 
+        ''' <summary>Shows the page of the index; a page loads when it is first shown.</summary>
         Friend Sub SelectPage(index As Integer)
             Dim tab = pages(index)
             MainTabControl.SelectedTab = tab
-            DirectCast(tab.Controls(0), UIPage).RaiseInitialize()
+            Dim page = DirectCast(tab.Controls(0), UIPage)
+            page.Show()
+            page.RaiseInitialize()
         End Sub
     End Class
 

@@ -67,5 +67,14 @@ Partial Class APACHE
     Friend WithEvents UiLabel31 As UILabel
     Friend WithEvents UiLabel32 As UILabel
     Friend WithEvents UiLabel33 As UILabel
+    Friend WithEvents A1DGV As UIDataGridView
+    Friend WithEvents SybLB As UILabel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents UiLabel4 As UILabel
+    Friend WithEvents UiLabel34 As UILabel
+    Friend WithEvents PfButton As UIButton
+    Friend WithEvents RButton As UIButton
+    Friend WithEvents DyButton As UIButton
+    Friend WithEvents CxButton As UIButton
 End Class
 End Namespace

@@ -16,8 +16,21 @@ Partial Public Class APACHE
     ''' selected item text.
     ''' </summary>
     Dim ARF, GCSE, GCSV, GCSM, mxb1, mxb2, mxb3, mxb4, mxb5, ss1, ss2 As String
-    Dim A2 As Forms.A2
-    Dim A3 As Forms.A3
+    Dim A2 As New Forms.A2(Me)
+    Dim A3 As New Forms.A3(Me)
+    Public Sub New()
+
+        ' 此调用是设计器所必需的。
+        InitializeComponent()
+
+    End Sub
+    ''' <summary>
+    ''' 录入 is set only by this constructor; FhButton_Click writes the scores back through it.
+    ''' </summary>
+    Public Sub New(ByVal form As 录入)
+        InitializeComponent()
+        录入 = form
+    End Sub
 
     Friend WithEvents Ss2CB As UICheckBox
     Friend WithEvents Mxb3CB As UICheckBox
@@ -41,7 +54,164 @@ Partial Public Class APACHE
     Friend WithEvents Jb2TB As UITextBox
     Friend WithEvents Jb1TB As UITextBox
 
-    Private Sub GCS2ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub FrmAddClass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PgrqDTP.Value = Now
+        Dim ss As New Home
+        YyTB.Text = ss.YyTB.Text
+        ' The print template is loaded once into the hidden grid, and DyButton_Click fills its cells.
+        Using ms As New System.IO.MemoryStream(My.Resources.DYtemplate)
+            Grid.Load(ms, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
+        End Using
+        ' The trial label shows unless the registration box on the new Home is checked.
+        If ss.BBCheckBox.Checked = False Then
+            SybLB.Visible = True
+            SybLB.ForeColor = Color.Red
+        End If
+    End Sub
+
+    Dim nl As Double
+    Private Sub NlTB_TextChanged(sender As Object, e As EventArgs) Handles NlTB.TextChanged
+        ' Age points: under 45 gives 0, 45–54 gives 2, 55–64 gives 3, 65–74 gives 5, 75 and over
+        ' gives 6. Empty text reads as 0 and scores 0. Example: 50 scores 2.
+        nl = Val(NlTB.Text)
+        If nl < 45 Then
+            nl = 0
+        ElseIf nl < 55 Then
+            nl = 2
+        ElseIf nl < 65 Then
+            nl = 3
+        ElseIf nl < 75 Then
+            nl = 5
+        Else
+            nl = 6
+        End If
+        NlfTB.Text = nl
+    End Sub
+
+    ''' <summary>
+    ''' MapTB is read-only: it shows (SBP + 2 × DBP) / 3 to two decimals, and writing it scores MAP.
+    ''' With both pressures empty it is emptied, so MAP scores 0 as an empty value does. Example:
+    ''' SBP 120 and DBP 80 give 93.33.
+    ''' </summary>
+    Private Sub SbpTB_TextChanged(sender As Object, e As EventArgs) Handles SbpTB.TextChanged, DbpTB.TextChanged
+        SBP = Val(SbpTB.Text)
+        DBP = Val(DbpTB.Text)
+        If SbpTB.Text = "" And DbpTB.Text = "" Then
+            MapTB.Text = ""
+        Else
+            MapTB.Text = Math.Round((SBP + DBP * 2) / 3, 2)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Any physiology entry, or the ARF box, rescores every value from its text (Points) and sums
+    ''' APS as the GCS handlers do. PaO2 (FiO2 under 50%) and A-aDO2 (FiO2 50% or more) exclude each
+    ''' other: a value entered in one empties the other. A creatinine entry enables ARF, and ARF
+    ''' doubles the creatinine points: 200 umol/L scores 3, or 6 with ARF.
+    ''' </summary>
+    Private Sub TTB_TextChanged(sender As Object, e As Object) Handles TTB.TextChanged, MapTB.TextChanged, PTB.TextChanged, RTB.TextChanged, PhTB.TextChanged, Hco3TB.TextChanged, Pao2TB.TextChanged, Do2TB.TextChanged, NaTB.TextChanged, KTB.TextChanged, CrTB.TextChanged, WbcTB.TextChanged, HCTTB.TextChanged, ArfCB.ValueChanged
+        If sender Is Pao2TB AndAlso Pao2TB.Text <> "" Then Do2TB.Text = ""
+        If sender Is Do2TB AndAlso Do2TB.Text <> "" Then Pao2TB.Text = ""
+        If sender Is CrTB Then ArfCB.Enabled = True
+        T = Points("T", TTB.Text)
+        MAP = Points("MAP", MapTB.Text)
+        P = Points("P", PTB.Text)
+        R = Points("R", RTB.Text)
+        PH = Points("PH", PhTB.Text)
+        HCO3 = Points("HCO3", Hco3TB.Text)
+        PaO2 = Points("PAO2", Pao2TB.Text)
+        DO2 = Points("DO2", Do2TB.Text)
+        Na = Points("Na", NaTB.Text)
+        K = Points("K", KTB.Text)
+        Cr = Points("Cr", CrTB.Text) * If(ArfCB.Checked, 2, 1)
+        WBC = Points("WBC", WbcTB.Text)
+        HCT = Points("HCT", HCTTB.Text)
+        APS = T + MAP + P + R + PaO2 + DO2 + Na + PH + HCO3 + K + Cr + HCT + WBC + 15 - GCS1 - GCS2 - GCS3
+        ApsTB.Text = APS
+    End Sub
+
+    ''' <summary>
+    ''' The points of one physiology value, named by its column in APACHE评分, from its text as
+    ''' entered or as saved. An empty text scores 0, and a value outside every band below scores 4.
+    ''' A3 prints a saved row with these same tables.
+    ''' </summary>
+    Friend Shared Function Points(name As String, text As String) As Double
+        Dim v As Double = Val(text)
+        If text = "" Then Return 0
+        Select Case name
+            Case "T"
+                If v >= 36 And v <= 38.4 Then Return 0
+                If v >= 34 And v <= 35.9 Or v >= 38.5 And v <= 38.9 Then Return 1
+                If v >= 32 And v <= 33.9 Then Return 2
+                If v >= 30 And v <= 31.9 Or v >= 39 And v <= 40.9 Then Return 3
+            Case "MAP"
+                ' MAP has no 1-point band.
+                If v >= 70 And v < 110 Then Return 0
+                If v >= 50 And v < 70 Or v >= 110 And v < 130 Then Return 2
+                If v >= 130 And v < 160 Then Return 3
+            Case "P"
+                If v >= 70 And v <= 109 Then Return 0
+                If v >= 55 And v <= 69 Or v >= 110 And v <= 139 Then Return 2
+                If v >= 40 And v <= 54 Or v >= 140 And v <= 179 Then Return 3
+            Case "R"
+                If v >= 12 And v <= 24 Then Return 0
+                If v >= 25 And v <= 34 Or v >= 10 And v <= 11 Then Return 1
+                If v >= 6 And v <= 9 Then Return 2
+                If v >= 35 And v <= 49 Then Return 3
+            Case "PH"
+                If v >= 7.33 And v < 7.5 Then Return 0
+                If v >= 7.5 And v < 7.6 Then Return 1
+                If v >= 7.25 And v < 7.33 Then Return 2
+                If v >= 7.15 And v < 7.25 Or v >= 7.6 And v < 7.7 Then Return 3
+            Case "HCO3"
+                If v >= 22 And v < 32 Then Return 0
+                If v >= 32 And v < 41 Then Return 1
+                If v >= 18 And v < 22 Then Return 2
+                If v >= 15 And v < 18 Or v >= 41 And v < 52 Then Return 3
+            Case "PAO2"
+                ' PaO2 has no 2-point band.
+                If v > 70 Then Return 0
+                If v >= 61 And v <= 70 Then Return 1
+                If v >= 55 And v < 61 Then Return 3
+            Case "DO2"
+                If v < 200 Then Return 0
+                If v >= 200 And v < 350 Then Return 2
+                If v >= 350 And v < 500 Then Return 3
+            Case "Na"
+                If v >= 130 And v < 150 Then Return 0
+                If v >= 150 And v < 155 Then Return 1
+                If v >= 155 And v < 160 Or v >= 120 And v < 130 Then Return 2
+                If v >= 160 And v < 180 Or v >= 111 And v < 120 Then Return 3
+            Case "K"
+                If v >= 3.5 And v < 5.5 Then Return 0
+                If v >= 3 And v < 3.5 Or v >= 5.5 And v < 6 Then Return 1
+                If v >= 2.5 And v < 3 Then Return 2
+                If v >= 6 And v < 7 Then Return 3
+            Case "Cr"
+                If v >= 53 And v < 128 Then Return 0
+                If v < 53 Or v >= 128 And v < 172 Then Return 2
+                If v >= 172 And v < 305 Then Return 3
+            Case "WBC"
+                ' WBC and HCT have no 3-point band.
+                If v >= 3 And v < 15 Then Return 0
+                If v >= 15 And v < 20 Then Return 1
+                If v >= 20 And v < 40 Or v >= 1 And v < 3 Then Return 2
+            Case "HCT"
+                If v >= 30 And v < 46 Then Return 0
+                If v >= 46 And v < 50 Then Return 1
+                If v >= 20 And v < 30 Or v >= 50 And v < 60 Then Return 2
+        End Select
+        Return 4
+    End Function
+
+    Private Sub GCS1ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles GCS1CBB.SelectedIndexChanged
+        GCS1 = GCS1CBB.SelectedIndex + 1
+        GCSE = GCS1CBB.SelectedItem
+        APS = T + MAP + P + R + PaO2 + DO2 + Na + PH + HCO3 + K + Cr + HCT + WBC + 15 - GCS1 - GCS2 - GCS3
+        ApsTB.Text = APS
+    End Sub
+
+    Private Sub GCS2ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles GCS2CBB.SelectedIndexChanged
         ' Each item scores its list position plus one, so the combo items must run from lowest to
         ' highest response. With nothing selected, the index is -1 and the score is 0.
         GCS2 = GCS2CBB.SelectedIndex + 1
@@ -52,14 +222,14 @@ Partial Public Class APACHE
         ApsTB.Text = APS
     End Sub
 
-    Private Sub GCS3ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub GCS3ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles GCS3CBB.SelectedIndexChanged
         GCS3 = GCS3CBB.SelectedIndex + 1
         GCSM = GCS3CBB.SelectedItem
         APS = T + MAP + P + R + PaO2 + DO2 + Na + PH + HCO3 + K + Cr + HCT + WBC + 15 - GCS1 - GCS2 - GCS3
         ApsTB.Text = APS
     End Sub
 
-    Private Sub Mxb1CB_ValueChanged(sender As Object, value As Boolean)
+    Private Sub Mxb1CB_ValueChanged(sender As Object, value As Boolean) Handles Mxb1CB.ValueChanged, Mxb2CB.ValueChanged, Mxb3CB.ValueChanged, Mxb4CB.ValueChanged, Mxb5CB.ValueChanged
         ' Any chronic condition checked enables the surgery choice and gives 2 points for elective
         ' post-op, otherwise 5. With no condition, both surgery boxes are cleared and disabled,
         ' and the chronic score is 0.
@@ -85,7 +255,7 @@ Partial Public Class APACHE
     ''' <summary>
     ''' Checking one surgery box disables the other, so at most one of them can be ticked.
     ''' </summary>
-    Private Sub Ss1CB_ValueChanged(sender As Object, e As Boolean)
+    Private Sub Ss1CB_ValueChanged(sender As Object, e As Boolean) Handles Ss1CB.ValueChanged, Ss2CB.ValueChanged
         If Ss1CB.Checked = True Then
             Ss2CB.Enabled = False
             ChsTB.Text = 2
@@ -120,7 +290,7 @@ Partial Public Class APACHE
             End If
         End If
     End Sub
-    Private Sub PfButton_Click(sender As Object, e As EventArgs)
+    Private Sub PfButton_Click(sender As Object, e As EventArgs) Handles PfButton.Click
         If NlfTB.Text = "" OrElse ApsTB.Text = "" Then
             UIMessageDialog.ShowMessageDialog("请输入年龄 或/且 行APS评分!", UILocalize.InfoTitle, False, Style, True)
             Exit Sub
@@ -140,7 +310,7 @@ Partial Public Class APACHE
     ''' <summary>
     ''' A2 opens only once a total score exists.
     ''' </summary>
-    Private Sub UiButton2_Click(sender As Object, e As EventArgs)
+    Private Sub UiButton2_Click(sender As Object, e As EventArgs) Handles RButton.Click
         If ZfTB.Text <> "" Then
             A2.ShowDialog()
         Else
@@ -148,11 +318,11 @@ Partial Public Class APACHE
         End If
     End Sub
 
-    Private Sub CxButton_Click(sender As Object, e As EventArgs)
+    Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         A3.ShowDialog()
     End Sub
 
-    Private Sub BcButton_Click(sender As Object, e As EventArgs)
+    Private Sub BcButton_Click(sender As Object, e As EventArgs) Handles BcButton.Click
         ' AndAlso blocks the save only when both name and admission number are empty. One of them
         ' is enough to proceed.
         If XmTB.Text = "" AndAlso ZyhTB.Text = "" Then
@@ -386,7 +556,7 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
 
     End Sub
 
-    Private Sub DyButton_Click(sender As Object, e As EventArgs)
+    Private Sub DyButton_Click(sender As Object, e As EventArgs) Handles DyButton.Click
         ' Stops before touching the sheet when no printer is installed.
         If PrinterSettings.InstalledPrinters.Count <= 0 Then
             UIMessageDialog.ShowMessageDialog("当前系统未安装打印，无法使用打印功能!", UILocalize.InfoTitle, False, Style, True)
@@ -525,7 +695,7 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
     ''' In "返回" mode the scores are handed back to 录入. In the other mode editing is cancelled and
     ''' the query dialog reopens.
     ''' </summary>
-    Private Sub FhButton_Click(sender As Object, e As EventArgs)
+    Private Sub FhButton_Click(sender As Object, e As EventArgs) Handles FhButton.Click
         If FhButton.Text = "返回" Then
             ' A missing total or R result means the assessment is incomplete. Closing then returns
             ' nothing, and only after confirmation.
@@ -549,9 +719,10 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
             End If
 
         Else
-            ' Leaving update mode puts the button back to insert and clears the form before A3
+            ' Leaving update mode puts the buttons back to insert and clears the form before A3
             ' reopens.
             BcButton.Text = "保存"
+            FhButton.Visible = False
             Fk()
             A3.ShowDialog()
         End If

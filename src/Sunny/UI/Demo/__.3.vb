@@ -123,7 +123,7 @@ Namespace Sunny.UI.Demo
             Dim qtText As String = qtCBB.Text
             ' 查询数据并进行分组
             Dim dynamicQt = From row In PageData.AsEnumerable()
-                            Where row.Field(Of String)("其他") = qtText
+                            Where row.Field(Of String)("自定义") = qtText
                             Group By id = row.Field(Of String)("唯一值") Into Group
                             Select id
             ' The grouped query is deferred and runs only when qtText is not empty. With no
@@ -237,7 +237,7 @@ Namespace Sunny.UI.Demo
                     If row.Cells("相关标志物").Value.ToString() = "是" AndAlso row.Cells("抗菌药目的").Value.ToString() = "治疗" Then
                         shNum10 = shNum10 + 1
                     End If
-                    If row.Cells("其他").Value.ToString() = "是" AndAlso row.Cells("抗菌药目的").Value.ToString() = "治疗" Then
+                    If row.Cells("其他").Value.ToString() <> "" AndAlso row.Cells("抗菌药目的").Value.ToString() = "治疗" Then
                         zrtCount8 = zrtCount8 + 1
                     End If
                 Else
@@ -271,7 +271,7 @@ Namespace Sunny.UI.Demo
                     If row.Cells("相关标志物").Value.ToString() = "是" Then
                         shNum10 = shNum10 + 1
                     End If
-                    If row.Cells("其他").Value.ToString() = "是" Then
+                    If row.Cells("其他").Value.ToString() <> "" Then
                         zrtCount8 = zrtCount8 + 1
                     End If
                 End If
@@ -607,13 +607,13 @@ Namespace Sunny.UI.Demo
             Dim sumText18 As String = zlcsCBB.Text
             Dim sumText19 As String = xgsjCBB.Text
 
-            ' The aseptic, catheter care and early activity counts all read the VTEDGV source.
+            ' The 辅助检查, 治疗措施 and 事件 counts all read the VTEDGV source.
             ' Each filters on the chosen combo text and counts distinct 唯一值. An empty selection
             ' clears both boxes.
             Dim tempRo1n As DataTable = VTEDGV.DataSource
             ' 查询数据并进行分组
             Dim dynamicAseptic = From row In tempRo1n.AsEnumerable()
-                                 Where row.Field(Of String)("无菌操作") = sumText17
+                                 Where row.Field(Of String)("辅助检查") = sumText17
                                  Group By id = row.Field(Of String)("唯一值") Into Group
                                  Select id
 
@@ -628,7 +628,7 @@ Namespace Sunny.UI.Demo
 
             ' 查询数据并进行分组
             Dim dynamicAD = From row In tempRo1n.AsEnumerable()
-                            Where row.Field(Of String)("导管维护") = sumText18
+                            Where row.Field(Of String)("治疗措施") = sumText18
                             Group By id = row.Field(Of String)("唯一值") Into Group
                             Select id
 
@@ -642,7 +642,7 @@ Namespace Sunny.UI.Demo
 
             ' 查询数据并进行分组
             Dim dynamicET = From row In tempRo1n.AsEnumerable()
-                            Where row.Field(Of String)("早活动") = sumText19
+                            Where row.Field(Of String)("事件") = sumText19
                             Group By id = row.Field(Of String)("唯一值") Into Group
                             Select id
 

@@ -79,6 +79,8 @@ Partial Class 录入
     Public Sub New(form As 查询)
         InitializeComponent()
         Me.查询 = form
+        ' Opened by 查询 to change a stay, it offers 取消.
+        Button2.Visible = True
     End Sub
 
     Private Sub InitializeControls()
@@ -97,6 +99,31 @@ Partial Class 录入
         BindTreeView("VTE辅助检查")
         BindTreeView("VTE治疗措施")
         BindTreeView("VTE事件")
+        For Each c In {"药物名称", "单剂量", "DDD值", "总支数", "DDDs"}
+            YwDGV2.Columns.Add(c, c)
+        Next
+        For Each c In {"诊断名称", "院感", "耐药", "微生物1", "微生物2", "微生物3", "微生物4"}
+            GrwswDGV.Columns.Add(c, c)
+        Next
+        For Each c In {"评估时机", "Caprini评分", "Caprini结果", "Padua评分", "Padua结果", "出血风险", "基础预防", "物理预防", "药物预防", "Wells评分DVT", "Wells结果DVT",
+                "Wells评分PE", "Wells结果PE", "辅助检查", "VTE", "DVT新发", "DVT带入", "PE新发", "PE带入", "治疗措施", "事件"}
+            VTEDGV.Columns.Add(c, c)
+        Next
+        TP2sxButton_Click(Nothing, Nothing)
+        TP3sxButton_Click(Nothing, Nothing)
+        TP5sxButton_Click(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the rows of a dictionary table as the check-box nodes of its picker.
+    ''' </summary>
+    Private Sub BindTreeView(table As String)
+        Dim tree As UIComboTreeView = {qtCTV, VTEjcyfCTV, VTEwlyfCTV, VTEywyfCTV, VTEfzjcCTV, VTEzlcsCTV, VTExgsjCTV}(
+            Array.IndexOf({"其他", "VTE基础预防", "VTE物理预防", "VTE药物预防", "VTE辅助检查", "VTE治疗措施", "VTE事件"}, table))
+        tree.Nodes.Clear()
+        For Each row As DataRow In DBOperation.DBOperate("SELECT * FROM " & table).Rows
+            tree.Nodes.Add(row(0).ToString)
+        Next
     End Sub
 
 End Class

@@ -219,9 +219,10 @@ NUTRIC ='" & NUTRICTB.Text & "',NRS ='" & NRSTB.Text & "',CPOT ='" & CPOTTB.Text
         Next
 
         XbCB.SelectedIndex = 0
+        ' 出科 first, so that 入科 never passes an earlier 出科 on the way.
+        CkrqDTP.Value = Today
         RkrqDTP.Value = Today
         RkksCBB.Text = ""
-        CkrqDTP.Value = Today
         CkqxCBB.Text = ""
         ZytsTB.Text = 1
         ZycsTB.Text = 1
@@ -272,6 +273,12 @@ NUTRIC ='" & NUTRICTB.Text & "',NRS ='" & NRSTB.Text & "',CPOT ='" & CPOTTB.Text
         End While
         UncheckNodes(qtCTV)
 
+    End Sub
+
+    Private Sub UncheckNodes(tree As UIComboTreeView)
+        For Each node As TreeNode In tree.Nodes
+            node.Checked = False
+        Next
     End Sub
 
 End Class

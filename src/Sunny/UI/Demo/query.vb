@@ -272,7 +272,7 @@ Partial Public Class 查询
         Return dt
     End Function
 
-    Private Sub KjcxCB_CheckedChanged(ByVal sender As Object, ByVal e As Boolean)
+    Private Sub KjcxCB_CheckedChanged(ByVal sender As Object, ByVal e As Boolean) Handles KjcxCB.ValueChanged
         ' Disabling RkrqCB keeps the two query modes exclusive. The query is rerun in both
         ' branches so the grids match the new mode.
         If KjcxCB.Checked = True Then
@@ -285,8 +285,15 @@ Partial Public Class 查询
         End If
     End Sub
 
-    Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles XmTB.KeyDown
         If e.KeyCode = Keys.Enter Then CxButton.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Year, Month and the bed-days box take digits only; Backspace still deletes.
+    ''' </summary>
+    Private Sub Year_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Year.KeyPress, Month.KeyPress, cwcrsTB.KeyPress
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8))
     End Sub
 
     Private Sub JbxxDGV_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles jbxxDGV.CellClick

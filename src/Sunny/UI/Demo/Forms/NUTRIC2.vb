@@ -22,7 +22,7 @@ Public Class NUTRIC2
         DGV1.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         ZsLB.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
         Using stream As New MemoryStream(My.Resources.NUTRIC)
-            Me.grid.Load(stream, FileFormat.ReoGrid)
+            Me.grid.Load(stream, FileFormat.Excel2007)
         End Using
         统计()
     End Sub

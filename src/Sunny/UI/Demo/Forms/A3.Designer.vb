@@ -1,0 +1,292 @@
+Namespace Sunny.UI.Demo.Forms
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class A3
+    Inherits UIForm
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。  
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.CxButton = New Sunny.UI.UIButton()
+        Me.ZyhTB = New Sunny.UI.UITextBox()
+        Me.ZyhLabel = New Sunny.UI.UILabel()
+        Me.XMLabel = New Sunny.UI.UILabel()
+        Me.UiLabel1 = New Sunny.UI.UILabel()
+        Me.ZsLB = New Sunny.UI.UILabel()
+        Me.XmTB = New Sunny.UI.UITextBox()
+        Me.DyButton = New Sunny.UI.UIButton()
+        Me.DcButton = New Sunny.UI.UIButton()
+        Me.ScButton = New Sunny.UI.UIButton()
+        Me.UiGroupBox19 = New Sunny.UI.UIGroupBox()
+        Me.grid = New unvell.ReoGrid.ReoGridControl()
+        Me.SJDGV = New Sunny.UI.UIDataGridView()
+        Me.XgButton = New Sunny.UI.UIButton()
+        Me.UiGroupBox19.SuspendLayout()
+        CType(Me.SJDGV, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'CxButton
+        '
+        Me.CxButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CxButton.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.CxButton.Location = New System.Drawing.Point(383, 43)
+        Me.CxButton.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.CxButton.Name = "CxButton"
+        Me.CxButton.Size = New System.Drawing.Size(85, 37)
+        Me.CxButton.TabIndex = 356
+        Me.CxButton.Text = "查询"
+        '
+        'ZyhTB
+        '
+        Me.ZyhTB.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.ZyhTB.FillColor = System.Drawing.Color.White
+        Me.ZyhTB.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.ZyhTB.Location = New System.Drawing.Point(299, 47)
+        Me.ZyhTB.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.ZyhTB.Maximum = 2147483647
+        Me.ZyhTB.Minimum = -2147483648
+        Me.ZyhTB.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.ZyhTB.Name = "ZyhTB"
+        Me.ZyhTB.Padding = New System.Windows.Forms.Padding(5)
+        Me.ZyhTB.Size = New System.Drawing.Size(75, 29)
+        Me.ZyhTB.TabIndex = 360
+        '
+        'ZyhLabel
+        '
+        Me.ZyhLabel.AutoSize = True
+        Me.ZyhLabel.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.ZyhLabel.Location = New System.Drawing.Point(234, 51)
+        Me.ZyhLabel.Name = "ZyhLabel"
+        Me.ZyhLabel.Size = New System.Drawing.Size(74, 21)
+        Me.ZyhLabel.TabIndex = 359
+        Me.ZyhLabel.Text = "住院号："
+        Me.ZyhLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'XMLabel
+        '
+        Me.XMLabel.AutoSize = True
+        Me.XMLabel.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.XMLabel.Location = New System.Drawing.Point(108, 51)
+        Me.XMLabel.Name = "XMLabel"
+        Me.XMLabel.Size = New System.Drawing.Size(58, 21)
+        Me.XMLabel.TabIndex = 357
+        Me.XMLabel.Text = "姓名："
+        Me.XMLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'UiLabel1
+        '
+        Me.UiLabel1.AutoSize = True
+        Me.UiLabel1.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.UiLabel1.Location = New System.Drawing.Point(15, 51)
+        Me.UiLabel1.Name = "UiLabel1"
+        Me.UiLabel1.Size = New System.Drawing.Size(58, 21)
+        Me.UiLabel1.TabIndex = 361
+        Me.UiLabel1.Text = "总数："
+        Me.UiLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ZsLB
+        '
+        Me.ZsLB.AutoSize = True
+        Me.ZsLB.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.ZsLB.Location = New System.Drawing.Point(64, 51)
+        Me.ZsLB.Name = "ZsLB"
+        Me.ZsLB.Size = New System.Drawing.Size(37, 21)
+        Me.ZsLB.TabIndex = 362
+        Me.ZsLB.Text = "000"
+        Me.ZsLB.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'XmTB
+        '
+        Me.XmTB.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.XmTB.FillColor = System.Drawing.Color.White
+        Me.XmTB.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.XmTB.Location = New System.Drawing.Point(157, 47)
+        Me.XmTB.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.XmTB.Maximum = 2147483647
+        Me.XmTB.Minimum = -2147483648
+        Me.XmTB.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.XmTB.Name = "XmTB"
+        Me.XmTB.Padding = New System.Windows.Forms.Padding(5)
+        Me.XmTB.Size = New System.Drawing.Size(75, 29)
+        Me.XmTB.TabIndex = 361
+        '
+        'DyButton
+        '
+        Me.DyButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DyButton.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.DyButton.Location = New System.Drawing.Point(476, 43)
+        Me.DyButton.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.DyButton.Name = "DyButton"
+        Me.DyButton.Size = New System.Drawing.Size(85, 37)
+        Me.DyButton.TabIndex = 376
+        Me.DyButton.Text = "打印"
+        '
+        'DcButton
+        '
+        Me.DcButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DcButton.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.DcButton.Location = New System.Drawing.Point(755, 43)
+        Me.DcButton.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.DcButton.Name = "DcButton"
+        Me.DcButton.Size = New System.Drawing.Size(85, 37)
+        Me.DcButton.TabIndex = 379
+        Me.DcButton.Text = "导至EXCEL"
+        '
+        'ScButton
+        '
+        Me.ScButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ScButton.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.ScButton.Location = New System.Drawing.Point(662, 43)
+        Me.ScButton.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.ScButton.Name = "ScButton"
+        Me.ScButton.Size = New System.Drawing.Size(85, 37)
+        Me.ScButton.TabIndex = 378
+        Me.ScButton.Text = "删除"
+        '
+        'UiGroupBox19
+        '
+        Me.UiGroupBox19.Controls.Add(Me.grid)
+        Me.UiGroupBox19.Controls.Add(Me.SJDGV)
+        Me.UiGroupBox19.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.UiGroupBox19.Location = New System.Drawing.Point(16, 85)
+        Me.UiGroupBox19.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.UiGroupBox19.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.UiGroupBox19.Name = "UiGroupBox19"
+        Me.UiGroupBox19.Padding = New System.Windows.Forms.Padding(0, 32, 0, 0)
+        Me.UiGroupBox19.Size = New System.Drawing.Size(993, 335)
+        Me.UiGroupBox19.TabIndex = 385
+        Me.UiGroupBox19.Text = "数据表"
+        '
+        'grid
+        '
+        Me.grid.BackColor = System.Drawing.Color.White
+        Me.grid.ColumnHeaderContextMenuStrip = Nothing
+        Me.grid.LeadHeaderContextMenuStrip = Nothing
+        Me.grid.Location = New System.Drawing.Point(619, 49)
+        Me.grid.Name = "grid"
+        Me.grid.RowHeaderContextMenuStrip = Nothing
+        Me.grid.Script = Nothing
+        Me.grid.SheetTabContextMenuStrip = Nothing
+        Me.grid.SheetTabNewButtonVisible = True
+        Me.grid.SheetTabVisible = True
+        Me.grid.SheetTabWidth = 98
+        Me.grid.ShowScrollEndSpacing = True
+        Me.grid.Size = New System.Drawing.Size(291, 78)
+        Me.grid.TabIndex = 343
+        Me.grid.Text = "ReoGridControl1"
+        Me.grid.Visible = False
+        '
+        'SJDGV
+        '
+        Me.SJDGV.AllowUserToAddRows = False
+        Me.SJDGV.AllowUserToDeleteRows = False
+        Me.SJDGV.AllowUserToResizeColumns = False
+        Me.SJDGV.AllowUserToResizeRows = False
+        DataGridViewCellStyle11.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.SJDGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle11
+        Me.SJDGV.BackgroundColor = System.Drawing.Color.White
+        Me.SJDGV.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.[Single]
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle12.BackColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(160, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle12.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        DataGridViewCellStyle12.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle12.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle12.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle12.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.SJDGV.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle12
+        Me.SJDGV.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle13.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle13.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        DataGridViewCellStyle13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(48, Byte), Integer), CType(CType(48, Byte), Integer), CType(CType(48, Byte), Integer))
+        DataGridViewCellStyle13.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle13.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(48, Byte), Integer), CType(CType(48, Byte), Integer), CType(CType(48, Byte), Integer))
+        DataGridViewCellStyle13.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.SJDGV.DefaultCellStyle = DataGridViewCellStyle13
+        Me.SJDGV.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SJDGV.EnableHeadersVisualStyles = False
+        Me.SJDGV.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.SJDGV.GridColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(160, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.SJDGV.Location = New System.Drawing.Point(0, 32)
+        Me.SJDGV.Name = "SJDGV"
+        DataGridViewCellStyle14.BackColor = System.Drawing.Color.White
+        Me.SJDGV.RowsDefaultCellStyle = DataGridViewCellStyle14
+        Me.SJDGV.RowTemplate.Height = 29
+        Me.SJDGV.SelectedIndex = -1
+        Me.SJDGV.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.SJDGV.ShowGridLine = True
+        Me.SJDGV.Size = New System.Drawing.Size(993, 303)
+        Me.SJDGV.TabIndex = 342
+        '
+        'XgButton
+        '
+        Me.XgButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.XgButton.Font = New System.Drawing.Font("微软雅黑", 12.0!)
+        Me.XgButton.Location = New System.Drawing.Point(569, 43)
+        Me.XgButton.MinimumSize = New System.Drawing.Size(1, 1)
+        Me.XgButton.Name = "XgButton"
+        Me.XgButton.Size = New System.Drawing.Size(85, 37)
+        Me.XgButton.TabIndex = 386
+        Me.XgButton.Text = "修改"
+        '
+        'A3
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 21.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoValidate = System.Windows.Forms.AutoValidate.EnablePreventFocusChange
+        Me.ClientSize = New System.Drawing.Size(1022, 434)
+        Me.Controls.Add(Me.XgButton)
+        Me.Controls.Add(Me.UiGroupBox19)
+        Me.Controls.Add(Me.DcButton)
+        Me.Controls.Add(Me.ScButton)
+        Me.Controls.Add(Me.DyButton)
+        Me.Controls.Add(Me.XmTB)
+        Me.Controls.Add(Me.ZsLB)
+        Me.Controls.Add(Me.UiLabel1)
+        Me.Controls.Add(Me.ZyhTB)
+        Me.Controls.Add(Me.ZyhLabel)
+        Me.Controls.Add(Me.XMLabel)
+        Me.Controls.Add(Me.CxButton)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "A3"
+        Me.Text = "APACHE II评分~查询"
+        Me.UiGroupBox19.ResumeLayout(False)
+        CType(Me.SJDGV, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents CxButton As Sunny.UI.UIButton
+    Friend WithEvents ZyhTB As Sunny.UI.UITextBox
+    Friend WithEvents ZyhLabel As Sunny.UI.UILabel
+    Friend WithEvents XMLabel As Sunny.UI.UILabel
+    Friend WithEvents UiLabel1 As Sunny.UI.UILabel
+    Friend WithEvents ZsLB As Sunny.UI.UILabel
+    Friend WithEvents XmTB As Sunny.UI.UITextBox
+    Friend WithEvents DyButton As Sunny.UI.UIButton
+    Friend WithEvents DcButton As Sunny.UI.UIButton
+    Friend WithEvents ScButton As Sunny.UI.UIButton
+    Friend WithEvents UiGroupBox19 As Sunny.UI.UIGroupBox
+    Friend WithEvents grid As unvell.ReoGrid.ReoGridControl
+    Friend WithEvents SJDGV As Sunny.UI.UIDataGridView
+    Friend WithEvents XgButton As Sunny.UI.UIButton
+End Class
+End Namespace
