@@ -110,6 +110,8 @@ Namespace Global.Sunny.UI
         Public Property Style As UIStyle
         Public Property CheckBoxColor As Color
         Public Property ImageSize As Integer
+        ''' <summary>Kept, not applied: the padding is where the box is drawn, which the base control does itself.</summary>
+        Public Shadows Property Padding As Padding
         Public Event ValueChanged(sender As Object, value As Boolean)
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
@@ -123,6 +125,8 @@ Namespace Global.Sunny.UI
         Public Property Style As UIStyle
         Public Property RadioButtonColor As Color
         Public Property ImageSize As Integer
+        ''' <summary>Kept, not applied: the padding is where the box is drawn, which the base control does itself.</summary>
+        Public Shadows Property Padding As Padding
         Public Event ValueChanged(sender As Object, value As Boolean)
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
@@ -289,6 +293,11 @@ Namespace Global.Sunny.UI
         Public Property TabBackColor As Color
         Public Property TabSelectedColor As Color
         Public Property TabUnSelectedForeColor As Color
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            MyBase.OnDrawItem(e)
+            TextRenderer.DrawText(e.Graphics, TabPages(e.Index).Text, Font, e.Bounds, ForeColor)
+        End Sub
     End Class
 
     Public Class UITabControlMenu

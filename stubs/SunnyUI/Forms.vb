@@ -67,6 +67,9 @@ Namespace Global.Sunny.UI
         Inherits Form
         Public Property Style As UIStyle
 
+        ''' <summary>Kept, not applied: the designers' sizes stay as drawn whatever font stands in for theirs.</summary>
+        Public Shadows Property AutoScaleMode As AutoScaleMode
+
         Public Sub ShowWarningDialog(msg As String, Optional showMask As Boolean = False)
             UIMessageDialog.ShowMessageDialog(msg, "警告", False, Style, showMask)
         End Sub
