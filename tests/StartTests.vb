@@ -36,23 +36,10 @@ Public Class StartTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Program.Main, as the program starts; look drives its windows meanwhile. 查询's backup prompt
-    ''' (there is no backup) is answered Cancel.
-    ''' </summary>
+    ''' <summary>Program.Main, as the program starts; look drives its windows meanwhile.</summary>
     Private Shared Sub RunMain(look As Action)
-        Ui.Answering(False, Sub() Meanwhile(look, Sub() GetType(FHeaderMain).Assembly.EntryPoint.Invoke(Nothing, Nothing)))
+        Meanwhile(look, Sub() GetType(FHeaderMain).Assembly.EntryPoint.Invoke(Nothing, Nothing))
     End Sub
-
-    ''' <summary>The frame, shown; 查询's backup prompt is answered Cancel.</summary>
-    Private Shared Function ShowFrame() As FHeaderMain
-        Dim frame As FHeaderMain = Nothing
-        Ui.Answering(False, Sub()
-                                frame = New FHeaderMain
-                                frame.Show()
-                            End Sub)
-        Return frame
-    End Function
 
     Private Shared Sub SignIn(login As 登录, user As String, password As String)
         Find(Of TextBox)(login, "YhmTB").Text = user
@@ -115,17 +102,17 @@ Public Class StartTests
     ''' </summary>
     <Fact>
     Public Sub PersonalChangesThePasswordAndTheNewOneSignsIn()
-        Using frame = ShowFrame()
+        Using frame As New FHeaderMain
+            frame.Show()
             Dim link = Find(Of LinkLabel)(frame.Header, "YhmLL")
             Dim clickLink = Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {EventArgs.Empty})
-            Dim oldPassword = "admin"
             Dim messages As List(Of String) = Nothing
             Dim shownEmpty As New List(Of Boolean)
             Meanwhile(Sub()
                           Dim dialog = Open(Of 个人)()
                           If dialog Is Nothing Then Return
                           shownEmpty.Add(Find(Of TextBox)(dialog, "YmmTB").Text = "")
-                          Find(Of TextBox)(dialog, "YmmTB").Text = oldPassword
+                          Find(Of TextBox)(dialog, "YmmTB").Text = "admin"
                           Find(Of TextBox)(dialog, "XmmTB").Text = "n3w"
                           messages = Ui.Answering(True, Sub() Find(Of Button)(dialog, "XgButton").PerformClick())
                           If dialog.Visible Then dialog.Close()
@@ -172,13 +159,17 @@ Public Class StartTests
                                                                If n.Nodes.Count = 0 Then leaves.Add(n) Else collect(n.Nodes)
                                                            Next
                                                        End Sub
-        Using frame = ShowFrame()
+        Using frame As New FHeaderMain
+            frame.Show()
             collect(frame.Header.Nodes)
             Assert.Equal(pages.Keys.OrderBy(Function(k) k), leaves.Select(Function(n) n.Text).OrderBy(Function(k) k))
-            For Each node In leaves
-                frame.Header.ClickNode(node)
-                Assert.Equal(pages(node.Text), frame.MainTabControl.SelectedTab.Controls(0).GetType().Name)
-            Next
+            ' 查询's backup prompt (there is no backup) is answered Cancel.
+            Ui.Answering(False, Sub()
+                                    For Each node In leaves
+                                        frame.Header.ClickNode(node)
+                                        Assert.Equal(pages(node.Text), frame.MainTabControl.SelectedTab.Controls(0).GetType().Name)
+                                    Next
+                                End Sub)
         End Using
     End Sub
 
