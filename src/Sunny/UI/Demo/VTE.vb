@@ -1,7 +1,7 @@
 Namespace Sunny.UI.Demo
 ''' <summary>
 ''' What the VTE score pages (Caprini, Padua, CXWXYS, Wells) share: their items are check boxes in
-''' group boxes, and each item's points close its Text, as in "静脉曲张（1分）" or "咯血（1分）".
+''' group boxes, and a scored item's points end its Text, as in "静脉曲张（1分）" or "咯血（1分）".
 ''' </summary>
 Friend Module VTE
     ''' <summary>Calls act whenever a check box in box is ticked or cleared.</summary>
