@@ -150,7 +150,8 @@ Public Class DictTests
         Assert.Equal({"床位数|20|2023-01-01|2025-12-31", "床位数|24|2024-01-01|2024-12-31"}, Rows("SELECT * FROM 结构数据"))
 
         Using q As New 查询()
-            q.Show()
+            ' Its backup prompt is answered No.
+            Ui.Answering(False, Sub() q.Show())
             Assert.Equal("20", Find(Of Control)(q, "cwsTB").Text)
         End Using
     End Sub
