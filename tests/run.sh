@@ -9,4 +9,10 @@ dotnet build "$here/tests/Tests.vbproj" -p:BuildRoot="$root" -nologo -v:q -clp:E
 out="$root/bin/Tests/Debug/net48"
 cp -n "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"/ 2>/dev/null || true
 cd "$out"
-MONO_IOMAP=all timeout 45m xvfb-run -a mono xunit.console.exe Tests.dll -parallel none -noshadow "$@"
+set +e
+MONO_IOMAP=all timeout 45m xvfb-run -a mono xunit.console.exe Tests.dll -parallel none -noshadow "$@" | tee xunit.log
+status=${PIPESTATUS[0]}
+# The closing line in the plain form: N passed, N failed, N skipped.
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.log |
+  awk '{ print $1 - $2 - $3 - $4 " passed, " $2 + $3 " failed, " $4 " skipped" }'
+exit "$status"
