@@ -50,14 +50,20 @@ Public Class ScoreTests
         Return frame.MainTabControl.SelectedTab.Controls(0)
     End Function
 
-    ''' <summary>Runs act; the modal form of type T that it opens gets look, and is closed if still open.</summary>
+    ''' <summary>Runs act; the modal form of type T that it opens gets look, and is closed if still open.
+    ''' What look throws is thrown again once act returns.</summary>
     Private Shared Sub WhileOpen(Of T As Form)(look As Action(Of T), act As Action)
         Dim timer As New Timer With {.Interval = 50}
+        Dim thrown As Exception = Nothing
         AddHandler timer.Tick, Sub()
                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso x.Modal)
                                    If f Is Nothing Then Return
                                    timer.Stop()
-                                   look(f)
+                                   Try
+                                       look(f)
+                                   Catch ex As Exception
+                                       thrown = ex
+                                   End Try
                                    If f.Visible Then f.Close()
                                End Sub
         timer.Start()
@@ -66,6 +72,7 @@ Public Class ScoreTests
         Finally
             timer.Dispose()
         End Try
+        If thrown IsNot Nothing Then Throw thrown
     End Sub
 
     ''' <summary>Opens the history form of type T by 查询 on the page; look gets it with its grid.</summary>
@@ -98,7 +105,6 @@ Public Class ScoreTests
                 Case "SOFA评分" : DBOperate("INSERT INTO SOFA评分 VALUES('" & p(0) & "','" & p(1) & "','60','5','2024-05-06','3','0','1','2','0','4','10','SOFA" & p(1) & "','" & p(2) & "')")
                 Case "NUTRIC评分" : DBOperate("INSERT INTO NUTRIC评分 VALUES('2024-05-07','" & p(0) & "','" & p(1) & "','女','76','3','7','2','25','2','11','2','0','0','','2','1','','0','NUTRIC" & p(1) & "','" & p(2) & "')")
                 Case "意识评估" : DBOperate("INSERT INTO 意识评估 VALUES('" & p(0) & "','" & p(1) & "','男','50','1','2024-05-08 08:00','9','2','3','4','','','','','','意识评估" & p(1) & "','" & p(2) & "')")
-                Case "镇痛镇静评分" : DBOperate("INSERT INTO 镇痛镇静评分 VALUES('" & p(0) & "','" & p(1) & "','男','45','2','2024-05-09 08:00','','','','','','','','','','','','4','-1','','镇痛镇静" & p(1) & "','" & p(2) & "')")
             End Select
         Next
     End Sub
@@ -118,7 +124,8 @@ Public Class ScoreTests
         IO.File.Delete(file)
     End Function
 
-    Private Shared Sub Organs(page As Control, ParamArray buttons() As String)
+    ''' <summary>Checks the radio buttons or check boxes.</summary>
+    Private Shared Sub Tick(page As Control, ParamArray buttons() As String)
         For Each rb In buttons
             C(page, rb).Checked = True
         Next
@@ -129,7 +136,7 @@ Public Class ScoreTests
         TwoRows("SOFA评分")
         Dim page = Menu(1)
         Fill(page, "XmTB=王五", "ZyhTB=C003", "NlTB=60", "ChTB=5")
-        Organs(page, "RB1c", "RB4b", "RB2a", "RB5d", "RB3e", "RB6b", "RB1d")
+        Tick(page, "RB1c", "RB4b", "RB2a", "RB5d", "RB3e", "RB6b", "RB1d")
         Assert.Equal({"3", "1", "0", "3", "4", "1", "12"}, Texts(page, "TB1", "TB4", "TB2", "TB5", "TB3", "TB6", "ZfTB"))
         Said(page, "BcButton")
         Assert.Contains("保存成功", Ui.Tips())
@@ -177,7 +184,7 @@ Public Class ScoreTests
                                  C(f, "XgButton").PerformClick()
                              End Sub)
         Assert.Equal({"张三", "A001", "3", "0", "1", "2", "0", "4", "10", "更新", "取消"}, Texts(page, "XmTB", "ZyhTB", "TB1", "TB4", "TB2", "TB5", "TB3", "TB6", "ZfTB", "BcButton", "FhButton"))
-        Organs(page, "RB1a")
+        Tick(page, "RB1a")
         Dim reopened As Boolean
         WhileOpen(Of S2)(Sub(f) reopened = True, Sub() Said(page, "BcButton"))
         Assert.True(reopened)
@@ -192,7 +199,7 @@ Public Class ScoreTests
         TwoRows("SOFA评分")
         Dim page = Menu(1)
         History(Of S2)(page, Sub(f, grid) C(f, "XgButton").PerformClick())
-        Organs(page, "RB1a")
+        Tick(page, "RB1a")
         Dim reopened As Boolean
         WhileOpen(Of S2)(Sub(f) reopened = True, Sub() C(page, "FhButton").PerformClick())
         Assert.True(reopened)
@@ -207,7 +214,7 @@ Public Class ScoreTests
         Dim entry = frame.MainTabControl.SelectedTab.Controls(0)
         Fill(entry, "XmTB=张三", "ZyhTB=A001", "NlTB=80")
         Space(Of SOFA)(entry, "SofaTB", Sub(p)
-                                            Organs(p, "RB1c", "RB4b", "RB2a", "RB5d", "RB3e", "RB6b")
+                                            Tick(p, "RB1c", "RB4b", "RB2a", "RB5d", "RB3e", "RB6b")
                                             C(p, "FhButton").PerformClick()
                                         End Sub)
         Space(Of NUTRIC)(entry, "NUTRICTB", Sub(p)
@@ -237,7 +244,7 @@ Public Class ScoreTests
         C(page, "Hbz0CB").Checked = True
         Dim none = {C(page, "Z4TB").Text, CStr(C(page, "Hbz1CB").Enabled)}
         C(page, "Hbz0CB").Checked = False
-        Organs(page, "Hbz1CB", "Hbz3CB")
+        Tick(page, "Hbz1CB", "Hbz3CB")
         Assert.Equal({"0", "False"}, none)
         Assert.Equal({"2", "2", "1", "2", "1", "1", "1", "8"}, Texts(page, "FZ1TB", "FZ2TB", "FZ3TB", "Z4TB", "FZ4TB", "FZ5TB", "FZ6TB", "zfTB"))
         Said(page, "BcButton")
@@ -254,14 +261,19 @@ Public Class ScoreTests
     End Sub
 
     <Fact>
-    Public Sub NutricCountsItsOwnRowsForTheTrialLimitAndARetryListsEachComorbidityOnce()
+    Public Sub TheTrialLimitCountsRecordsForSofaAndNutricRowsForNutricAndARetryListsEachComorbidityOnce()
         For i = 1 To 10
             DBOperate("INSERT INTO 基本信息(姓名,唯一值) VALUES('p" & i & "','" & i & "')")
             DBOperate("INSERT INTO NUTRIC评分(姓名,时间戳) VALUES('p" & i & "','N" & i & "')")
         Next
+        Dim sofa = Menu(1)
+        Fill(sofa, "XmTB=王五")
+        Tick(sofa, "RB1a", "RB4a", "RB2a", "RB5a", "RB3a", "RB6a")
+        Assert.Equal({"未注册版本，无法保存超过10条记录"}, Said(sofa, "BcButton"))
+        Assert.Empty(Stored("SOFA评分", "姓名"))
         Dim page = Menu(5)
         Fill(page, "XmTB=王五", "ZyhTB=C003", "NlTB=80", "Z2TB=22", "Z3TB=7", "Z5TB=2")
-        Organs(page, "Hbz1CB", "Hbz3CB")
+        Tick(page, "Hbz1CB", "Hbz3CB")
         Dim refused = Said(page, "BcButton").Concat(Said(page, "BcButton")).ToArray()
         Assert.Equal({"未注册版本，无法保存超过10条记录", "未注册版本，无法保存超过10条记录"}, refused)
         DBOperate("DELETE FROM NUTRIC评分 WHERE 时间戳='N1'")
@@ -347,7 +359,7 @@ Public Class ScoreTests
         Dim sofa = Menu(1)
         messages.AddRange(Said(sofa, "BcButton"))
         Fill(sofa, "XmTB=王五")
-        Organs(sofa, "RB1a")
+        Tick(sofa, "RB1a")
         messages.AddRange(Said(sofa, "BcButton"))
         Dim nutric = Menu(5)
         Fill(nutric, "XmTB=王五", "NlTB=80")

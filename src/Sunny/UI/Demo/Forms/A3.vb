@@ -5,10 +5,9 @@ Imports System.Drawing.Printing
 
 Namespace Sunny.UI.Demo.Forms
 ''' <summary>
-''' Query screen over the APACHE评分 table, the counterpart of S2. The edit, print and export
-''' handlers read controls of the APACHE page, so they rely on the instance built with the APACHE
-''' constructor. Both owners build it in a field before their own controls exist, so the
-''' constructors only keep the owner.
+''' Query screen over the APACHE评分 table, the counterpart of S2. Edit and print use the APACHE
+''' page that built this screen, or a new one when NUTRIC built it. Both owners build it in a field
+''' before their own controls exist, so the constructors only keep the owner.
 ''' </summary>
 Public Class A3
     Dim APACHE As APACHE
@@ -123,6 +122,7 @@ Public Class A3
         If RowIndex >= 0 And SJDGV.Rows.Count > 0 Then
             Dim row As DataGridViewRow = SJDGV.Rows(RowIndex)
             If row.Cells("用户名").Value = yhm Or qx = "管理员" Then
+                If APACHE Is Nothing Then APACHE = New APACHE()
                 APACHE.Show()
                 APACHE.Fk()
                 APACHE.BcButton.Text = "更新"
@@ -165,7 +165,7 @@ Public Class A3
     ''' fills: each physiology value in column C of rows 6 to 19 with its points, from the page's
     ''' tables, in column D; the GCS items in rows 20 to 22; the chronic items in F10 to F17; the
     ''' scores and R at the foot. Cells of items not chosen are emptied, since the grid keeps what
-    ''' an earlier print wrote.
+    ''' an earlier print wrote. A1 takes the hospital name from Home.
     ''' </summary>
     Private Sub DyButton_Click(sender As Object, e As EventArgs) Handles DyButton.Click
         '检测系统是否已安装打印机
@@ -176,10 +176,11 @@ Public Class A3
         Dim sheet As Worksheet = grid.CurrentWorksheet
         ' With no usable row the template is previewed as it stands.
         If RowIndex >= 0 And SJDGV.Rows.Count > 0 Then '查询
+            If APACHE Is Nothing Then APACHE = New APACHE()
             Dim row As DataGridViewRow = SJDGV.Rows(RowIndex)
             Dim v = Function(col As String) row.Cells(col).Value.ToString
             Dim toPrint As New Dictionary(Of String, Object) From {
-                {"A1", APACHE.YyTB.Text}, {"B3", v("姓名")}, {"D3", v("住院号")}, {"F3", v("性别")}, {"H3", v("年龄") & "岁"}, {"J3", v("床号")},
+                {"A1", New Home().YyTB.Text}, {"B3", v("姓名")}, {"D3", v("住院号")}, {"F3", v("性别")}, {"H3", v("年龄") & "岁"}, {"J3", v("床号")},
                 {"F6", v("年龄")}, {"G6", v("年龄分")}, {"H10", v("CHS分")}, {"F20", v("是否手术患者")}, {"F21", v("选择的疾病")},
                 {"C25", v("APS分")}, {"E25", v("年龄分")}, {"C26", v("CHS分")}, {"G25", v("评分")}, {"G26", v("R值") & "%"}, {"G28", v("评估日期")}}
             Dim cols() As String = {"T", "MAP", "P", "R", "PH", "HCO3", "PAO2", "DO2", "Na", "K", "Cr", "ARF", "WBC", "HCT"}

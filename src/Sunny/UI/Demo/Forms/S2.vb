@@ -42,11 +42,12 @@ Public Class S2
     End Sub
 
     ''' <summary>
-    ''' Binds the full table and loads the print template from the SOFA resource into the hidden
+    ''' Binds the rows that the search boxes select (every row while both are empty; NUTRIC fills
+    ''' 住院号 before showing) and loads the print template from the SOFA resource into the hidden
     ''' grid once. It then recounts with 统计, whose count replaces the visible row count set above.
     ''' </summary>
     Private Sub FrmAddClass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        DGV1.DataSource = LoadClass()
+        DGV1.DataSource = LoadClass1()
         DGV1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
         DGV1.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         ZsLB.Text = DGV1.Rows.GetRowCount(DataGridViewElementStates.Visible)
