@@ -35,5 +35,33 @@ Public Module DBOperation
             Return Nothing
         End Try
     End Function
+
+    ''' <summary>The program's database file.</summary>
+    Public ReadOnly ICUmdb As String = Application.StartupPath + "\database\ICU.mdb"
+
+    ''' <summary>
+    ''' Runs new SQL against an .mdb file, its values given as positional parameters (?). A SELECT
+    ''' gives its rows; any other statement runs and gives Nothing.
+    ''' </summary>
+    Function DBOperate(ByVal file As String, ByVal SQLString As String, ByVal ParamArray values() As Object) As DataTable
+        Dim dbConn As New OleDb.OleDbConnection("Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + file)
+        Dim dbCommand As New OleDb.OleDbCommand(SQLString, dbConn)
+        For Each v In values
+            dbCommand.Parameters.AddWithValue("?", v)
+        Next
+        If SQLString.StartsWith("SELECT") Then
+            Dim dbSet As New DataSet
+            Dim dbAdapter As New OleDb.OleDbDataAdapter With {.SelectCommand = dbCommand}
+            dbAdapter.Fill(dbSet)
+            Return dbSet.Tables(0)
+        End If
+        dbConn.Open()
+        Try
+            dbCommand.ExecuteNonQuery()
+        Finally
+            dbConn.Close()
+        End Try
+        Return Nothing
+    End Function
 End Module
 End Namespace

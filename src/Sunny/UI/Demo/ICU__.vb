@@ -163,7 +163,7 @@ NUTRIC,NRS,CPOT,BPS,RASS,SAS,48h内EN,急性脑损伤,GCS,FOUR,唯一值)",
     ''' cell goes in as '', as Gx writes it.
     ''' </summary>
     Private Sub Cr(into As String, ParamArray values As Object())
-        字典编辑.执行("INSERT INTO " & into & " VALUES(" & String.Join(",", values.Select(Function(v) "?")) & ")", values.Select(Function(v) CObj(v & "")).ToArray())
+        DBOperate(ICUmdb, "INSERT INTO " & into & " VALUES(" & String.Join(",", values.Select(Function(v) "?")) & ")", values.Select(Function(v) CObj(v & "")).ToArray())
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

@@ -22,28 +22,6 @@ Namespace Sunny.UI.Demo
         Private ReadOnly Mdb As String = Application.StartupPath & "\database\icu.mdb"
 
         ''' <summary>
-        ''' Runs new SQL against an .mdb file, its values given as positional parameters (?). A SELECT
-        ''' gives its rows; any other statement runs and gives Nothing.
-        ''' </summary>
-        Private Function Db(ByVal file As String, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-            Dim conn As New OleDbConnection("Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" & file)
-            Dim cmd As New OleDbCommand(sql, conn)
-            For Each v In values
-                cmd.Parameters.AddWithValue("?", v)
-            Next
-            If sql.StartsWith("SELECT") Then
-                Dim ds As New DataSet
-                Dim adapter As New OleDbDataAdapter With {.SelectCommand = cmd}
-                adapter.Fill(ds)
-                Return ds.Tables(0)
-            End If
-            conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
-            Return Nothing
-        End Function
-
-        ''' <summary>
         ''' Adds the stays of another copy of the database (a backup, another ward's file) with their
         ''' 感染, Bundle, 药物 and VTE数据 rows. A stay whose 唯一值 is already here is left out with its
         ''' rows, and the unregistered version stops at 10 stays, as a save does.
@@ -54,10 +32,10 @@ Namespace Sunny.UI.Demo
             If Not ShowAskDialog("导入后会以添加的形式加入现有的数据中？" & vbCrLf &
 "需导入的数据库最后修改时间:" & System.IO.File.GetLastWriteTime(dlg.FileName) & vbCrLf &
 "确定要导入到新的数据库中吗？") Then Exit Sub
-            Dim have = Db(Mdb, "SELECT 唯一值 FROM 基本信息").AsEnumerable().Select(Function(r) r(0).ToString()).ToList()
+            Dim have = DBOperate(Mdb, "SELECT 唯一值 FROM 基本信息").AsEnumerable().Select(Function(r) r(0).ToString()).ToList()
             Dim added As New List(Of String)
             For Each table In {"基本信息", "感染", "Bundle", "药物", "VTE数据"}
-                Dim rows As DataTable = Db(dlg.FileName, "SELECT * FROM " & table)
+                Dim rows As DataTable = DBOperate(dlg.FileName, "SELECT * FROM " & table)
                 Dim names = rows.Columns.Cast(Of DataColumn)().Select(Function(c) "[" & c.ColumnName & "]").ToList()
                 Dim sql = "INSERT INTO " & table & "(" & String.Join(",", names) & ") VALUES(" & String.Join(",", names.Select(Function(n) "?")) & ")"
                 For Each row As DataRow In rows.Rows
@@ -72,7 +50,7 @@ Namespace Sunny.UI.Demo
                     ElseIf Not added.Contains(key) Then
                         Continue For
                     End If
-                    Db(Mdb, sql, row.ItemArray)
+                    DBOperate(Mdb, sql, row.ItemArray)
                 Next
             Next
             CxButton.PerformClick()
@@ -102,7 +80,7 @@ Namespace Sunny.UI.Demo
             End If
             If ShowAskDialog("确定要删除 " & row.Cells("姓名").Value.ToString() & " 的这条记录吗？") Then
                 For Each table In {"基本信息", "感染", "Bundle", "药物", "VTE数据"}
-                    Db(Mdb, "DELETE FROM " & table & " WHERE 唯一值=?", row.Cells("唯一值").Value.ToString())
+                    DBOperate(Mdb, "DELETE FROM " & table & " WHERE 唯一值=?", row.Cells("唯一值").Value.ToString())
                 Next
                 CxButton.PerformClick()
                 ShowSuccessTip("成功删除", 1000)

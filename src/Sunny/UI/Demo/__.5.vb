@@ -62,7 +62,7 @@ Namespace Sunny.UI.Demo
                 t.Item1.Text = r(t.Item2).ToString()
             Next
             Dim key As String = r("唯一值").ToString()
-            Dim b As DataTable = Db(Mdb, "SELECT * FROM Bundle WHERE 唯一值=?", key)
+            Dim b As DataTable = DBOperate(Mdb, "SELECT * FROM Bundle WHERE 唯一值=?", key)
             If b.Rows.Count > 0 Then
                 Dim items = {(录入.CB11, "测定乳酸"), (录入.CB12, "留取血培养"), (录入.CB13, "广谱抗菌药物"), (录入.CB14, "开始液体复苏"),
                     (录入.CB15, "血管活性药物"), (录入.CB31, "容量评估"), (录入.CB32, "病程记录"), (录入.CB61, "复测乳酸"),
@@ -72,13 +72,13 @@ Namespace Sunny.UI.Demo
                 Next
             End If
             ' Gx reads the grids by position: the first 5, 7 and 21 columns of each table.
-            For Each y As DataRow In Db(Mdb, "SELECT * FROM 药物 WHERE 唯一值=?", key).Rows
+            For Each y As DataRow In DBOperate(Mdb, "SELECT * FROM 药物 WHERE 唯一值=?", key).Rows
                 录入.YwDGV2.Rows.Add(y.ItemArray.Take(5).ToArray())
             Next
-            For Each g As DataRow In Db(Mdb, "SELECT * FROM 感染 WHERE 唯一值=?", key).Rows
+            For Each g As DataRow In DBOperate(Mdb, "SELECT * FROM 感染 WHERE 唯一值=?", key).Rows
                 录入.GrwswDGV.Rows.Add(g.ItemArray.Take(7).ToArray())
             Next
-            For Each v As DataRow In Db(Mdb, "SELECT * FROM VTE数据 WHERE 唯一值=?", key).Rows
+            For Each v As DataRow In DBOperate(Mdb, "SELECT * FROM VTE数据 WHERE 唯一值=?", key).Rows
                 录入.VTEDGV.Rows.Add(v.ItemArray.Take(21).ToArray())
             Next
         End Sub

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Namespace Sunny.UI.Demo
 ''' <summary>
 ''' The signed-in user's own account, opened again and again from FHeaderMain's user link: he
@@ -29,20 +28,11 @@ Public Class 个人
             ShowWarningDialog("新密码不能为空")
             Return
         End If
-        Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath + "\database\ICU.mdb"
-        Dim dbConn As New OleDbConnection(strConn)
-        ' The old password is checked by the WHERE: a wrong one changes no row.
-        Dim dbCommand As New OleDbCommand("UPDATE 用户 SET 密码 = ? WHERE 用户名 = ? AND 密码 = ?", dbConn)
-        dbCommand.Parameters.AddWithValue("?", XmmTB.Text)
-        dbCommand.Parameters.AddWithValue("?", yhm)
-        dbCommand.Parameters.AddWithValue("?", YmmTB.Text)
-        dbConn.Open()
-        Dim n = dbCommand.ExecuteNonQuery()
-        dbConn.Close()
-        If n = 0 Then
+        If DBOperate(ICUmdb, "SELECT 密码 FROM 用户 WHERE 用户名 = ? AND 密码 = ?", yhm, YmmTB.Text).Rows.Count = 0 Then
             ShowWarningDialog("原密码错误")
             Return
         End If
+        DBOperate(ICUmdb, "UPDATE 用户 SET 密码 = ? WHERE 用户名 = ?", XmmTB.Text, yhm)
         ShowSuccessTip("密码修改成功")
         Close()
     End Sub

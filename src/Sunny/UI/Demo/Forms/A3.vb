@@ -57,7 +57,7 @@ Public Class A3
     ''' table.
     ''' </summary>
     Function LoadClass1() As DataTable
-        Return 字典编辑.执行("SELECT * FROM APACHE评分 WHERE 姓名 LIKE ? AND 住院号 LIKE ?", "%" & XmTB.Text & "%", "%" & ZyhTB.Text & "%")
+        Return DBOperate(ICUmdb, "SELECT * FROM APACHE评分 WHERE 姓名 LIKE ? AND 住院号 LIKE ?", "%" & XmTB.Text & "%", "%" & ZyhTB.Text & "%")
     End Function
     Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         SJDGV.DataSource = LoadClass1()
@@ -71,7 +71,7 @@ Public Class A3
     Private Sub ScButton_Click(sender As Object, e As EventArgs) Handles ScButton.Click
         If RowIndex >= 0 And SJDGV.Rows.Count > 0 Then
             If SJDGV.Rows(RowIndex).Cells("用户名").Value = yhm Or qx = "管理员" Then
-                字典编辑.执行("DELETE FROM APACHE评分 WHERE 时间戳 = ?", SJDGV.Rows(RowIndex).Cells("时间戳").Value.ToString)
+                DBOperate(ICUmdb, "DELETE FROM APACHE评分 WHERE 时间戳 = ?", SJDGV.Rows(RowIndex).Cells("时间戳").Value.ToString)
                 ' Reset so the next action targets the first row of the reloaded table instead of
                 ' an index that may now be past its end.
                 RowIndex = 0 '清除选中行号

@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 Namespace Sunny.UI.Demo.Forms
 ''' <summary>
 ''' Editor of one dictionary table, in the way of the history forms: DGV1 lists the table and ZsLB
@@ -40,32 +38,6 @@ Public Class 字典编辑
         Next
     End Sub
 
-    ''' <summary>
-    ''' Runs new SQL with its values in place of the ? marks, on the file that DBOperate opens. A
-    ''' SELECT gives its rows; other statements give Nothing.
-    ''' </summary>
-    Friend Shared Function 执行(sql As String, ParamArray values As Object()) As DataTable
-        Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath + "\database\ICU.mdb"
-        Dim dbConn As New OleDbConnection(strConn)
-        Dim dbCommand As New OleDbCommand(sql, dbConn)
-        For Each v In values
-            dbCommand.Parameters.AddWithValue("?", v)
-        Next
-        If sql.StartsWith("SELECT") Then
-            Dim dbSet As New DataSet
-            Dim dbAdapter As New OleDbDataAdapter With {.SelectCommand = dbCommand}
-            dbAdapter.Fill(dbSet)
-            Return dbSet.Tables(0)
-        End If
-        dbConn.Open()
-        Try
-            dbCommand.ExecuteNonQuery()
-        Finally
-            dbConn.Close()
-        End Try
-        Return Nothing
-    End Function
-
     Private Sub 字典编辑_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadClass()
     End Sub
@@ -101,7 +73,7 @@ Public Class 字典编辑
     Private Sub TjButton_Click(sender As Object, e As EventArgs) Handles TjButton.Click
         Dim values = 新值()
         If values Is Nothing Then Exit Sub
-        执行("INSERT INTO " & 表 & "(" & String.Join(",", 列) & ") VALUES(" & String.Join(",", 列.Select(Function(c) "?")) & ")", values)
+        DBOperate(ICUmdb, "INSERT INTO " & 表 & "(" & String.Join(",", 列) & ") VALUES(" & String.Join(",", 列.Select(Function(c) "?")) & ")", values)
         LoadClass()
         ShowSuccessTip("成功添加", 1000)
     End Sub
@@ -113,7 +85,7 @@ Public Class 字典编辑
         End If
         Dim values = 新值()
         If values Is Nothing Then Exit Sub
-        执行("UPDATE " & 表 & " SET " & String.Join(",", 列.Select(Function(c) c & "=?")) & 条件(), values.Concat(原值()).ToArray())
+        DBOperate(ICUmdb, "UPDATE " & 表 & " SET " & String.Join(",", 列.Select(Function(c) c & "=?")) & 条件(), values.Concat(原值()).ToArray())
         LoadClass()
         ShowSuccessTip("成功修改", 1000)
     End Sub
@@ -124,7 +96,7 @@ Public Class 字典编辑
             Exit Sub
         End If
         If ShowAskDialog("确定要删除 " & DGV1.Rows(RowIndex).Cells(0).Value.ToString & " 吗？") Then
-            执行("DELETE FROM " & 表 & 条件(), 原值())
+            DBOperate(ICUmdb, "DELETE FROM " & 表 & 条件(), 原值())
             LoadClass()
             ShowSuccessTip("成功删除", 1000)
         End If

@@ -23,7 +23,7 @@ Public MustInherit Class 科室选择
     Protected MustOverride Sub 选中(name As String)
 
     Private Sub 筛选()
-        DGV1.DataSource = 字典编辑.执行("SELECT " & 列 & " FROM " & 表 & " WHERE " & 列 & " LIKE ? OR 拼音简码 LIKE ? ORDER BY 拼音简码 ASC", "%" & CxTB.Text & "%", "%" & CxTB.Text & "%")
+        DGV1.DataSource = DBOperate(ICUmdb, "SELECT " & 列 & " FROM " & 表 & " WHERE " & 列 & " LIKE ? OR 拼音简码 LIKE ? ORDER BY 拼音简码 ASC", "%" & CxTB.Text & "%", "%" & CxTB.Text & "%")
     End Sub
 
     ''' <summary>
