@@ -13,27 +13,7 @@ Imports Sunny.UI.Demo.Forms
 ''' infection (weight 0): ln(R/(1-R)) = -3.517 + 0.146 × 37 = 1.885, R = 86.82%.
 ''' </summary>
 Public Class ApacheTests
-    Implements IDisposable
-
-    Private ReadOnly frame As FHeaderMain
-
-    Public Sub New()
-        Ui.FreshDb()
-        frame = New FHeaderMain
-        frame.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        frame.Close()
-    End Sub
-
-    Private Shared Function C(parent As Control, name As String) As Object
-        Return parent.Controls.Find(name, True)(0)
-    End Function
-
-    Private Shared Function Texts(parent As Control, ParamArray names() As String) As String()
-        Return names.Select(Function(n) CStr(C(parent, n).Text)).ToArray()
-    End Function
+    Inherits FrameTest
 
     ''' <summary>The page of 评分 › APACHE II, as a click in the menu shows it.</summary>
     Private Function Menu() As Control

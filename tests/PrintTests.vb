@@ -10,24 +10,9 @@ Imports ICU质控软件
 ''' saves it in Documents under the sheet's name.
 ''' </summary>
 Public Class PrintTests
-    Implements IDisposable
+    Inherits FrameTest
 
-    Private ReadOnly frame As FHeaderMain
     Private ReadOnly today As String = Date.Today.ToString("yyyy-MM-dd")
-
-    Public Sub New()
-        Ui.FreshDb()
-        frame = New FHeaderMain
-        frame.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        frame.Close()
-    End Sub
-
-    Private Shared Function C(parent As Control, name As String) As Object
-        Return parent.Controls.Find(name, True)(0)
-    End Function
 
     ''' <summary>The page of node 评分 › (i), as a click in the menu shows it.</summary>
     Private Function Menu(i As Integer) As Control

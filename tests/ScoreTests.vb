@@ -7,27 +7,7 @@ Imports Sunny.UI.Demo.Forms
 ''' history forms S2, NUTRIC2, 镇痛镇静2 and 意识评估2. Printing and export are in PrintTests.
 ''' </summary>
 Public Class ScoreTests
-    Implements IDisposable
-
-    Private ReadOnly frame As FHeaderMain
-
-    Public Sub New()
-        Ui.FreshDb()
-        frame = New FHeaderMain
-        frame.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        frame.Close()
-    End Sub
-
-    Private Shared Function C(parent As Control, name As String) As Object
-        Return parent.Controls.Find(name, True)(0)
-    End Function
-
-    Private Shared Function Texts(parent As Control, ParamArray names() As String) As String()
-        Return names.Select(Function(n) CStr(C(parent, n).Text)).ToArray()
-    End Function
+    Inherits FrameTest
 
     ''' <summary>"box=text" pairs typed into the page.</summary>
     Private Shared Sub Fill(page As Control, ParamArray pairs() As String)

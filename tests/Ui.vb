@@ -41,3 +41,29 @@ Public Module Ui
         getYhmQx.qx = role
     End Sub
 End Module
+
+''' <summary>A test that drives the program's main frame, signed in on a fresh database.</summary>
+Public MustInherit Class FrameTest
+    Implements IDisposable
+
+    Protected ReadOnly frame As FHeaderMain
+
+    Public Sub New()
+        Ui.FreshDb()
+        frame = New FHeaderMain
+        frame.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        frame.Close()
+    End Sub
+
+    ''' <summary>The control of that name on the parent, at any depth.</summary>
+    Protected Shared Function C(parent As Control, name As String) As Object
+        Return parent.Controls.Find(name, True)(0)
+    End Function
+
+    Protected Shared Function Texts(parent As Control, ParamArray names() As String) As String()
+        Return names.Select(Function(n) CStr(C(parent, n).Text)).ToArray()
+    End Function
+End Class

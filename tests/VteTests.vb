@@ -5,23 +5,7 @@ Imports System.Reflection
 ''' and from 录入 by Space in its box, where 返回 hands the result back.
 ''' </summary>
 Public Class VteTests
-    Implements IDisposable
-
-    Private ReadOnly frame As FHeaderMain
-
-    Public Sub New()
-        Ui.FreshDb()
-        frame = New FHeaderMain
-        frame.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        frame.Close()
-    End Sub
-
-    Private Shared Function C(parent As Control, name As String) As Object
-        Return parent.Controls.Find(name, True)(0)
-    End Function
+    Inherits FrameTest
 
     Private Shared Sub Tick(page As Control, ParamArray names() As String)
         For Each n In names
