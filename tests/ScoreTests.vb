@@ -284,11 +284,16 @@ Public Class ScoreTests
         Dim page = Menu(5)
         C(page, "ZyhTB").Text = "A001"
         Dim printed As String() = Nothing
-        WhileOpen(Of A3)(Sub(f)
-                             WhileOpen(Of PrintPreviewDialog)(Sub(p) printed = {"A1", "B3", "G25"}.Select(Function(a) Cell(C(f, "grid"), a)).ToArray(), Sub() C(f, "DyButton").PerformClick())
-                             C(f, "XgButton").PerformClick()
-                         End Sub, Sub() C(page, "C1Button").PerformClick())
-        Assert.Equal({C(New Home, "YyTB").Text, "张三", "12"}, printed)
+        Dim before = Ui.SaveHospital("测试市人民医院")
+        Try
+            WhileOpen(Of A3)(Sub(f)
+                                 WhileOpen(Of PrintPreviewDialog)(Sub(p) printed = {"A1", "B3", "G25"}.Select(Function(a) Cell(C(f, "grid"), a)).ToArray(), Sub() C(f, "DyButton").PerformClick())
+                                 C(f, "XgButton").PerformClick()
+                             End Sub, Sub() C(page, "C1Button").PerformClick())
+        Finally
+            Ui.SaveHospital(before)
+        End Try
+        Assert.Equal({"测试市人民医院", "张三", "12"}, printed)
         Dim apache = Application.OpenForms.OfType(Of APACHE)().Single(Function(f) f.TopLevel AndAlso f.Visible)
         Assert.Equal({"张三", "A001", "更新", "取消"}, Texts(apache, "XmTB", "ZyhTB", "BcButton", "FhButton"))
         apache.Close()

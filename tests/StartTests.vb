@@ -136,15 +136,15 @@ Public Class StartTests
 
     <Fact>
     Public Sub HospitalNameSetOnHomeShowsOnScorePagesOpenedAfterwards()
-        Using home As New Home
-            home.Show()
-            Find(Of TextBox)(home, "YyTB").Text = "测试市人民医院"
-            Find(Of Button)(home, "BcButton").PerformClick()
-        End Using
-        Using sofa As New SOFA
-            sofa.Show()
-            Assert.Equal("测试市人民医院", Find(Of TextBox)(sofa, "YyTB").Text)
-        End Using
+        Dim before = Ui.SaveHospital("测试市人民医院")
+        Try
+            Using sofa As New SOFA
+                sofa.Show()
+                Assert.Equal("测试市人民医院", Find(Of TextBox)(sofa, "YyTB").Text)
+            End Using
+        Finally
+            Ui.SaveHospital(before)
+        End Try
     End Sub
 
     <Fact>

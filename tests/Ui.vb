@@ -31,6 +31,17 @@ Public Module Ui
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Name = "UITip").Select(Function(f) f.Text).ToList()
     End Function
 
+    ''' <summary>Saves name as the hospital through 主页's 保存, as a user does. Returns the name it replaced.</summary>
+    Public Function SaveHospital(name As String) As String
+        Using home As New Home
+            home.Show()
+            Dim box = home.Controls.Find("YyTB", True)(0)
+            SaveHospital = box.Text
+            box.Text = name
+            CType(home.Controls.Find("BcButton", True)(0), Button).PerformClick()
+        End Using
+    End Function
+
     ''' <summary>Gives the program a database made anew from its schema, and signs in as the given user.</summary>
     Public Sub FreshDb(Optional user As String = "admin", Optional role As String = "管理员")
         Dim db = Path.Combine(Application.StartupPath, "database", "icu.mdb")
