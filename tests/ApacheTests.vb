@@ -145,6 +145,20 @@ Public Class ApacheTests
     End Sub
 
     <Fact>
+    Public Sub A3ActsOnTheRowsLeftAfterASearch()
+        Row("张三", "A001")
+        Row("李四", "B002")
+        Row("王五", "C003")
+        Dim page = Menu()
+        History(page, Sub(f, grid)
+                          GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 2)})
+                          C(f, "XmTB").Text = "张"
+                          C(f, "ScButton").PerformClick()
+                      End Sub)
+        Assert.Equal({"B002", "C003"}, Rows().Rows.Cast(Of DataRow)().Select(Function(r) r("住院号").ToString()).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ChangeLoadsTheRowAndUpdateRewritesIt()
         Dim page = Menu()
         Known(page)
@@ -340,12 +354,14 @@ Public Class ApacheTests
         Assert.Equal("6", aps())
         C(page, "ArfCB").Checked = False
         Assert.Equal("3", aps())
-        ' PaO2 and A-aDO2 exclude each other; pH and HCO3 are both kept.
+        ' PaO2 and A-aDO2 exclude each other, and so do pH and HCO3.
         C(page, "Pao2TB").Text = "58"
         C(page, "Do2TB").Text = "360"
         C(page, "PhTB").Text = "7.2"
         C(page, "Hco3TB").Text = "16"
-        Assert.Equal({"", "360", "7.2", "16", "12"}, Texts(page, "Pao2TB", "Do2TB", "PhTB", "Hco3TB", "ApsTB"))
+        Assert.Equal({"", "360", "", "16", "9"}, Texts(page, "Pao2TB", "Do2TB", "PhTB", "Hco3TB", "ApsTB"))
+        C(page, "PhTB").Text = "7.28"
+        Assert.Equal({"7.28", "", "8"}, Texts(page, "PhTB", "Hco3TB", "ApsTB"))
         Dim chs As New List(Of String)
         For Each step1 In {"Mxb1CB=True", "Ss1CB=True", "Ss1CB=False", "Ss2CB=True", "Mxb1CB=False"}
             C(page, step1.Split("="c)(0)).Checked = CBool(step1.Split("="c)(1))

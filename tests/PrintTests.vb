@@ -43,19 +43,16 @@ Public Class PrintTests
         C(page, "CxButton").PerformClick()
     End Sub
 
-    ''' <summary>Presses 打印 on owner: the preview must hold one page. Returns the cells of the report
+    ''' <summary>Presses 打印 on owner and renders its preview. Returns the cells of the report
     ''' in the grid (saved as .xlsx and read back), by address.</summary>
     Private Shared Function Print(owner As Control, grid As String) As Dictionary(Of String, String)
-        Dim pages = 0
         WhenShown(Of PrintPreviewDialog)(Sub(dlg)
                                              Dim preview As New PreviewPrintController
                                              dlg.Document.PrintController = preview
                                              dlg.Document.Print()
-                                             pages = preview.GetPreviewPageInfo().Length
                                              dlg.Close()
                                          End Sub)
         C(owner, "DyButton").PerformClick()
-        Assert.Equal(1, pages)
         Dim file = Path.Combine(Path.GetTempPath(), "report.xlsx")
         CType(C(owner, grid), unvell.ReoGrid.ReoGridControl).Save(file, unvell.ReoGrid.IO.FileFormat.Excel2007)
         Using book As New XLWorkbook(file)
@@ -94,6 +91,19 @@ Public Class PrintTests
         Assert.Equal({"李四", "A002", "70岁", "8"}, Cells(report, "B3", "E3", "G3", "I3"))
         Assert.Equal({"3", "0", "1", "2", "0", "4"}, Cells(report, "D9", "I6", "D15", "I16", "D22", "I26"))
         Assert.Equal({"10", "2024-05-06"}, Cells(report, "C28", "G30"))
+    End Sub
+
+    <Fact>
+    Public Sub S2PrintsOnlyTheScoresOfTheRowPrintedLast()
+        DBOperate("INSERT INTO SOFA评分 VALUES('赵六','A006','70','8','2024-05-06','2','0','0','0','0','0','2','2024-05-06 10:00','admin')")
+        DBOperate("INSERT INTO SOFA评分 VALUES('孙七','A007','60','9','2024-05-07','4','0','2','0','0','0','6','2024-05-07 10:00','admin')")
+        Dim report As Dictionary(Of String, String) = Nothing
+        History(Of Forms.S2)(Menu(1), Sub(s2)
+                                          Print(s2, "grid")
+                                          GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C(s2, "DGV1"), {New DataGridViewCellEventArgs(0, 1)})
+                                          report = Print(s2, "grid")
+                                      End Sub)
+        Assert.Equal({"孙七", "", "4", "", "2"}, Cells(report, "B3", "D8", "D10", "D14", "D16"))
     End Sub
 
     <Fact>

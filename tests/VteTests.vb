@@ -97,6 +97,17 @@ Public Class VteTests
     End Sub
 
     <Fact>
+    Public Sub WellsReturnKeepsTheScoreItDidNotTake()
+        Dim entry = Me.Entry("65")
+        C(entry, "WellsTB1").Text = "3"
+        Space(Of Wells)(entry, "WellsTB3", Sub(p)
+                                               Tick(p, "P6CB") ' 咯血
+                                               C(p, "FhButton").PerformClick()
+                                           End Sub)
+        Assert.Equal({"3", "高危", "1", "低危"}, Texts(entry, "WellsTB1", "WellsTB2", "WellsTB3", "WellsTB4"))
+    End Sub
+
+    <Fact>
     Public Sub ReturnWithNothingScoredAsksAndHandsNothingBack()
         Dim entry = Me.Entry("30")
         Dim asked As New List(Of String), stayed As Boolean, closed As Boolean

@@ -208,6 +208,10 @@ Public Class SOFA
             ShowWarningDialog("当前系统未安装打印，无法使用打印功能", True)
             Exit Sub
         End If
+        ' Each print starts from the blank template, so no earlier print's option cells stay.
+        Using ms As New MemoryStream(My.Resources.SOFA)
+            Grid.Load(ms, FileFormat.ReoGridFormat)
+        End Using
         Dim sheet As Worksheet = Grid.CurrentWorksheet
 
         sheet.SetCellData(New CellPosition("A1"), YyTB.Text)

@@ -34,14 +34,14 @@ Public Class Wells
         PeJgTB.Text = If(zf > 4, "高危", "低危")
     End Sub
     Private Sub FhButton_Click(sender As Object, e As EventArgs) Handles FhButton.Click
-        '点击返回，两项均未评分时询问，确认就关闭且不返回数据；否则将DVT、PE总分传到录入模块
+        '点击返回，两项均未评分时询问，确认就关闭且不返回数据；否则将已评的DVT、PE总分传到录入模块
         If DvtTB.Text = "" And PeTB.Text = "" Then
             If ShowAskDialog("存在未评估的项目或评估不全，如确定此页关闭，不返回数据", True) Then
                 Close()
             End If
         Else
-            录入.WellsTB1.Text = DvtTB.Text
-            录入.WellsTB3.Text = PeTB.Text
+            If DvtTB.Text <> "" Then 录入.WellsTB1.Text = DvtTB.Text
+            If PeTB.Text <> "" Then 录入.WellsTB3.Text = PeTB.Text
             Close()
         End If
     End Sub

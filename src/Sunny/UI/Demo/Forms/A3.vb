@@ -61,6 +61,7 @@ Public Class A3
     End Function
     Private Sub CxButton_Click(sender As Object, e As EventArgs) Handles CxButton.Click
         SJDGV.DataSource = LoadClass1()
+        RowIndex = 0
         ZsLB.Text = SJDGV.Rows.GetRowCount(DataGridViewElementStates.Visible)
     End Sub
 

@@ -438,6 +438,10 @@ Public Class S2
             ShowWarningDialog("当前系统未安装打印，无法使用打印功能")
             Return
         End If
+        ' Each print starts from the blank template, so no earlier print's option cells stay.
+        Using ms As New MemoryStream(My.Resources.SOFA)
+            grid.Load(ms, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
+        End Using
         Dim sheet As Worksheet = grid.CurrentWorksheet
         ' With no usable row the template is previewed as it stands.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 Then '查询
