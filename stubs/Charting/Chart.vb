@@ -78,14 +78,36 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Points As New DataPointCollection
     End Class
 
+    ''' <summary>The chart's series or titles: adding or clearing them repaints the chart.</summary>
+    Public Class ChartList(Of T)
+        Inherits ObjectModel.Collection(Of T)
+        Private ReadOnly owner As Chart
+
+        Friend Sub New(owner As Chart)
+            Me.owner = owner
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            owner.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            owner.Invalidate()
+        End Sub
+    End Class
+
     Public Class Chart
         Inherits Control
 
         Public ReadOnly Property ChartAreas As New List(Of ChartArea)
-        Public ReadOnly Property Series As New List(Of Series)
-        Public ReadOnly Property Titles As New List(Of Title)
+        Public ReadOnly Property Series As ChartList(Of Series)
+        Public ReadOnly Property Titles As ChartList(Of Title)
 
         Public Sub New()
+            _Series = New ChartList(Of Series)(Me)
+            _Titles = New ChartList(Of Title)(Me)
             DoubleBuffered = True
             BackColor = Color.White
         End Sub

@@ -8,8 +8,7 @@ Imports ClosedXML.Excel
 
 Namespace Global.unvell.ReoGrid.IO
     Public Enum FileFormat
-        ''' <summary>This stand-in's XML: &lt;grid widths="70 130 …"&gt;&lt;cell pos="A2"&gt;text&lt;/cell&gt;…&lt;/grid&gt;,
-        ''' column widths in hundredths of an inch.</summary>
+        ''' <summary>ReoGrid's own XML format (RGF). This stand-in reads the column widths (pixels) and the cells' texts.</summary>
         ReoGridFormat
         ''' <summary>An .xlsx workbook, read and written through ClosedXML.</summary>
         Excel2007
@@ -59,11 +58,11 @@ Namespace Global.unvell.ReoGrid
             Else
                 source = Nothing
                 Dim grid = XElement.Load(stream)
-                For Each w In CStr(grid.@widths).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
-                    sheet.ColumnWidths.Add(Single.Parse(w, Globalization.CultureInfo.InvariantCulture))
+                For Each col In grid.<cols>.<col>.OrderBy(Function(c) CInt(c.@col))
+                    sheet.ColumnWidths.Add(CSng(Val(col.@width) * 100 / 96))
                 Next
-                For Each cell In grid.<cell>
-                    sheet.SetCellData(New CellPosition(cell.@pos), cell.Value)
+                For Each cell In grid.<cells>.<cell>
+                    sheet.SetCellData(New CellPosition(CInt(cell.@row), CInt(cell.@col)), cell.Value)
                 Next
             End If
             _CurrentWorksheet = sheet

@@ -41,6 +41,19 @@ Namespace Global.Sunny.UI
         Public Property StyleCustomMode As Boolean
         Public Property TipsFont As Font
         Public Property FillColor As Color
+        Private spaceDown As Boolean
+
+        ' As on Windows, Space clicks on its key-up only after the button's own Space key-down.
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If e.KeyData = Keys.Space Then spaceDown = True
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
+            If e.KeyData = Keys.Space AndAlso Not spaceDown Then Return
+            spaceDown = False
+            MyBase.OnKeyUp(e)
+        End Sub
     End Class
 
     Public Class UIGroupBox
@@ -163,7 +176,33 @@ Namespace Global.Sunny.UI
         Public Property FillColor As Color
         Public Property Watermark As String
         Public Property TextAlignment As ContentAlignment
+
+        ''' <summary>DropDownList: no typed text, only a pick from the tree.</summary>
         Public Shadows Property DropDownStyle As UIDropDownStyle
+            Get
+                Return If(MyBase.DropDownStyle = ComboBoxStyle.DropDownList, UIDropDownStyle.DropDownList, UIDropDownStyle.DropDown)
+            End Get
+            Set(value As UIDropDownStyle)
+                MyBase.DropDownStyle = If(value = UIDropDownStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
+            End Set
+        End Property
+
+        ''' <summary>A list shows only its items, so each text set or picked becomes one of them.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If MyBase.DropDownStyle = ComboBoxStyle.DropDownList AndAlso Not Items.Contains(If(value, "")) Then Items.Add(If(value, ""))
+                MyBase.Text = value
+            End Set
+        End Property
+
+        ''' <summary>As on Windows, a list's text changes with its chosen item.</summary>
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If MyBase.DropDownStyle = ComboBoxStyle.DropDownList Then OnTextChanged(EventArgs.Empty)
+        End Sub
 
         Public Sub New()
             MyBase.DropDownStyle = ComboBoxStyle.DropDown

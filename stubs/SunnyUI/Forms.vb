@@ -15,11 +15,11 @@ Namespace Global.Sunny.UI
                                       .FormBorderStyle = FormBorderStyle.FixedDialog, .MinimizeBox = False, .MaximizeBox = False,
                                       .ShowInTaskbar = False, .ClientSize = New Size(380, 160)}
                 f.Controls.Add(New Label With {.Name = "Message", .Text = message, .Location = New Point(12, 12), .Size = New Size(356, 100)})
-                Dim ok As New Button With {.Name = "OK", .Text = "确定", .DialogResult = DialogResult.OK, .Location = New Point(200, 122)}
+                Dim ok As New UIButton With {.Name = "OK", .Text = "确定", .DialogResult = DialogResult.OK, .Location = New Point(200, 122)}
                 f.Controls.Add(ok)
                 f.AcceptButton = ok
                 If showCancelButton Then
-                    Dim cancel As New Button With {.Name = "Cancel", .Text = "取消", .DialogResult = DialogResult.Cancel, .Location = New Point(290, 122)}
+                    Dim cancel As New UIButton With {.Name = "Cancel", .Text = "取消", .DialogResult = DialogResult.Cancel, .Location = New Point(290, 122)}
                     f.Controls.Add(cancel)
                     f.CancelButton = cancel
                 End If
@@ -144,11 +144,14 @@ Namespace Global.Sunny.UI
             If pageIndex.ContainsKey(node) Then Frame.SelectPage(pageIndex(node))
         End Sub
 
+        Private selected As Integer
+
         Public Property SelectedIndex As Integer
             Get
-                Return Nodes.Count - 1
+                Return selected
             End Get
             Set(value As Integer)
+                selected = value
                 ClickNode(Nodes(value))
             End Set
         End Property
