@@ -166,26 +166,12 @@ Namespace Global.Sunny.UI
     End Class
 
     ''' <summary>A drop-down tree: its Text shows the chosen node, or the checked nodes where the nodes carry check boxes.</summary>
+    ''' <remarks>With DropDownStyle DropDownList there is no typed text, only a pick from the tree.</remarks>
     Public Class UIComboTreeView
-        Inherits ComboBox
+        Inherits UIComboBox
         Private ReadOnly tree As New TreeView With {.Dock = DockStyle.Fill, .BorderStyle = BorderStyle.None}
         Private ReadOnly host As New ToolStripControlHost(tree)
         Private ReadOnly dropDown As New ToolStripDropDown With {.Padding = Padding.Empty}
-
-        Public Property Style As UIStyle
-        Public Property FillColor As Color
-        Public Property Watermark As String
-        Public Property TextAlignment As ContentAlignment
-
-        ''' <summary>DropDownList: no typed text, only a pick from the tree.</summary>
-        Public Shadows Property DropDownStyle As UIDropDownStyle
-            Get
-                Return If(MyBase.DropDownStyle = ComboBoxStyle.DropDownList, UIDropDownStyle.DropDownList, UIDropDownStyle.DropDown)
-            End Get
-            Set(value As UIDropDownStyle)
-                MyBase.DropDownStyle = If(value = UIDropDownStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
-            End Set
-        End Property
 
         ''' <summary>A list shows only its items, so each text set or picked becomes one of them.</summary>
         Public Overrides Property Text As String
@@ -193,7 +179,7 @@ Namespace Global.Sunny.UI
                 Return MyBase.Text
             End Get
             Set(value As String)
-                If MyBase.DropDownStyle = ComboBoxStyle.DropDownList AndAlso Not Items.Contains(If(value, "")) Then Items.Add(If(value, ""))
+                If DropDownStyle = UIDropDownStyle.DropDownList AndAlso Not Items.Contains(If(value, "")) Then Items.Add(If(value, ""))
                 MyBase.Text = value
             End Set
         End Property
@@ -201,11 +187,10 @@ Namespace Global.Sunny.UI
         ''' <summary>As on Windows, a list's text changes with its chosen item.</summary>
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            If MyBase.DropDownStyle = ComboBoxStyle.DropDownList Then OnTextChanged(EventArgs.Empty)
+            If DropDownStyle = UIDropDownStyle.DropDownList Then OnTextChanged(EventArgs.Empty)
         End Sub
 
         Public Sub New()
-            MyBase.DropDownStyle = ComboBoxStyle.DropDown
             dropDown.Items.Add(host)
             AddHandler tree.AfterCheck, Sub(s, e) Text = String.Join("; ", CheckedTexts(tree.Nodes))
             AddHandler tree.NodeMouseClick, Sub(s, e)
