@@ -151,7 +151,7 @@ Public Class ApacheTests
         Row("王五", "C003")
         Dim page = Menu()
         History(page, Sub(f, grid)
-                          GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 2)})
+                          ClickRow(grid, 2)
                           C(f, "XmTB").Text = "张"
                           C(f, "ScButton").PerformClick()
                       End Sub)

@@ -1,6 +1,5 @@
 Imports System.Drawing.Printing
 Imports System.IO
-Imports System.Reflection
 Imports ClosedXML.Excel
 Imports ICU质控软件
 
@@ -36,7 +35,7 @@ Public Class PrintTests
     Private Shared Sub History(Of T As Form)(page As Control, act As Action(Of T))
         WhenShown(Of T)(Sub(f)
                             Dim grid As DataGridView = C(f, "DGV1")
-                            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+                            ClickRow(grid, 0)
                             act(f)
                             f.Close()
                         End Sub)
@@ -100,7 +99,7 @@ Public Class PrintTests
         Dim report As Dictionary(Of String, String) = Nothing
         History(Of Forms.S2)(Menu(1), Sub(s2)
                                           Print(s2, "grid")
-                                          GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C(s2, "DGV1"), {New DataGridViewCellEventArgs(0, 1)})
+                                          ClickRow(C(s2, "DGV1"), 1)
                                           report = Print(s2, "grid")
                                       End Sub)
         Assert.Equal({"孙七", "", "4", "", "2"}, Cells(report, "B3", "D8", "D10", "D14", "D16"))

@@ -60,11 +60,6 @@ Public Class ScoreTests
         WhileOpen(Of T)(Sub(f) look(f, C(f, "DGV1")), Sub() C(page, "CxButton").PerformClick())
     End Sub
 
-    Private Shared Sub ClickRow(grid As DataGridView, i As Integer)
-        grid.Rows(i).Selected = True
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, i)})
-    End Sub
-
     Private Shared Function Column(grid As DataGridView, name As String) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(name).Value.ToString()).ToArray()
     End Function

@@ -74,6 +74,12 @@ Public MustInherit Class FrameTest
         Return parent.Controls.Find(name, True)(0)
     End Function
 
+    ''' <summary>A click on a cell of the row, as the user gives it.</summary>
+    Protected Shared Sub ClickRow(grid As DataGridView, i As Integer)
+        grid.Rows(i).Selected = True
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, i)})
+    End Sub
+
     Protected Shared Function Texts(parent As Control, ParamArray names() As String) As String()
         Return names.Select(Function(n) CStr(C(parent, n).Text)).ToArray()
     End Function

@@ -106,8 +106,9 @@ Partial Public Class APACHE
     ''' <summary>
     ''' Any physiology entry, or the ARF box, rescores every value from its text (Points) and sums
     ''' APS as the GCS handlers do. PaO2 (FiO2 under 50%) and A-aDO2 (FiO2 50% or more) exclude each
-    ''' other: a value entered in one empties the other; so do pH and serum HCO3 (without blood gas). A creatinine entry enables ARF, and ARF
-    ''' doubles the creatinine points: 200 umol/L scores 3, or 6 with ARF.
+    ''' other: a value entered in one empties the other, and so do pH and serum HCO3 (scored when
+    ''' there is no blood gas). A creatinine entry enables ARF, and ARF doubles the creatinine
+    ''' points: 200 umol/L scores 3, or 6 with ARF.
     ''' </summary>
     Private Sub TTB_TextChanged(sender As Object, e As Object) Handles TTB.TextChanged, MapTB.TextChanged, PTB.TextChanged, RTB.TextChanged, PhTB.TextChanged, Hco3TB.TextChanged, Pao2TB.TextChanged, Do2TB.TextChanged, NaTB.TextChanged, KTB.TextChanged, CrTB.TextChanged, WbcTB.TextChanged, HCTTB.TextChanged, ArfCB.ValueChanged
         If sender Is Pao2TB AndAlso Pao2TB.Text <> "" Then Do2TB.Text = ""
