@@ -83,11 +83,33 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub ApachePrintsOnlyTheOptionsOfThePatientPrintedLast()
+        Dim page = Menu(0)
+        Fill(page, "XmTB", "张三")
+        C(page, "Mxb1CB").Checked = True
+        C(page, "Ss2CB").Checked = True
+        Print(page, "Grid")
+        Fill(page, "XmTB", "李四")
+        C(page, "Mxb1CB").Checked = False
+        C(page, "Mxb4CB").Checked = True
+        C(page, "Ss1CB").Checked = True
+        Dim report = Print(page, "Grid")
+        Assert.Equal({"李四", "", "严重肾脏疾病", "择期手术后", ""}, Cells(report, "B3", "F10", "F13", "F16", "F17"))
+    End Sub
+
+    ''' <summary>The hospital name is saved after the SOFA page and its S2 were built.</summary>
+    <Fact>
     Public Sub S2PrintsTheChosenSavedRow()
         DBOperate("INSERT INTO SOFA评分 VALUES('李四','A002','70','8','2024-05-06','3','0','1','2','0','4','10','2024-05-06 10:00','admin')")
+        Dim page = Menu(1)
         Dim report As Dictionary(Of String, String) = Nothing
-        History(Of Forms.S2)(Menu(1), Sub(s2) report = Print(s2, "grid"))
-        Assert.Equal({"李四", "A002", "70岁", "8"}, Cells(report, "B3", "E3", "G3", "I3"))
+        Dim before = Ui.SaveHospital("测试人民医院")
+        Try
+            History(Of Forms.S2)(page, Sub(s2) report = Print(s2, "grid"))
+        Finally
+            Ui.SaveHospital(before)
+        End Try
+        Assert.Equal({"测试人民医院", "李四", "A002", "70岁", "8"}, Cells(report, "A1", "B3", "E3", "G3", "I3"))
         Assert.Equal({"3", "0", "1", "2", "0", "4"}, Cells(report, "D9", "I6", "D15", "I16", "D22", "I26"))
         Assert.Equal({"10", "2024-05-06"}, Cells(report, "C28", "G30"))
     End Sub

@@ -184,6 +184,13 @@ Namespace Global.Sunny.UI
             End Set
         End Property
 
+        ''' <summary>A list takes no typed key, arrow or wheel: only a pick from the tree, or the code's Text, changes it.</summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_KEYDOWN = &H100, WM_CHAR = &H102, WM_MOUSEWHEEL = &H20A
+            If DropDownStyle = UIDropDownStyle.DropDownList AndAlso (m.Msg = WM_KEYDOWN OrElse m.Msg = WM_CHAR OrElse m.Msg = WM_MOUSEWHEEL) Then Return
+            MyBase.WndProc(m)
+        End Sub
+
         ''' <summary>As on Windows, a list's text changes with its chosen item.</summary>
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)

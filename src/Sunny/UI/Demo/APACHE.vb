@@ -58,10 +58,6 @@ Partial Public Class APACHE
         PgrqDTP.Value = Now
         Dim ss As New Home
         YyTB.Text = ss.YyTB.Text
-        ' The print template is loaded once into the hidden grid, and DyButton_Click fills its cells.
-        Using ms As New System.IO.MemoryStream(My.Resources.DYtemplate)
-            Grid.Load(ms, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
-        End Using
         ' The trial label shows unless the registration box on the new Home is checked.
         If ss.BBCheckBox.Checked = False Then
             SybLB.Visible = True
@@ -565,6 +561,10 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
             UIMessageDialog.ShowMessageDialog("当前系统未安装打印，无法使用打印功能!", UILocalize.InfoTitle, False, Style, True)
             Exit Sub
         End If
+        ' Each print starts from the blank template, so no earlier print's option cells stay.
+        Using ms As New System.IO.MemoryStream(My.Resources.DYtemplate)
+            Grid.Load(ms, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
+        End Using
         Dim sheet As Worksheet = Grid.CurrentWorksheet
         Dim toPrint = New Dictionary(Of String, String)
         toPrint.Add("A1", YyTB.Text)

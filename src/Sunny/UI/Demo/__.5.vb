@@ -159,6 +159,7 @@ Namespace Sunny.UI.Demo
             Dim sheet As Worksheet = Grid.CurrentWorksheet
             sheet.SetCellData(New CellPosition("B2"), If(KjcxCB.Checked, Year.Text & "年" & Month.Text & "月",
                 If(RkrqCB.Checked, KsrqDTP.Value.ToString("yyyy-MM-dd") & " ~ " & JsrqDTP.Value.ToString("yyyy-MM-dd"), "全部")))
+            sheet.SetCellData(New CellPosition("A30"), gr1L.Text)
             For i = 0 To rows.Length - 1
                 If rows(i) Is Nothing Then Continue For
                 For j = 0 To rows(i).Length - 1

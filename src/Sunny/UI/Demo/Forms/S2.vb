@@ -430,7 +430,7 @@ Public Class S2
     ''' <summary>
     ''' Fills the SOFA template sheet from the selected row and opens a print preview. Each organ
     ''' has a five-row block: HX at D6, NX at I6, GZ at D14, XH at I14, ZS at D22, SZ at I22. Column
-    ''' 11 goes to C28, column 4 to G30, and A1 takes the hospital name from Home.
+    ''' 11 goes to C28, column 4 to G30, and A1 takes the hospital name as saved when printing.
     ''' </summary>
     Private Sub DyButton_Click(sender As Object, e As EventArgs) Handles DyButton.Click
         '检测系统是否已安装打印机
@@ -445,7 +445,7 @@ Public Class S2
         Dim sheet As Worksheet = grid.CurrentWorksheet
         ' With no usable row the template is previewed as it stands.
         If RowIndex >= 0 And DGV1.Rows.Count > 0 Then '查询
-            sheet.SetCellData(New CellPosition("A1"), H.YyTB.Text)
+            sheet.SetCellData(New CellPosition("A1"), New Home().YyTB.Text)
             sheet.SetCellData(New CellPosition("B3"), DGV1.Rows(RowIndex).Cells(0).Value)
             sheet.SetCellData(New CellPosition("E3"), DGV1.Rows(RowIndex).Cells(1).Value)
             sheet.SetCellData(New CellPosition("G3"), DGV1.Rows(RowIndex).Cells(2).Value & "岁")
