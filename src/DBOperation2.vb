@@ -27,10 +27,11 @@ Public Class DBOperation2
 
     '数据库操作
     Public Shared Function DBOperate(ByVal SQLString As String) As DataTable
+        Dim SQLCon As OleDbConnection = Nothing
         Try
             Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;" + "Persist Security Info=False;" + "Data Source=" + Application.StartupPath + "\database\apache.mdb"
 
-            Dim SQLCon As OleDbConnection = New OleDbConnection(strConn)
+            SQLCon = New OleDbConnection(strConn)
             '创建连接
             Dim SQLCom As OleDbCommand = New OleDbCommand(SQLString, SQLCon)
             '创建数据执行环境,执行数据库操作
@@ -39,7 +40,7 @@ Public Class DBOperation2
             Dim InstRead As OleDbCommand = SQLCom
             ' Only the text before the first space decides the path; a first word found anywhere
             ' in the list text counts as a change statement.
-            Dim words() As String = SQLString.Split(" "c)
+            Dim words() As String = SQLString.Trim().Split(" "c)
             '对SQL语句进行分词，判断是否是查询语句
             If (InStr("INSERT,DELETE,UPDATE", words(0).ToUpper)) Then
                 '判断数据操作
@@ -73,6 +74,9 @@ Public Class DBOperation2
             SqlAdapt.Fill(ds)
             Return ds.Tables("TEMP")
         Catch
+            If SQLCon IsNot Nothing Then
+                SQLCon.Close()
+            End If
             ' Any failure is swallowed here; callers must check for Nothing.
             Return Nothing
             '出现错误则返回空值
@@ -88,17 +92,18 @@ Public Class DBOperation3
 
     '数据库操作
     Public Shared Function DBOperate(ByVal SQLString As String) As DataTable
+        Dim SQLCon As OleDbConnection = Nothing
         Try
             Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;" + "Persist Security Info=False;" + "Data Source=" + Application.StartupPath + "\database\sofa.mdb"
 
-            Dim SQLCon As OleDbConnection = New OleDbConnection(strConn)
+            SQLCon = New OleDbConnection(strConn)
             '创建连接
             Dim SQLCom As OleDbCommand = New OleDbCommand(SQLString, SQLCon)
             '创建数据执行环境,执行数据库操作
             SQLCom.CommandType = CommandType.Text
             '设置语句的类型
             Dim InstRead As OleDbCommand = SQLCom
-            Dim words() As String = SQLString.Split(" "c)
+            Dim words() As String = SQLString.Trim().Split(" "c)
             '对SQL语句进行分词，判断是否是查询语句
             If (InStr("INSERT,DELETE,UPDATE", words(0).ToUpper)) Then
                 '判断数据操作
@@ -128,6 +133,9 @@ Public Class DBOperation3
             SqlAdapt.Fill(ds)
             Return ds.Tables("TEMP")
         Catch
+            If SQLCon IsNot Nothing Then
+                SQLCon.Close()
+            End If
             Return Nothing
             '出现错误则返回空值
         End Try
