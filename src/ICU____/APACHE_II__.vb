@@ -184,7 +184,7 @@ Public Class APACHE评分
         PH = Val(PhTB.Text)
         ' A non-negative pH clears the serum HCO3 box, so only one of the two is scored. The
         ' cleared box then scores 0 through its empty-text branch.
-        If PH >= 0 Then
+        If PH >= 0 And PhTB.Text <> "" Then
             Hco3TB.Text = ""
         End If
         If PH >= 7.33 And PH < 7.5 Or PhTB.Text = "" Then
@@ -203,7 +203,7 @@ Public Class APACHE评分
     Private Sub Hco3TB_TextChanged(sender As Object, e As EventArgs) Handles Hco3TB.TextChanged
         HCO3 = Val(Hco3TB.Text)
         ' The mirror of the pH handler. An HCO3 entry clears pH.
-        If HCO3 >= 0 Then
+        If HCO3 >= 0 And Hco3TB.Text <> "" Then
             PhTB.Text = ""
         End If
         If HCO3 >= 22 And HCO3 < 32 Or Hco3TB.Text = "" Then
@@ -223,7 +223,7 @@ Public Class APACHE评分
         PaO2 = Val(Pao2TB.Text)
         ' PaO2 is scored when FiO2 is under 50%, and A-aDO2 when it is 50% or more. Entering one
         ' clears the other.
-        If PaO2 >= 0 Then
+        If PaO2 >= 0 And Pao2TB.Text <> "" Then
             Do2TB.Text = ""
         End If
         ' Without the empty-text test, Val("") gives 0, which would land in the 4-point branch.
@@ -241,7 +241,7 @@ Public Class APACHE评分
     Private Sub Do2TB_TextChanged(sender As Object, e As EventArgs) Handles Do2TB.TextChanged
         DO2 = Val(Do2TB.Text)
         ' Any non-negative A-aDO2 clears the PaO2 box.
-        If DO2 >= 0 Then
+        If DO2 >= 0 And Do2TB.Text <> "" Then
             Pao2TB.Text = ""
         End If
         If DO2 < 200 Or Do2TB.Text = "" Then
@@ -343,7 +343,7 @@ Public Class APACHE评分
     End Sub
     Private Sub HctTB_TextChanged(sender As Object, e As EventArgs) Handles HCTTB.TextChanged
         HCT = Val(HCTTB.Text)
-        If HCT >= 30 And HCT < 46 Then
+        If HCT >= 30 And HCT < 46 Or HCTTB.Text = "" Then
             HCT = 0
         ElseIf HCT >= 46 And HCT < 50 Then
             HCT = 1
@@ -545,8 +545,8 @@ Public Class APACHE评分
                 "'" & SqlText(PTB.Text) & "','" & SqlText(RTB.Text) & "','" & SqlText(PhTB.Text) & "','" & SqlText(Hco3TB.Text) & "','" & SqlText(Pao2TB.Text) & "','" & SqlText(Do2TB.Text) & "','" & SqlText(NaTB.Text) & "','" & SqlText(KTB.Text) & "','" & SqlText(CrTB.Text) & "','" & ARF & "'," & vbCrLf &
                                                                        "'" & SqlText(WbcTB.Text) & "','" & SqlText(HCTTB.Text) & "','" & SqlText(GCSE) & "','" & SqlText(GCSV) & "','" & SqlText(GCSM) & "'," & vbCrLf &
                                                                        "'" & mxb1 & "','" & mxb2 & "','" & mxb3 & "','" & mxb4 & "','" & mxb5 & "','" & ss1 & "','" & ss2 & "','" & SqlText(TextBox3.Text) & "','" & SqlText(TextBox4.Text) & "')"
-            MsgBox("保存成功", MsgBoxStyle.Exclamation, "消息框")
             Dim dt3 As DataTable = DBOperation2.DBOperate(sql3)
+            MsgBox("保存成功", MsgBoxStyle.Exclamation, "消息框")
             Return True
         End If
 
@@ -603,8 +603,8 @@ PH ='" & SqlText(PhTB.Text) & "',HCO3 ='" & SqlText(Hco3TB.Text) & "',PAO2 ='" &
 WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反应 ='" & SqlText(GCSE) & "',语言反应 ='" & SqlText(GCSV) & "',肢体动作 ='" & SqlText(GCSM) & "',
 严重心血管系统疾病 ='" & mxb1 & "',严重呼吸系统疾病 ='" & mxb2 & "',严重肝脏疾病 ='" & mxb3 & "',严重肾脏疾病 ='" & mxb4 & "',严重免疫功能障碍 ='" & mxb5 & "',
 择期手术后 ='" & ss1 & "',未行手术或择期手术后 ='" & ss2 & "',是否手术患者='" & SqlText(TextBox3.Text) & "',选择的疾病 ='" & SqlText(TextBox4.Text) & "' WHERE 住院号='" & SqlText(ZyhTB.Text) & "'"
-        MsgBox("更新成功", MsgBoxStyle.Exclamation, "消息框")
         Dim dt2 As DataTable = DBOperation2.DBOperate(sql2)
+        MsgBox("更新成功", MsgBoxStyle.Exclamation, "消息框")
         ' Clearing the boxes fires their TextChanged handlers, which reset the stored points
         ' through the empty-text branches.
         XmTB.Text = ""
@@ -782,24 +782,38 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
             ' Chronic-illness and surgery cells are written only for ticked boxes.
             If Mxb1CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F10"), Mxb1CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F10"), "")
             End If
             If Mxb2CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F11"), Mxb2CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F11"), "")
             End If
             If Mxb3CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F12"), Mxb3CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F12"), "")
             End If
             If Mxb4CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F13"), Mxb4CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F13"), "")
             End If
             If Mxb5CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F14"), Mxb5CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F14"), "")
             End If
             If Ss1CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F16"), Ss1CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F16"), "")
             End If
             If Ss2CB.Checked = True Then
                 sheet.SetCellData(New unvell.ReoGrid.CellPosition("F17"), Ss2CB.Text)
+            Else
+                sheet.SetCellData(New unvell.ReoGrid.CellPosition("F17"), "")
             End If
             sheet.SetCellData(New unvell.ReoGrid.CellPosition("H10"), ChsTB.Text)
             sheet.SetCellData(New unvell.ReoGrid.CellPosition("F20"), TextBox3.Text)
@@ -821,6 +835,7 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
             ppp.SetBounds(0, 0, 1024, 1080)
             ppp.PrintPreviewControl.Zoom = 1
             ppp.ShowDialog(Me)
+            ppp.Dispose()
         End If
     End Sub
 End Class
