@@ -229,6 +229,7 @@ Public Class APACHE_II评分查询
     ''' </summary>
     Private Sub CxButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CxButton.Click
         DataGridView1.DataSource = LoadClass1()
+        RowIndex = -1
         Label5.Text = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Visible) '显示总数
     End Sub
     ''' <summary>
@@ -380,26 +381,26 @@ Public Class APACHE_II评分查询
             Dim StrSQL As String
             ' Table names carry the database path (Jet's path.table form), so one statement reads
             ' from the file on drive C and writes into the program's own database.
-            StrSQL = "insert into .\database\apache.mdb.apache评分 Select * From C:\apache.mdb.apache评分"
+            StrSQL = "insert into [.\database\apache.mdb].apache评分 Select * From [C:\apache.mdb].apache评分"
             DBOperation2.DBOperate(StrSQL)
 
             Dim StrSQL1 As String
-            StrSQL1 = "Select distinct * into .\database\apache.mdb.临时表 from .\database\apache.mdb.apache评分" '插入临时表
+            StrSQL1 = "Select distinct * into [.\database\apache.mdb].临时表 from [.\database\apache.mdb].apache评分" '插入临时表
             DBOperation2.DBOperate(StrSQL1)
 
             ' The main table is emptied only after 临时表 holds its distinct rows. If a later
             ' statement fails, the records survive only in 临时表, and because SELECT ... INTO
             ' creates its target, a leftover 临时表 makes the next import's copy step fail.
             Dim StrSQL2 As String
-            StrSQL2 = "delete from .\database\apache.mdb.apache评分"      '删除主表
+            StrSQL2 = "delete from [.\database\apache.mdb].apache评分"      '删除主表
             DBOperation2.DBOperate(StrSQL2)
 
             Dim StrSQL3 As String
-            StrSQL3 = "insert into .\database\apache.mdb.apache评分 Select * From .\database\apache.mdb.临时表"      '把临时表插入主表
+            StrSQL3 = "insert into [.\database\apache.mdb].apache评分 Select * From [.\database\apache.mdb].临时表"      '把临时表插入主表
             DBOperation2.DBOperate(StrSQL3)
 
             Dim StrSQL4 As String
-            StrSQL4 = "DROP TABLE .\database\apache.mdb.临时表"      '删除临时表
+            StrSQL4 = "DROP TABLE [.\database\apache.mdb].临时表"      '删除临时表
             DBOperation2.DBOperate(StrSQL4)
 
             DataGridView1.DataSource = LoadClass()
@@ -417,7 +418,7 @@ Public Class APACHE_II评分查询
 
         ' The template sheet is loaded once at form load, so cells not written below keep whatever
         ' an earlier print on this form put there. The disease and surgery lines at F10–F17 are
-        ' only ever set, never cleared.
+        ' cleared before each row's flags are written.
         Dim sheet = grid.CurrentWorksheet
         If RowIndex >= 0 And DataGridView1.Rows.Count > 0 Then
             sheet.SetCellData(New RGS.CellPosition("A1"), APACHE评分.YyTB.Text)
@@ -725,6 +726,13 @@ Public Class APACHE_II评分查询
             ' F6 receives column 2, the same value printed with "岁" at G3.
             sheet.SetCellData(New RGS.CellPosition("F6"), DataGridView1.Rows(RowIndex).Cells(2).Value) '年龄 得分
             sheet.SetCellData(New RGS.CellPosition("G6"), DataGridView1.Rows(RowIndex).Cells(5).Value) 'APS 得分
+            sheet.SetCellData(New RGS.CellPosition("F10"), "")
+            sheet.SetCellData(New RGS.CellPosition("F11"), "")
+            sheet.SetCellData(New RGS.CellPosition("F12"), "")
+            sheet.SetCellData(New RGS.CellPosition("F13"), "")
+            sheet.SetCellData(New RGS.CellPosition("F14"), "")
+            sheet.SetCellData(New RGS.CellPosition("F16"), "")
+            sheet.SetCellData(New RGS.CellPosition("F17"), "")
 
             If DataGridView1.Rows(RowIndex).Cells(29).Value = "是" Then
                 sheet.SetCellData(New RGS.CellPosition("F10"), "严重心血管系统疾病")
@@ -771,7 +779,7 @@ Public Class APACHE_II评分查询
         printDlg.SetBounds(0, 0, 1024, 1080)
         printDlg.PrintPreviewControl.Zoom = 1
         printDlg.ShowDialog(Me)
-
+        printDlg.Dispose()
     End Sub
 
     ''' <summary>
