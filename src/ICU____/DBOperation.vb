@@ -3,33 +3,34 @@ Public Module DBOperation
     Function DBOperate(ByVal SQLString As String) As DataTable
         Try
             Dim strConn As String = "Provider = Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=" + Application.StartupPath + "\database\ICU.mdb"
-            Dim dbConn As New OleDb.OleDbConnection(strConn)
-            Dim dbCommand As New OleDb.OleDbCommand(SQLString, dbConn)
-            dbCommand.CommandType = CommandType.Text
-            With dbCommand
+            Using dbConn As New OleDb.OleDbConnection(strConn)
+                Dim dbCommand As New OleDb.OleDbCommand(SQLString, dbConn)
+                dbCommand.CommandType = CommandType.Text
+                With dbCommand
 
-                ' InStr returns the match position, and any nonzero position counts as True. A
-                ' statement that starts with a space gives an empty first word, which InStr also
-                ' counts as a match.
-                If InStr("INSERT,DELETE,UPDATE", SQLString.Split(" ")(0).ToUpper) Then
-                    If dbConn.State <> ConnectionState.Open Then dbConn.Open()
-                    .ExecuteNonQuery()
-                    If dbConn.State Then dbConn.Close()
-                    Return Nothing
-                Else
-                    Dim dbSet As New DataSet
-                    Dim dbAdapter As New OleDb.OleDbDataAdapter
-                    ' Renames the adapter's default table so the result can be read back as TEMP.
-                    dbAdapter.TableMappings.Add("Table", "TEMP")
-                    dbAdapter.SelectCommand = dbCommand
-                    If dbConn.State <> ConnectionState.Open Then dbConn.Open()
-                    .ExecuteNonQuery()
-                    If dbConn.State Then dbConn.Close()
-                    dbAdapter.Fill(dbSet)
-                    Return dbSet.Tables("TEMP")
-                End If
+                    ' InStr returns the match position, and any nonzero position counts as True. A
+                    ' statement is trimmed first so that leading spaces do not give an empty first
+                    ' word, which InStr would also count as a match.
+                    If InStr("INSERT,DELETE,UPDATE", SQLString.TrimStart().Split(" ")(0).ToUpper) Then
+                        If dbConn.State <> ConnectionState.Open Then dbConn.Open()
+                        .ExecuteNonQuery()
+                        If dbConn.State Then dbConn.Close()
+                        Return Nothing
+                    Else
+                        Dim dbSet As New DataSet
+                        Dim dbAdapter As New OleDb.OleDbDataAdapter
+                        ' Renames the adapter's default table so the result can be read back as TEMP.
+                        dbAdapter.TableMappings.Add("Table", "TEMP")
+                        dbAdapter.SelectCommand = dbCommand
+                        If dbConn.State <> ConnectionState.Open Then dbConn.Open()
+                        .ExecuteNonQuery()
+                        If dbConn.State Then dbConn.Close()
+                        dbAdapter.Fill(dbSet)
+                        Return dbSet.Tables("TEMP")
+                    End If
 
-            End With
+                End With
+            End Using
 
         Catch
             Return Nothing

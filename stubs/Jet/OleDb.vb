@@ -9,6 +9,7 @@ Imports Mono.Data.Sqlite
 Namespace System.Data.OleDb
 
     Public Class OleDbConnection
+        Implements IDisposable
         Friend ReadOnly Sqlite As SqliteConnection
 
         Public Sub New(connectionString As String)
@@ -41,6 +42,10 @@ Namespace System.Data.OleDb
 
         Public Sub Close()
             Sqlite.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Sqlite.Dispose()
         End Sub
     End Class
 
