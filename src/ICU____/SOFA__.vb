@@ -128,8 +128,8 @@ Public Class SOFA评分
             strsql = "INSERT INTO SOFA评分(姓名,住院号,年龄,床号,评估日期,呼吸系统,肝脏,中枢神经系统,凝血系统,循环系统,肾脏,总分) VALUES('" + SqlText(XmTB.Text) + "','" + SqlText(str) + "'," + vbCrLf + _
             "'" + SqlText(NlTB.Text) + "','" + SqlText(ChTB.Text) + "','" + DateTimePicker1.Value.ToString("yyyy/MM/dd") + "', '" + TextBox1.Text + "','" + TextBox2.Text + "','" + TextBox3.Text + "'," + vbCrLf + _
             "'" + TextBox4.Text + "','" + TextBox5.Text + "','" + TextBox6.Text + "','" + SqlText(TextBox7.Text) + "')"
-            MsgBox("保存成功", MsgBoxStyle.Exclamation, "消息框")
             blldt = DBOperation3.DBOperate(strsql)
+            MsgBox("保存成功", MsgBoxStyle.Exclamation, "消息框")
             Return True
         End If
     End Function
@@ -154,6 +154,9 @@ Public Class SOFA评分
         ' Only the checked button in each group writes its score, into the row for that band.
         ' After a record is reloaded no button is checked, so only the total and the patient
         ' details reach the sheet.
+        For Each bandCell As String In New String() {"D6", "D7", "D8", "D9", "D10", "I6", "I7", "I8", "I9", "I10", "D14", "D15", "D16", "D17", "D18", "I14", "I15", "I16", "I17", "I18", "D22", "D23", "D24", "D25", "D26", "I22", "I23", "I24", "I25", "I26"}
+            Worksheet.SetCellData(New unvell.ReoGrid.CellPosition(bandCell), Nothing)
+        Next
         If RadioButton1.Checked = True Then
             Worksheet.SetCellData(New unvell.ReoGrid.CellPosition("D6"), TextBox1.Text)
         End If
@@ -261,6 +264,7 @@ Public Class SOFA评分
         PreviewDialog.SetBounds(0, 0, 1024, 1080)
         PreviewDialog.PrintPreviewControl.Zoom = 1.0
         PreviewDialog.ShowDialog(Me)
+        PreviewDialog.Dispose()
 
     End Sub
 
