@@ -921,6 +921,7 @@ Public Class APACHE_II评分查询
             Exit Sub '退出运行
 
         End If
+        ExcelBook.Quit()
         If DataGridView1.Rows.Count <= 0 Then
             MessageBox.Show("没有可以导出的数据", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

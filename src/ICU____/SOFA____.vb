@@ -75,6 +75,7 @@ Public Class SOFA评分查询
     End Sub
     Private Sub CxButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CxButton.Click
         DataGridView1.DataSource = LoadClass1()                    '加载查询数据
+        RowIndex = -1
         Label5.Text = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Visible)           '“查询到的记录总数量”
     End Sub
     Public Function Del_Record(ByVal str As String) As Boolean                  '删除记录
@@ -186,20 +187,20 @@ Public Class SOFA评分查询
                 Dim sql, sql1, sql2, sql3, sql4 As String
                 ' Appends every row of the SOFA评分 table in C:\SOFA.mdb to the local table. SELECT
                 ' * requires both tables to have the same columns in the same order.
-                sql = "insert into .\database\SOFA.mdb.SOFA评分 Select * From C:\SOFA.mdb.SOFA评分"
+                sql = "insert into [.\database\SOFA.mdb].SOFA评分 Select * From [C:\SOFA.mdb].SOFA评分"
 
                 DBOperation3.DBOperate(sql)
                 ' Duplicates are removed by copying the distinct rows into 临时表, emptying SOFA评分
                 ' and copying them back. Only rows identical in every column collapse into one.
-                sql1 = "Select distinct * into .\database\SOFA.mdb.临时表 from .\database\SOFA.mdb.SOFA评分"
+                sql1 = "Select distinct * into [.\database\SOFA.mdb].临时表 from [.\database\SOFA.mdb].SOFA评分"
                 DBOperation3.DBOperate(sql1)
-                sql2 = "delete from .\database\SOFA.mdb.SOFA评分"
+                sql2 = "delete from [.\database\SOFA.mdb].SOFA评分"
                 DBOperation3.DBOperate(sql2)
-                sql3 = "insert into .\database\SOFA.mdb.SOFA评分 Select * From .\database\SOFA.mdb.临时表"
+                sql3 = "insert into [.\database\SOFA.mdb].SOFA评分 Select * From [.\database\SOFA.mdb].临时表"
                 DBOperation3.DBOperate(sql3)
                 ' SELECT INTO creates 临时表, so the table is dropped here for the next import to be
                 ' able to create it again.
-                sql4 = "DROP TABLE .\database\SOFA.mdb.临时表"
+                sql4 = "DROP TABLE [.\database\SOFA.mdb].临时表"
                 DBOperation3.DBOperate(sql4)
                 DataGridView1.DataSource = LoadClass()                        '加载全部数据
                 Call MsgBox("成功导入数据库,已自动删除完全重复的数据记录！", vbInformation + vbOKOnly, "提示")
@@ -212,6 +213,9 @@ Public Class SOFA评分查询
             MsgBox("当前系统未安装打印，无法使用打印功能", MsgBoxStyle.Exclamation, "提示")
             Return
         End If
+        Using ms As New MemoryStream(My.Resources.SOFA)
+            grid.Load(ms, unvell.ReoGrid.IO.FileFormat.ReoGridFormat)
+        End Using
         Dim sh As unvell.ReoGrid.Worksheet = grid.CurrentWorksheet
         ' With no row chosen, the template is still previewed, just without patient data.
         If RowIndex >= 0 And DataGridView1.Rows.Count > 0 Then
@@ -309,6 +313,7 @@ Public Class SOFA评分查询
         printDialog.SetBounds(0, 0, 1024, 1080)
         printDialog.PrintPreviewControl.Zoom = 1.0
         printDialog.ShowDialog(Me)
+        printDialog.Dispose()
     End Sub
     Private Sub DcButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DcButton.Click
         On Error Resume Next
@@ -321,6 +326,7 @@ Public Class SOFA评分查询
             MsgBox("本机没有安装Excel，如想使用Excel相关功能，需安装有Microsoft Excel才行！", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
             xls = Nothing
         Else
+            xls.Quit()
             If DataGridView1.Rows.Count <= 0 Then
                 MessageBox.Show("没有可以导出的数据", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub

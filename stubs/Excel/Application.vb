@@ -22,6 +22,11 @@ Namespace Global.Excel
                 Next
             End Set
         End Property
+
+        ''' <summary>Ends Excel: its workbooks are dropped unsaved.</summary>
+        Public Sub Quit()
+            Workbooks.Added.Clear()
+        End Sub
     End Class
 
     Public Class Workbooks

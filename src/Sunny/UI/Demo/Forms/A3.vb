@@ -251,6 +251,7 @@ Public Class A3
             ojbExcel = Nothing
             Exit Sub
         End If
+        ojbExcel.Quit()
         If SJDGV.Rows.Count <= 0 Then
             ShowWarningTip("无数据，无需导出！", 1000)
             Exit Sub

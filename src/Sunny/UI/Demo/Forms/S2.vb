@@ -577,6 +577,7 @@ Public Class S2
             ojbExcel = Nothing
             Exit Sub
         End If
+        ojbExcel.Quit()
         If DGV1.Rows.Count <= 0 Then
             ShowWarningTip("无数据，无需导出！", 1000)
             Exit Sub

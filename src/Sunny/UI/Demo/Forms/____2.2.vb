@@ -136,6 +136,7 @@ Public Class 镇痛镇静2
             MyExcel = Nothing
             Exit Sub
         End If
+        MyExcel.Quit()
         If System.Convert.ToInt32(DGV1.Rows.Count) <= 0 Then
             Me.ShowWarningTip("无数据，无需导出！", 1000, True)
             Exit Sub
