@@ -570,8 +570,8 @@ Partial Public Class 数据录入
                     "'" & SqlText(tempstr9) & "','" & SqlText(tempstr11) & "','" & SqlText(tempstr12) & "','" & SqlText(tempstr13) & "','" & SqlText(tempstr14) & "','" & SqlText(tempstr10) & "','" & SqlText(tempstr15) & "','" & SqlText(tempstr16) & "','" & SqlText(tempstr17) & "'," & vbCrLf &
                     "'" & SqlText(zd1.Text) & "','" & SqlText(zd2.Text) & "','" & SqlText(zd3.Text) & "','" & SqlText(zd4.Text) & "','" & SqlText(zd5.Text) & "','" & SqlText(zd6.Text) & "','" & SqlText(zd7.Text) & "','" & SqlText(zd8.Text) & "'," & vbCrLf &
                     "'" & SqlText(zd9.Text) & "','" & SqlText(zd10.Text) & "','" & SqlText(zd11.Text) & "','" & SqlText(zd12.Text) & "','" & SqlText(tempstr40) & "','" & SqlText(tempstr41) & "','" & SqlText(tempstr42) & "','" & SqlText(tempstr43) & "')"
-                    MsgBox("保存成功", 48, "消息框")
                     Dim dt31 = DBOperation.DBOperate(sql)
+                    MsgBox("保存成功", 48, "消息框")
                     ' True is returned only on this path, after the insert is issued; every
                     ' refusal above returns False.
                     Return True
