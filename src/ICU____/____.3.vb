@@ -277,27 +277,27 @@ Partial Public Class 数据录入
                 MsgBox("请先录入诊断，再做保存数据", MsgBoxStyle.Exclamation, "消息框")
                 Exit Sub
             End If
-            Dim Str2 As String = "UPDATE 基本信息 SET 姓名='" & TextBox1.Text & "',住院号='" & TextBox2.Text & "',性别 ='" & ComboBox1.Text & "',年龄 ='" & TextBox3.Text & "',床号 ='" & ChTB.Text & "',医疗组 ='" & ComboBox2.Text & "',
-入科日期 ='" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "',出科日期 ='" & DateTimePicker2.Value.ToString("yyyy-MM-dd") & "',住院天数 ='" & TextBox80.Text & "',入科科室 ='" & ComboBox3.Text & "',出科科室 ='" & ComboBox4.Text & "',
-APACHEII评分 ='" & TextBox4.Text & "',R ='" & TextBox5.Text & "',SOFA ='" & TextBox8.Text & "',DVT ='" & ComboBox5.Text & "',人工气道 ='" & yt1 & "',拔管 ='" & bg & "',非计划拔管 ='" & fjhbg & "',48h再插管='" & zcg & "',非计划转入ICU ='" & fjhzr & "',48h重返ICU='" & cycansf & "',
-抗菌药物 ='" & aa & "',药物数 ='" & TextBox6_ & "',DDDs ='" & TextBox7_ & "',AUD ='" & TextBox9_ & "',
-药物1名称='" & yw1.Text & "',药物1DDD值='" & yw1a.Text & "',药物1总数量='" & yw1b.Text & "',药物1DDDs='" & yw1c.Text & "',药物2名称='" & yw2.Text & "',药物2DDD值='" & yw2a.Text & "',药物2总数量='" & yw2b.Text & "',药物2DDDs='" & yw2c.Text & "',
-药物3名称='" & yw3.Text & "',药物3DDD值='" & yw3a.Text & "',药物3总数量='" & yw3b.Text & "',药物3DDDs='" & yw3c.Text & "',药物4名称='" & yw4.Text & "',药物4DDD值='" & yw4a.Text & "',药物4总数量='" & yw4b.Text & "',药物4DDDs='" & yw4c.Text & "',
-药物5名称='" & yw5.Text & "',药物5DDD值='" & yw5a.Text & "',药物5总数量='" & yw5b.Text & "',药物5DDDs='" & yw5c.Text & "',药物6名称='" & yw6.Text & "',药物6DDD值='" & yw6a.Text & "',药物6总数量='" & yw6b.Text & "',药物6DDDs='" & yw6c.Text & "',
-药物7名称='" & yw7.Text & "',药物7DDD值='" & yw7a.Text & "',药物7总数量='" & yw7b.Text & "',药物7DDDs='" & yw7c.Text & "',药物8名称='" & yw8.Text & "',药物8DDD值='" & yw8a.Text & "',药物8总数量='" & yw8b.Text & "',药物8DDDs='" & yw8c.Text & "',
-药物9名称='" & yw9.Text & "',药物9DDD值='" & yw9a.Text & "',药物9总数量='" & yw9b.Text & "',药物9DDDs='" & yw9c.Text & "',药物10名称='" & yw10.Text & "',药物10DDD值='" & yw10a.Text & "',药物10总数量='" & yw10b.Text & "',药物10DDDs='" & yw10c.Text & "',
-药物11名称='" & yw11.Text & "',药物11DDD值='" & yw11a.Text & "',药物11总数量='" & yw11b.Text & "',药物11DDDs='" & yw11c.Text & "',药物12名称='" & yw12.Text & "',药物12DDD值='" & yw12a.Text & "',药物12总数量='" & yw12b.Text & "',药物12DDDs='" & yw12c.Text & "',
-病原送检 ='" & cgz & "',是否感染 ='" & Btest & "',院感 ='" & Dtest & "',耐药 ='" & Etest & "',VAP ='" & Htest & "',CRBSI ='" & Itest & "',CAUTI ='" & Ktest & "',感染性休克 ='" & Mtest & "' WHERE 住院号='" & TextBox10.Text & "'"
+            Dim Str2 As String = "UPDATE 基本信息 SET 姓名='" & SqlText(TextBox1.Text) & "',住院号='" & SqlText(TextBox2.Text) & "',性别 ='" & SqlText(ComboBox1.Text) & "',年龄 ='" & SqlText(TextBox3.Text) & "',床号 ='" & SqlText(ChTB.Text) & "',医疗组 ='" & SqlText(ComboBox2.Text) & "',
+入科日期 ='" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "',出科日期 ='" & DateTimePicker2.Value.ToString("yyyy-MM-dd") & "',住院天数 ='" & SqlText(TextBox80.Text) & "',入科科室 ='" & SqlText(ComboBox3.Text) & "',出科科室 ='" & SqlText(ComboBox4.Text) & "',
+APACHEII评分 ='" & SqlText(TextBox4.Text) & "',R ='" & SqlText(TextBox5.Text) & "',SOFA ='" & SqlText(TextBox8.Text) & "',DVT ='" & SqlText(ComboBox5.Text) & "',人工气道 ='" & yt1 & "',拔管 ='" & bg & "',非计划拔管 ='" & fjhbg & "',48h再插管='" & zcg & "',非计划转入ICU ='" & fjhzr & "',48h重返ICU='" & cycansf & "',
+抗菌药物 ='" & aa & "',药物数 ='" & SqlText(TextBox6_) & "',DDDs ='" & SqlText(TextBox7_) & "',AUD ='" & SqlText(TextBox9_) & "',
+药物1名称='" & SqlText(yw1.Text) & "',药物1DDD值='" & SqlText(yw1a.Text) & "',药物1总数量='" & SqlText(yw1b.Text) & "',药物1DDDs='" & SqlText(yw1c.Text) & "',药物2名称='" & SqlText(yw2.Text) & "',药物2DDD值='" & SqlText(yw2a.Text) & "',药物2总数量='" & SqlText(yw2b.Text) & "',药物2DDDs='" & SqlText(yw2c.Text) & "',
+药物3名称='" & SqlText(yw3.Text) & "',药物3DDD值='" & SqlText(yw3a.Text) & "',药物3总数量='" & SqlText(yw3b.Text) & "',药物3DDDs='" & SqlText(yw3c.Text) & "',药物4名称='" & SqlText(yw4.Text) & "',药物4DDD值='" & SqlText(yw4a.Text) & "',药物4总数量='" & SqlText(yw4b.Text) & "',药物4DDDs='" & SqlText(yw4c.Text) & "',
+药物5名称='" & SqlText(yw5.Text) & "',药物5DDD值='" & SqlText(yw5a.Text) & "',药物5总数量='" & SqlText(yw5b.Text) & "',药物5DDDs='" & SqlText(yw5c.Text) & "',药物6名称='" & SqlText(yw6.Text) & "',药物6DDD值='" & SqlText(yw6a.Text) & "',药物6总数量='" & SqlText(yw6b.Text) & "',药物6DDDs='" & SqlText(yw6c.Text) & "',
+药物7名称='" & SqlText(yw7.Text) & "',药物7DDD值='" & SqlText(yw7a.Text) & "',药物7总数量='" & SqlText(yw7b.Text) & "',药物7DDDs='" & SqlText(yw7c.Text) & "',药物8名称='" & SqlText(yw8.Text) & "',药物8DDD值='" & SqlText(yw8a.Text) & "',药物8总数量='" & SqlText(yw8b.Text) & "',药物8DDDs='" & SqlText(yw8c.Text) & "',
+药物9名称='" & SqlText(yw9.Text) & "',药物9DDD值='" & SqlText(yw9a.Text) & "',药物9总数量='" & SqlText(yw9b.Text) & "',药物9DDDs='" & SqlText(yw9c.Text) & "',药物10名称='" & SqlText(yw10.Text) & "',药物10DDD值='" & SqlText(yw10a.Text) & "',药物10总数量='" & SqlText(yw10b.Text) & "',药物10DDDs='" & SqlText(yw10c.Text) & "',
+药物11名称='" & SqlText(yw11.Text) & "',药物11DDD值='" & SqlText(yw11a.Text) & "',药物11总数量='" & SqlText(yw11b.Text) & "',药物11DDDs='" & SqlText(yw11c.Text) & "',药物12名称='" & SqlText(yw12.Text) & "',药物12DDD值='" & SqlText(yw12a.Text) & "',药物12总数量='" & SqlText(yw12b.Text) & "',药物12DDDs='" & SqlText(yw12c.Text) & "',
+病原送检 ='" & cgz & "',是否感染 ='" & Btest & "',院感 ='" & Dtest & "',耐药 ='" & Etest & "',VAP ='" & Htest & "',CRBSI ='" & Itest & "',CAUTI ='" & Ktest & "',感染性休克 ='" & Mtest & "' WHERE 住院号='" & SqlText(TextBox10.Text) & "'"
 
-            Dim Str3 As String = "UPDATE 基本信息 SET 感染诊断1名称='" & grzd1.Text & "',感染诊断1耐药='" & grzd1ny & "',感染诊断1院感='" & grzd1yg & "',感染诊断1微生物1='" & wsw1a.Text & "',感染诊断1微生物2='" & wsw1b.Text & "',感染诊断1微生物3='" & wsw1c.Text & "',感染诊断1微生物4='" & wsw1d.Text & "',感染诊断1微生物5='" & wsw1e.Text & "',
-感染诊断2名称='" & grzd2.Text & "',感染诊断2耐药='" & grzd2ny & "',感染诊断2院感='" & grzd2yg & "',感染诊断2微生物1='" & wsw2a.Text & "',感染诊断2微生物2='" & wsw2b.Text & "',感染诊断2微生物3='" & wsw2c.Text & "',感染诊断2微生物4='" & wsw2d.Text & "',感染诊断2微生物5='" & wsw2e.Text & "',
-感染诊断3名称='" & grzd3.Text & "',感染诊断3耐药='" & grzd3ny & "',感染诊断3院感='" & grzd3yg & "',感染诊断3微生物1='" & wsw3a.Text & "',感染诊断3微生物2='" & wsw3b.Text & "',感染诊断3微生物3='" & wsw3c.Text & "',感染诊断3微生物4='" & wsw3d.Text & "',感染诊断3微生物5='" & wsw3e.Text & "',
-感染诊断4名称='" & grzd4.Text & "',感染诊断4耐药='" & grzd4ny & "',感染诊断4院感='" & grzd4yg & "',感染诊断4微生物1='" & wsw4a.Text & "',感染诊断4微生物2='" & wsw4b.Text & "',感染诊断4微生物3='" & wsw4c.Text & "',感染诊断4微生物4='" & wsw4d.Text & "',感染诊断4微生物5='" & wsw4e.Text & "',
-感染诊断5名称='" & grzd5.Text & "',感染诊断5耐药='" & grzd5ny & "',感染诊断5院感='" & grzd5yg & "',感染诊断5微生物1='" & wsw5a.Text & "',感染诊断5微生物2='" & wsw5b.Text & "',感染诊断5微生物3='" & wsw5c.Text & "',感染诊断5微生物4='" & wsw5d.Text & "',感染诊断5微生物5='" & wsw5e.Text & "',
-感染诊断6名称='" & grzd6.Text & "',感染诊断6耐药='" & grzd6ny & "',感染诊断6院感='" & grzd6yg & "',感染诊断6微生物1='" & wsw6a.Text & "',感染诊断6微生物2='" & wsw6b.Text & "',感染诊断6微生物3='" & wsw6c.Text & "',感染诊断6微生物4='" & wsw6d.Text & "',感染诊断6微生物5='" & wsw6e.Text & "',
+            Dim Str3 As String = "UPDATE 基本信息 SET 感染诊断1名称='" & SqlText(grzd1.Text) & "',感染诊断1耐药='" & grzd1ny & "',感染诊断1院感='" & grzd1yg & "',感染诊断1微生物1='" & SqlText(wsw1a.Text) & "',感染诊断1微生物2='" & SqlText(wsw1b.Text) & "',感染诊断1微生物3='" & SqlText(wsw1c.Text) & "',感染诊断1微生物4='" & SqlText(wsw1d.Text) & "',感染诊断1微生物5='" & SqlText(wsw1e.Text) & "',
+感染诊断2名称='" & SqlText(grzd2.Text) & "',感染诊断2耐药='" & grzd2ny & "',感染诊断2院感='" & grzd2yg & "',感染诊断2微生物1='" & SqlText(wsw2a.Text) & "',感染诊断2微生物2='" & SqlText(wsw2b.Text) & "',感染诊断2微生物3='" & SqlText(wsw2c.Text) & "',感染诊断2微生物4='" & SqlText(wsw2d.Text) & "',感染诊断2微生物5='" & SqlText(wsw2e.Text) & "',
+感染诊断3名称='" & SqlText(grzd3.Text) & "',感染诊断3耐药='" & grzd3ny & "',感染诊断3院感='" & grzd3yg & "',感染诊断3微生物1='" & SqlText(wsw3a.Text) & "',感染诊断3微生物2='" & SqlText(wsw3b.Text) & "',感染诊断3微生物3='" & SqlText(wsw3c.Text) & "',感染诊断3微生物4='" & SqlText(wsw3d.Text) & "',感染诊断3微生物5='" & SqlText(wsw3e.Text) & "',
+感染诊断4名称='" & SqlText(grzd4.Text) & "',感染诊断4耐药='" & grzd4ny & "',感染诊断4院感='" & grzd4yg & "',感染诊断4微生物1='" & SqlText(wsw4a.Text) & "',感染诊断4微生物2='" & SqlText(wsw4b.Text) & "',感染诊断4微生物3='" & SqlText(wsw4c.Text) & "',感染诊断4微生物4='" & SqlText(wsw4d.Text) & "',感染诊断4微生物5='" & SqlText(wsw4e.Text) & "',
+感染诊断5名称='" & SqlText(grzd5.Text) & "',感染诊断5耐药='" & grzd5ny & "',感染诊断5院感='" & grzd5yg & "',感染诊断5微生物1='" & SqlText(wsw5a.Text) & "',感染诊断5微生物2='" & SqlText(wsw5b.Text) & "',感染诊断5微生物3='" & SqlText(wsw5c.Text) & "',感染诊断5微生物4='" & SqlText(wsw5d.Text) & "',感染诊断5微生物5='" & SqlText(wsw5e.Text) & "',
+感染诊断6名称='" & SqlText(grzd6.Text) & "',感染诊断6耐药='" & grzd6ny & "',感染诊断6院感='" & grzd6yg & "',感染诊断6微生物1='" & SqlText(wsw6a.Text) & "',感染诊断6微生物2='" & SqlText(wsw6b.Text) & "',感染诊断6微生物3='" & SqlText(wsw6c.Text) & "',感染诊断6微生物4='" & SqlText(wsw6d.Text) & "',感染诊断6微生物5='" & SqlText(wsw6e.Text) & "',
 3hBundle='" & Ntest & "',测定乳酸浓度 ='" & zbhc & "',应用抗菌药物前留取血培养 ='" & pql & "',给予广谱抗菌药物 ='" & pqz & "',给予晶体液进行复苏 ='" & jtfs & "',6hBundle='" & jylpht & "',重复测量乳酸水平 ='" & bsyw & "',给予升压药物进行复苏 ='" & syyw & "',测量CVP和ScvO2='" & cvpjc & "',
-诊断1='" & zd1.Text & "',诊断2='" & zd2.Text & "',诊断3='" & zd3.Text & "',诊断4='" & zd4.Text & "',诊断5='" & zd5.Text & "',诊断6='" & zd6.Text & "',
-诊断7='" & zd7.Text & "',诊断8='" & zd8.Text & "',诊断9='" & zd9.Text & "',诊断10='" & zd10.Text & "',诊断11='" & zd11.Text & "',诊断12='" & zd12.Text & "',有创机械通气时间='" & TextBox11_ & "',有创机械通气天数='" & TextBox14_ & "',留置尿管天数='" & TextBox12_ & "',留置血管内导管天数='" & TextBox13_ & "' WHERE 住院号='" & TextBox10.Text & "'"
+诊断1='" & SqlText(zd1.Text) & "',诊断2='" & SqlText(zd2.Text) & "',诊断3='" & SqlText(zd3.Text) & "',诊断4='" & SqlText(zd4.Text) & "',诊断5='" & SqlText(zd5.Text) & "',诊断6='" & SqlText(zd6.Text) & "',
+诊断7='" & SqlText(zd7.Text) & "',诊断8='" & SqlText(zd8.Text) & "',诊断9='" & SqlText(zd9.Text) & "',诊断10='" & SqlText(zd10.Text) & "',诊断11='" & SqlText(zd11.Text) & "',诊断12='" & SqlText(zd12.Text) & "',有创机械通气时间='" & SqlText(TextBox11_) & "',有创机械通气天数='" & SqlText(TextBox14_) & "',留置尿管天数='" & SqlText(TextBox12_) & "',留置血管内导管天数='" & SqlText(TextBox13_) & "' WHERE 住院号='" & SqlText(TextBox10.Text) & "'"
 
             MsgBox("更新成功", MsgBoxStyle.Exclamation, "消息框")
             Dim dt2 As DataTable = DBOperate(Str2)
@@ -310,7 +310,7 @@ APACHEII评分 ='" & TextBox4.Text & "',R ='" & TextBox5.Text & "',SOFA ='" & Te
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cc As String
-        If TextBox1.Text = "" And TextBox2.Text = "" Then
+        If TextBox1.Text = "" Or TextBox2.Text = "" Then
             MsgBox("请输入姓名和住院号，否则无法保存!", MsgBoxStyle.Exclamation, "消息框")
             Exit Sub
         Else
@@ -344,9 +344,12 @@ APACHEII评分 ='" & TextBox4.Text & "',R ='" & TextBox5.Text & "',SOFA ='" & Te
 
     Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged '当机械通气时间发生变化，有创机械通气天数相应变化，（有创机械通气天数 = 有创机械通气小时数/24，结果向上取整，例如1.2算两天，2.0算两天）
 
+        Dim hours As Double
         If TextBox11.Text = "" Then
             TextBox14.Text = ""
-        ElseIf CDbl(TextBox11.Text) < 24 Then
+        ElseIf Not Double.TryParse(TextBox11.Text, hours) Then
+            TextBox14.Text = ""
+        ElseIf hours <> 0 And hours < 24 Then
             TextBox14.Text = 1
         ElseIf (CDbl(TextBox11.Text) / 24 - Int(CDbl(TextBox11.Text) / 24)) = 0 Then
             TextBox14.Text = Int(CDbl(TextBox11.Text) / 24)
