@@ -101,8 +101,8 @@ Public Class 感染诊断
     Private Sub xianshi() '显示以前的资料
         Dim i As Integer
         For i = 0 To DataGridView3.Rows.Count - 1
-            ' Each matching row fills only the first empty diagnosis slot, reading the column
-            ' group with that slot's own number. One row never fills two slots.
+            ' Each matching row fills every diagnosis slot that is still empty, reading the column
+            ' group with that slot's own number.
             If DataGridView3.Rows(i).Cells(0).Value.ToString = Me.Label7.Text Then
                 ' Flags are stored as the caption text of the matching control, so a flag reloads
                 ' only while the caption stays unchanged. Renaming CheckBox1, CheckBox2,
@@ -126,7 +126,8 @@ Public Class 感染诊断
                     Me.TextBox33.Text = DataGridView3.Rows(i).Cells(9).Value.ToString
                     Me.TextBox34.Text = DataGridView3.Rows(i).Cells(10).Value.ToString
                     Me.TextBox35.Text = DataGridView3.Rows(i).Cells(11).Value.ToString
-                ElseIf Me.TextBox4.Text = "" Then
+                End If
+                If Me.TextBox4.Text = "" Then
                     Me.TextBox4.Text = DataGridView3.Rows(i).Cells(12).Value.ToString
                     If DataGridView3.Rows(i).Cells(13).Value.ToString = Me.Label8.Text Then Me.CheckBox4.Checked = True
                     If DataGridView3.Rows(i).Cells(14).Value.ToString = Me.Label19.Text Then Me.CheckBox14.Checked = True
@@ -135,7 +136,8 @@ Public Class 感染诊断
                     Me.TextBox43.Text = DataGridView3.Rows(i).Cells(17).Value.ToString
                     Me.TextBox44.Text = DataGridView3.Rows(i).Cells(18).Value.ToString
                     Me.TextBox45.Text = DataGridView3.Rows(i).Cells(19).Value.ToString
-                ElseIf Me.TextBox5.Text = "" Then
+                End If
+                If Me.TextBox5.Text = "" Then
                     Me.TextBox5.Text = DataGridView3.Rows(i).Cells(20).Value.ToString
                     If DataGridView3.Rows(i).Cells(21).Value.ToString = Me.Label8.Text Then Me.CheckBox5.Checked = True
                     If DataGridView3.Rows(i).Cells(22).Value.ToString = Me.Label19.Text Then Me.CheckBox15.Checked = True
@@ -144,7 +146,8 @@ Public Class 感染诊断
                     Me.TextBox53.Text = DataGridView3.Rows(i).Cells(25).Value.ToString
                     Me.TextBox54.Text = DataGridView3.Rows(i).Cells(26).Value.ToString
                     Me.TextBox55.Text = DataGridView3.Rows(i).Cells(27).Value.ToString
-                ElseIf Me.TextBox6.Text = "" Then
+                End If
+                If Me.TextBox6.Text = "" Then
                     Me.TextBox6.Text = DataGridView3.Rows(i).Cells(28).Value.ToString
                     If DataGridView3.Rows(i).Cells(29).Value.ToString = Me.Label8.Text Then Me.CheckBox6.Checked = True
                     If DataGridView3.Rows(i).Cells(30).Value.ToString = Me.Label19.Text Then Me.CheckBox16.Checked = True
@@ -153,7 +156,8 @@ Public Class 感染诊断
                     Me.TextBox63.Text = DataGridView3.Rows(i).Cells(33).Value.ToString
                     Me.TextBox64.Text = DataGridView3.Rows(i).Cells(34).Value.ToString
                     Me.TextBox65.Text = DataGridView3.Rows(i).Cells(35).Value.ToString
-                ElseIf Me.TextBox7.Text = "" Then
+                End If
+                If Me.TextBox7.Text = "" Then
                     Me.TextBox7.Text = DataGridView3.Rows(i).Cells(36).Value.ToString
                     If DataGridView3.Rows(i).Cells(37).Value.ToString = Me.Label8.Text Then Me.CheckBox7.Checked = True
                     If DataGridView3.Rows(i).Cells(38).Value.ToString = Me.Label19.Text Then Me.CheckBox17.Checked = True
@@ -162,7 +166,8 @@ Public Class 感染诊断
                     Me.TextBox73.Text = DataGridView3.Rows(i).Cells(41).Value.ToString
                     Me.TextBox74.Text = DataGridView3.Rows(i).Cells(42).Value.ToString
                     Me.TextBox75.Text = DataGridView3.Rows(i).Cells(43).Value.ToString
-                ElseIf Me.TextBox8.Text = "" Then
+                End If
+                If Me.TextBox8.Text = "" Then
                     Me.TextBox8.Text = DataGridView3.Rows(i).Cells(44).Value.ToString
                     If DataGridView3.Rows(i).Cells(45).Value.ToString = Me.Label8.Text Then Me.CheckBox8.Checked = True
                     If DataGridView3.Rows(i).Cells(46).Value.ToString = Me.Label19.Text Then Me.CheckBox18.Checked = True
@@ -511,7 +516,7 @@ Public Class 感染诊断
     Private Sub DataGridView2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView2.MouseDoubleClick
         If Me.DataGridView2.RowCount > 0 Then
             Me.Button2.PerformClick()
-            Me.DataGridView1Click()
+            Me.DataGridView2Click()
         End If
     End Sub
 
