@@ -83,27 +83,29 @@ Partial Public Class 数据录入
         If Me.TextBox7.Text <> "" Then
             ' Both texts are converted to Double, so TextBox7 must hold a number. For example, 2
             ' over a stay of 3 gives 66.666…, shown as "66.67".
-            Me.TextBox9.Text = Format(Me.TextBox7.Text / Me.TextBox80.Text * 100, "#.##").ToString
+            Me.TextBox9.Text = Format(Me.TextBox7.Text / Me.TextBox80.Text * 100, "0.##").ToString
         End If
 
     End Sub
     Private Sub ComboBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox3.KeyDown
-        ' Up and Down fall through so the combo keeps its own list navigation. Space opens the
-        ' filter form, and any other key clears the text.
-        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
+        ' Arrow keys, Enter and modifier keys fall through so the combo keeps its own navigation.
+        ' Space opens the filter form, and any other key is swallowed and clears the text.
+        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Return Or e.KeyCode = Keys.ShiftKey Or e.KeyCode = Keys.ControlKey Or e.KeyCode = Keys.Menu Then
         ElseIf e.KeyCode = Keys.Space Then
             入科科室.Show()
         Else
+            e.SuppressKeyPress = True
             MsgBox("请在下拉列表中选择或单击空格键进入筛选页面", vbExclamation, "消息框")
             ComboBox3.Text = ""
             Exit Sub
         End If
     End Sub
     Private Sub ComboBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox4.KeyDown
-        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
+        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Return Or e.KeyCode = Keys.ShiftKey Or e.KeyCode = Keys.ControlKey Or e.KeyCode = Keys.Menu Then
         ElseIf e.KeyCode = Keys.Space Then
             出科科室.Show()
         Else
+            e.SuppressKeyPress = True
             MsgBox("请在下拉列表中选择或单击空格键进入筛选页面", vbExclamation, "消息框")
             ComboBox4.Text = ""
             Exit Sub
@@ -156,8 +158,8 @@ Partial Public Class 数据录入
 
     Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
         ' Click fires after the check has toggled, so Checked already holds the new state. It is
-        ' reset here when the patient is not yet identified.
-        If TextBox1.Text = "" Or TextBox2.Text = "" Then
+        ' reset here when it was just checked and the patient is not yet identified.
+        If CheckBox1.Checked = True And (TextBox1.Text = "" Or TextBox2.Text = "") Then
             MsgBox("请先输入姓名、住院号", vbExclamation, "消息框")
             CheckBox1.Checked = False
             Exit Sub

@@ -241,11 +241,11 @@ NUTRIC,NRS,CPOT,BPS,RASS,SAS,48h内EN,急性脑损伤,GCS,FOUR,唯一值)",
     End Sub
 
     ''' <summary>
-    ''' Space opens the department picker, which puts the choice in the combo; Up and Down move in
-    ''' the list, and any other key is refused.
+    ''' Space opens the department picker, which puts the choice in the combo; the arrow keys, Enter
+    ''' and the modifier keys pass, and any other key is refused.
     ''' </summary>
     Private Sub RkksCBB_KeyDown(sender As Object, e As KeyEventArgs) Handles RkksCBB.KeyDown, CkqxCBB.KeyDown
-        If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then Return
+        If {Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Return, Keys.ShiftKey, Keys.ControlKey, Keys.Menu}.Contains(e.KeyCode) Then Return
         e.SuppressKeyPress = True
         If e.KeyCode <> Keys.Space Then
             ShowWarningDialog("请在下拉列表中选择或单击空格键进入筛选页面")
