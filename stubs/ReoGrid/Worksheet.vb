@@ -1,8 +1,7 @@
 ' Stand-in for ReoGrid's Worksheet and PrintSession (unvell.ReoGrid, unvell.ReoGrid.Print).
 ' The sheet keeps each cell's value; the print session's document draws every filled cell, template
 ' text and written values alike, in the grid of the sheet's columns, on one page scaled to fit.
-' PrintableRange keeps its value but does not clip the page: the callers set A1:E5 after making the
-' session, while their reports run to row 30.
+' The page holds the rows and columns of PrintableRange, counted from A1, or else of UsedRange.
 Imports System.Drawing.Printing
 
 Namespace Global.unvell.ReoGrid
@@ -13,6 +12,14 @@ Namespace Global.unvell.ReoGrid
         Friend ReadOnly ColumnWidths As New List(Of Single)
 
         Public Property PrintableRange As RangePosition
+
+        ''' <summary>From A1 to the last row and the last column that hold a cell.</summary>
+        Public ReadOnly Property UsedRange As RangePosition
+            Get
+                If Cells.Count = 0 Then Return New RangePosition(0, 0, 0, 0)
+                Return New RangePosition(0, 0, Cells.Keys.Max(Function(p) p.Y) + 1, Cells.Keys.Max(Function(p) p.X) + 1)
+            End Get
+        End Property
 
         Public Sub SetCellData(pos As CellPosition, data As Object)
             Cells(New Point(pos.Col, pos.Row)) = data
@@ -39,6 +46,7 @@ End Namespace
 Namespace Global.unvell.ReoGrid.Print
 
     Public Class PrintSession
+        Implements IDisposable
         Private ReadOnly sheet As Worksheet
         Private Const RowHeight As Single = 22
 
@@ -49,12 +57,13 @@ Namespace Global.unvell.ReoGrid.Print
             AddHandler PrintDocument.PrintPage, AddressOf PrintPage
         End Sub
 
+        Public Sub Dispose() Implements IDisposable.Dispose
+            PrintDocument.Dispose()
+        End Sub
+
         Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
-            Dim rows = 0, cols = 0
-            For Each p In sheet.Cells.Keys
-                rows = Math.Max(rows, p.Y + 1)
-                cols = Math.Max(cols, p.X + 1)
-            Next
+            Dim range = If(sheet.PrintableRange.Rows > 0, sheet.PrintableRange, sheet.UsedRange)
+            Dim rows = range.Rows, cols = range.Cols
             Dim lefts(cols) As Single
             For c = 0 To cols - 1
                 lefts(c + 1) = lefts(c) + sheet.ColumnWidth(c)

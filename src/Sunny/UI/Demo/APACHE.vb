@@ -681,7 +681,7 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
         '使用标准打印预览控件的流程
         Dim ppvDialog As New PrintPreviewDialog()
         '设置打印区域
-        Dim print_area As New RangePosition(0, 0, 5, 5)
+        Dim print_area As New RangePosition(0, 0, 28, 10)
         '工作表的设置
         sheet.PrintableRange = print_area
         '将PrintDocument赋值到打印预览控件的Document属性上 
@@ -692,6 +692,8 @@ WBC ='" & SqlText(WbcTB.Text) & "',HCT ='" & SqlText(HCTTB.Text) & "',睁眼反�
         ppvDialog.PrintPreviewControl.Zoom = 1.0
         '显示窗口 
         ppvDialog.ShowDialog(Me)
+        ppvDialog.Dispose()
+        ps.Dispose()
     End Sub
 
     ''' <summary>
