@@ -439,11 +439,12 @@ Public Class NUTRIC
             wks.SetCellData(New unvell.ReoGrid.CellPosition("G24"), PgrqDTP.Value.ToString("yyyy-MM-dd"))
             Dim session As unvell.ReoGrid.Print.PrintSession = wks.CreatePrintSession() ' 创建打印会话
             Dim dialog As New System.Windows.Forms.PrintPreviewDialog() ' 创建一个预览对话框
-            wks.PrintableRange = New unvell.ReoGrid.RangePosition(0, 0, 5, 5)
+            wks.PrintableRange = wks.UsedRange
             dialog.Document = session.PrintDocument ' 设置文档
             dialog.SetBounds(0, 0, 680, 880) ' 设置对话框大小和位置
             dialog.PrintPreviewControl.Zoom = 1.0 ' 可通过这个属性设置默认缩放
             dialog.ShowDialog(Me) ' 显示对话框
+            dialog.Dispose()
         End If
         ' This also runs when no printer is installed, so the next print or save starts from an
         ' empty list.

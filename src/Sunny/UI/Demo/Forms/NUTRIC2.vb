@@ -172,16 +172,16 @@ Public Class NUTRIC2
         End If
         Dim session As PrintSession = S.CreatePrintSession()
         Dim preview_dlg As New PrintPreviewDialog
-        ' RangePosition(0, 0, 5, 5) means five rows and five columns from the top-left cell,
-        ' A1:E5.
-        S.PrintableRange = New unvell.ReoGrid.RangePosition(0, 0, 5, 5)
+        ' The printable range covers every used cell of the template, starting at A1.
+        S.PrintableRange = S.UsedRange
         preview_dlg.Document = session.PrintDocument '向打印预览窗口传递打印文件
         preview_dlg.SetBounds(0, 0, 680, 880)
         preview_dlg.PrintPreviewControl.Zoom = 1
         preview_dlg.ShowDialog(Me)
+        preview_dlg.Dispose()
     End Sub
     Private Sub DcButton_Click(sender As Object, e As EventArgs) Handles DcButton.Click
-        ' This covers the whole method, so any later failure is skipped silently.
+        ' This covers only the Excel check below. Later failures are reported.
         On Error Resume Next   '若没有打开Excel，不会弹出错误窗口
         Dim objExcel As Object
         ' This instance only tests whether Excel can be created. The export uses the one made
@@ -193,6 +193,8 @@ Public Class NUTRIC2
             objExcel = Nothing
             Return
         End If
+        objExcel.Quit()
+        On Error GoTo 0
         If DGV1.Rows.Count <= 0 Then
             ShowWarningTip("无数据，无需导出！", 1000)
             Return
