@@ -177,9 +177,9 @@ Public Class 趋势图
                     Case "出科人数"
                         Return CInt(row("Count"))
                     Case "APACHE II评分"
-                        Return Math.Round(CDbl(row("Score")), 2)
+                        Return If(IsDBNull(row("Score")), 0, Math.Round(CDbl(row("Score")), 2))
                     Case "预计死亡率"
-                        Return Math.Round(CDbl(row("MortalityRate")), 2)
+                        Return If(IsDBNull(row("MortalityRate")), 0, Math.Round(CDbl(row("MortalityRate")), 2))
                 End Select
             End If
         Next
