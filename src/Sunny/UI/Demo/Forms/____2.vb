@@ -123,8 +123,7 @@ Public Class 意识评估2
     End Sub
 
     Private Sub DcButton_Click(sender As Object, e As EventArgs) Handles DcButton.Click
-        ' This applies to the whole handler, so any later failing line is skipped silently and the
-        ' next one runs. Err is only checked right after the first CreateObject.
+        ' This applies only to the Excel check below; later failures go to 导出失败.
         On Error Resume Next '可以忽略错误
         '导出到EXCEL反映速度快
         Dim 运行 As Object = CreateObject("Excel.Application")
@@ -135,6 +134,8 @@ Public Class 意识评估2
             运行 = Nothing             '清除对象变量
         Else
             '安装了EXCEL控件，执行下列语句
+            运行.Quit()
+            On Error GoTo 导出失败
             If DGV1.Rows.Count <= 0 Then : ShowWarningTip("无数据，无需导出！", 1000, True) : Exit Sub : End If
             Dim EXCEL As New Object
 
@@ -188,6 +189,9 @@ Public Class 意识评估2
             WBK = Nothing : WST = Nothing : EXCEL = Nothing
         End If
 
+        Exit Sub
+导出失败:
+        ShowWarningDialog("导出失败：" & Err.Description, True)
     End Sub
 End Class
 End Namespace
