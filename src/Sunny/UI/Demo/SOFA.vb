@@ -263,14 +263,16 @@ Public Class SOFA
 
         sheet.SetCellData(New CellPosition("G30"), PgrqDTP.Value.ToString("yyyy-MM-dd"))
 
-        Dim ps As PrintSession = sheet.CreatePrintSession()
+        Using ps As PrintSession = sheet.CreatePrintSession()
 
-        Dim ppd As New PrintPreviewDialog
-        sheet.PrintableRange = New RangePosition(0, 0, 5, 5)
-        ppd.Document = ps.PrintDocument
-        ppd.SetBounds(0, 0, 680, 880)
-        ppd.PrintPreviewControl.Zoom = 1.0
-        ppd.ShowDialog(Me)
+            Using ppd As New PrintPreviewDialog
+                sheet.PrintableRange = sheet.UsedRange
+                ppd.Document = ps.PrintDocument
+                ppd.SetBounds(0, 0, 680, 880)
+                ppd.PrintPreviewControl.Zoom = 1.0
+                ppd.ShowDialog(Me)
+            End Using
+        End Using
 
     End Sub
 

@@ -543,7 +543,7 @@ Public Class S2
         Dim priview As New PrintPreviewDialog
 
         ' 定义需要打印的表格范围
-        sheet.PrintableRange = New RangePosition(0, 0, 5, 5)
+        sheet.PrintableRange = sheet.UsedRange
 
         ' 指定打印会话实例下的打印文档
         priview.Document = session.PrintDocument
@@ -556,6 +556,7 @@ Public Class S2
 
         ' 显示打印预览窗体
         priview.ShowDialog(Me)
+        priview.Dispose()
     End Sub
 
 #End Region
