@@ -142,7 +142,7 @@ Partial Public Class 查询
             If RB1.Checked Then
                 sqlQuery += String.Format(" and t2.{0} between '{1:yyyy-MM-dd}' and '{2:yyyy-MM-dd}'", dateField, KsrqDTP.Value, JsrqDTP.Value)
             Else
-                sqlQuery += String.Format(" and t2.{0} between '{1:yyyy-MM-dd}' and '{2:yyyy-MM-dd}'", dateField, KsrqDTP.Value, JsrqDTP.Value)
+                sqlQuery += String.Format(" and t2.{0} between '{1:yyyy-MM-dd}' and '{2:yyyy-MM-dd}'", "出科日期", KsrqDTP.Value, JsrqDTP.Value)
             End If
         End If
         If YlzCB.Checked Then sqlQuery += String.Format(" and t2.医疗组 like '%{0}%'", YlzCBB.Text.Replace("'", "''"))
@@ -204,16 +204,16 @@ Partial Public Class 查询
         Dim R评分计数 As Decimal = jbxxDGV.Rows.Cast(Of DataGridViewRow)().Sum(Function(row) Convert.ToDecimal(row.Cells("R").Value))
 
         ' 计算住院天数和DDDs数的总和以及记录数，用于计算平均值
-        Dim total住院天数, totalDDDs As Integer
+        Dim total住院天数 As Integer, totalDDDs As Decimal
         ' When checked, both the DDDs total and the days total come from the same "治疗" rows, so
         ' the ratio compares matching records.
         If KjymdCB.Checked = True Then
             ' 只计算“抗菌药目的”为“治疗”的记录
-            totalDDDs = Convert.ToInt32(jbxxDGV.Rows.Cast(Of DataGridViewRow)().Where(Function(row) row.Cells("抗菌药目的").Value.ToString() = "治疗").Sum(Function(row) Convert.ToDecimal(row.Cells("DDDs").Value)))
+            totalDDDs = jbxxDGV.Rows.Cast(Of DataGridViewRow)().Where(Function(row) row.Cells("抗菌药目的").Value.ToString() = "治疗").Sum(Function(row) Convert.ToDecimal(row.Cells("DDDs").Value))
             total住院天数 = Convert.ToInt32(jbxxDGV.Rows.Cast(Of DataGridViewRow)().Where(Function(row) row.Cells("抗菌药目的").Value.ToString() = "治疗").Sum(Function(row) Convert.ToDecimal(row.Cells("住院天数").Value)))
         Else
             ' 计算所有记录
-            totalDDDs = Convert.ToInt32(jbxxDGV.Rows.Cast(Of DataGridViewRow)().Sum(Function(row) Convert.ToDecimal(row.Cells("DDDs").Value)))
+            totalDDDs = jbxxDGV.Rows.Cast(Of DataGridViewRow)().Sum(Function(row) Convert.ToDecimal(row.Cells("DDDs").Value))
             total住院天数 = Convert.ToInt32(jbxxDGV.Rows.Cast(Of DataGridViewRow)().Sum(Function(row) Convert.ToDecimal(row.Cells("住院天数").Value)))
         End If
 
@@ -229,7 +229,7 @@ Partial Public Class 查询
         KjywsyqdTB.Text = If(total住院天数 > 0, FormatDecimal((totalDDDs / total住院天数 * 100), 1), "0")
 
         ' 计算平均住院天数并确保不除以零
-        PjzyrTB.Text = If(recordCount > 0, FormatDecimal((total住院天数 / recordCount), 1), "0")
+        PjzyrTB.Text = If(recordCount > 0, FormatDecimal((jbxxDGV.Rows.Cast(Of DataGridViewRow)().Sum(Function(row) Convert.ToDecimal(row.Cells("住院天数").Value)) / recordCount), 1), "0")
     End Sub
 
 End Class
