@@ -477,7 +477,7 @@ Namespace Sunny.UI.Demo
                         If (GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj1L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj2L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj3L.Text And
                             GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj4L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj5L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj6L.Text And
                                 GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj7L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj8L.Text And
-                            GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj9L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> "") Then
+                            GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> zbj9L.Text And GrwswDGV.Rows(i).Cells(matchColumns(colIndex)).Value.ToString() <> "" And GrwswDGV.Rows(i).Cells("感染性休克").Value.ToString() = "是") Then
                             total20 += 1
                         End If
                     End If
@@ -492,10 +492,10 @@ Namespace Sunny.UI.Demo
                           Group By patientID = row.Field(Of String)("唯一值") Into Group
                           Select patientID,
                               pg1Count = Group.Count(Function(r) Not (String.IsNullOrEmpty(r.Field(Of String)("Caprini评分")) And String.IsNullOrEmpty(r.Field(Of String)("Padua评分")))),
-                              pg2aCount = Group.First().Field(Of String)("Caprini结果"),
-                              pg2bCount = Group.First().Field(Of String)("Padua结果"),
+                              pg2aCount = If(Group.First().Field(Of String)("Caprini结果"), ""),
+                              pg2bCount = If(Group.First().Field(Of String)("Padua结果"), ""),
                               pg4Count = Group.Count(Function(r) Not String.IsNullOrEmpty(r.Field(Of String)("出血风险"))),
-                              pg4aCount = Group.First().Field(Of String)("出血风险"),
+                              pg4aCount = If(Group.First().Field(Of String)("出血风险"), ""),
                               yf0Count = Group.Count(Function(r) ((Not String.IsNullOrEmpty(r.Field(Of String)("基础预防")) OrElse Not String.IsNullOrEmpty(r.Field(Of String)("物理预防"))) OrElse Not String.IsNullOrEmpty(r.Field(Of String)("药物预防"))) And (Not String.IsNullOrEmpty(r.Field(Of String)("Caprini评分")) OrElse Not String.IsNullOrEmpty(r.Field(Of String)("Padua评分")))),
                               yf1Count = Group.Count(Function(r) Not String.IsNullOrEmpty(r.Field(Of String)("基础预防")) And (Not String.IsNullOrEmpty(r.Field(Of String)("Caprini评分")) OrElse Not String.IsNullOrEmpty(r.Field(Of String)("Padua评分")))),
                               yf2Count = Group.Count(Function(r) Not String.IsNullOrEmpty(r.Field(Of String)("物理预防")) And (Not String.IsNullOrEmpty(r.Field(Of String)("Caprini评分")) OrElse Not String.IsNullOrEmpty(r.Field(Of String)("Padua评分")))),
@@ -513,8 +513,7 @@ Namespace Sunny.UI.Demo
             ' pg1 needs at least one of Caprini or Padua filled.
             Dim pg1Total = queryzt.Count(Function(x) x.pg1Count <> 0)
             ' pg2aCount and pg2bCount come only from each patient's first row, and later rows are
-            ' ignored. A DBNull there becomes Nothing, and Contains then throws
-            ' NullReferenceException.
+            ' ignored. A DBNull there becomes an empty string, which matches no result.
             Dim pg2aTotal = queryzt.Where(Function(x) x.pg2aCount.Contains("低危") OrElse x.pg2bCount.Contains("低危")).Count()
             ' High risk means Caprini 中危 or 高危, or Padua 高危. A patient with a low Caprini result
             ' and a high Padua result lands in both this total and the low total.
