@@ -322,13 +322,15 @@ Public Class 镇痛镇静
                 If ShowAskDialog("未进行评分，如确定此页关闭，不返回数据", True) Then
                     Me.Close()
                 End If
+            Else
                 If cpotTB.Text <> "" And (cpot1TB.Text = "" Or cpot2TB.Text = "" Or cpot3TB.Text = "" Or cpot4TB.Text = "" And cpot5TB.Text = "") Then
                     UIMessageDialog.ShowMessageDialog("CPOT有评分，但评分不完整，无法保存!", UILocalize.InfoTitle, False, Style, True)
+                    Exit Sub
                 End If
                 If bpsTB.Text <> "" And (bps1TB.Text = "" Or bps2TB.Text = "" Or bps3TB.Text = "" And bps4TB.Text = "") Then
                     UIMessageDialog.ShowMessageDialog("BPS有评分，但评分不完整，无法保存!", UILocalize.InfoTitle, False, Style, True)
+                    Exit Sub
                 End If
-            Else
                 录入.NRSTB.Text = nrsTB.Text
                 录入.CPOTTB.Text = cpotTB.Text
                 录入.BPSTB.Text = bpsTB.Text

@@ -116,9 +116,13 @@ Public Class 意识评估
     End Sub
 
     Private Sub GCSSum()
-        ' Val turns a blank subtotal into 0. After any selection the total is a number, never
-        ' blank, and is "0" when every item is blank. Example: E 3 + V 4 + M 5 = 12.
-        gcsTB.Text = Val(gcs1TB.Text) + Val(gcs2TB.Text) + Val(gcs3TB.Text)
+        ' Val turns a blank subtotal into 0. The total is blank when every item is blank,
+        ' otherwise a number. Example: E 3 + V 4 + M 5 = 12.
+        If gcs1TB.Text = "" And gcs2TB.Text = "" And gcs3TB.Text = "" Then
+            gcsTB.Text = ""
+        Else
+            gcsTB.Text = Val(gcs1TB.Text) + Val(gcs2TB.Text) + Val(gcs3TB.Text)
+        End If
 
     End Sub
 
@@ -190,7 +194,11 @@ Public Class 意识评估
     Private Sub fourSum()
         ' FOUR items can score 0, so a subtotal of "0" still counts as answered. Example: E 4 + M
         ' 3 + B 4 + R 1 = 12.
-        fourTB.Text = Val(four1TB.Text) + Val(four2TB.Text) + Val(four3TB.Text) + Val(four4TB.Text)
+        If four1TB.Text = "" And four2TB.Text = "" And four3TB.Text = "" And four4TB.Text = "" Then
+            fourTB.Text = ""
+        Else
+            fourTB.Text = Val(four1TB.Text) + Val(four2TB.Text) + Val(four3TB.Text) + Val(four4TB.Text)
+        End If
     End Sub
 #End Region
 
@@ -308,20 +316,22 @@ FOUR分,FOURE,FOURM,FOURB,FOURR,
                     Close()
                 Else
                 End If
+
+            Else
                 If gcsTB.Text <> "" Then
                     If gcs1TB.Text = "" OrElse gcs2TB.Text = "" OrElse gcs3TB.Text = "" Then
                         UIMessageDialog.ShowMessageDialog("GCS有评分，但评分不完整，无法保存!", UILocalize.InfoTitle, False, Style, True)
+                        Exit Sub
                     End If
 
                 End If
                 If fourTB.Text <> "" Then
                     If four1TB.Text = "" OrElse four2TB.Text = "" OrElse four3TB.Text = "" OrElse four4TB.Text = "" Then
                         UIMessageDialog.ShowMessageDialog("four有评分，但评分不完整，无法保存!", UILocalize.InfoTitle, False, Style, True)
+                        Exit Sub
                     End If
 
                 End If
-
-            Else
                 录入.GCSTB.Text = gcsTB.Text
                 录入.FOURTB.Text = fourTB.Text
                 Close()
