@@ -325,12 +325,17 @@ Partial Public Class 查询
     Private Sub UpdateCwcrsTB()
         Dim days As Integer
 
-        ' Convert.ToInt32 throws on non-numeric Year or Month text, and DaysInMonth throws for a
-        ' month outside 1 to 12. Example: 2024 and 2 give 29 days.
+        ' Blank or non-numeric Year or Month text clears the bed-day boxes, and DaysInMonth throws
+        ' for a month outside 1 to 12. Example: 2024 and 2 give 29 days.
         If KjcxCB.Checked Then
             ' 按月统计，计算本月天数
-            Dim currentYear As Integer = Convert.ToInt32(Year.Text)
-            Dim currentMonth As Integer = Convert.ToInt32(Month.Text)
+            Dim currentYear As Integer
+            Dim currentMonth As Integer
+            If Not Integer.TryParse(Year.Text, currentYear) OrElse Not Integer.TryParse(Month.Text, currentMonth) Then
+                cwcrsTB.Text = ""
+                cwsylTB.Text = ""
+                Return
+            End If
             Dim firstDayOfMonth As DateTime = New DateTime(currentYear, currentMonth, 1)
             days = Date.DaysInMonth(currentYear, currentMonth)
         Else
