@@ -202,11 +202,16 @@ Public Class ScoreTests
                                            C(p, "FhButton").PerformClick()
                                        End Sub)
         ' A save from 录入 keeps the scores on the page for 返回.
+        ' 返回 with part of the GCS scored is refused.
+        Dim refused As List(Of String) = Nothing
         Space(Of 意识评估)(entry, "GCSTB", Sub(p)
-                                           Pick(p, "gcs1CTV=3", "gcs2CTV=4", "gcs3CTV=5")
+                                           Pick(p, "gcs1CTV=3")
+                                           refused = Said(p, "FhButton")
+                                           Pick(p, "gcs2CTV=4", "gcs3CTV=5")
                                            Said(p, "BcButton")
                                            C(p, "FhButton").PerformClick()
                                        End Sub)
+        Assert.Equal({"GCS有评分，但评分不完整，无法保存!"}, refused)
         Assert.Equal({"11", "6", "3", "4", "6", "-3", "4", "12", ""}, Texts(entry, "SofaTB", "NUTRICTB", "NRSTB", "CPOTTB", "BPSTB", "RASSTB", "SASTB", "GCSTB", "FOURTB"))
         Assert.Equal({"12"}, Stored("意识评估", "GCS分"))
     End Sub
