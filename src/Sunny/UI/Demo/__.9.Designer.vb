@@ -123,45 +123,45 @@ Partial Class 录入
             ShowWarningDialog("关键数据未输入， 如： 年龄、APACHE II评分、R值、入科科室", True)
         Else
 
-            ssql = "UPDATE 基本信息 SET 姓名='" & EscSql(XmTB.Text) & "',住院号='" & EscSql(ZyhTB.Text) & "',性别 ='" & EscSql(XbCB.Text) & "',年龄 ='" & EscSql(NlTB.Text) & "',床号 ='" & EscSql(ChTB.Text) & "',医疗组 ='" & EscSql(YlzCBB.Text) & "',
-入科日期 ='" & RkrqDTP.Value.ToString("yyyy-MM-dd") & "',出科日期 ='" & CkrqDTP.Value.ToString("yyyy-MM-dd") & "',住院天数 ='" & EscSql(ZytsTB.Text) & "',入科科室 ='" & EscSql(RkksCBB.Text) & "',出科科室 ='" & EscSql(CkqxCBB.Text) & "',
-APACHEII评分 ='" & EscSql(ApacheTB.Text) & "',R ='" & EscSql(RTB.Text) & "',SOFA ='" & EscSql(SofaTB.Text) & "',VTE ='" & tsVTE & "',人工气道 ='" & ssRgqdll & "',拔管 ='" & ssBgll & "',非计划拔管 ='" & ssFjhbgll & "',48h再插管='" & ssZcg48 & "',非计划转入ICU ='" & ssFjhzr & "',48h重返ICU='" & ssCxg48 & "',
-抗菌药物 ='" & kjywtext & "',药物数 ='" & EscSql(ssyws) & "',DDDs ='" & EscSql(ssDDDs) & "',AUD ='" & EscSql(ssAUD) & "',抗菌药目的 ='" & kjywmd & "',
-病原送检 ='" & onlybysj & "',培养 ='" & bysj1 & "',显微镜检查 ='" & bysj2 & "',免疫学检测 ='" & bysj3 & "',分子快速诊断 ='" & bysj4 & "',相关标志物 ='" & bysj5 & "',其他 ='" & EscSql(bysj6TB.Text) & "',
+            ssql = "UPDATE 基本信息 SET 姓名='" & SqlText(XmTB.Text) & "',住院号='" & SqlText(ZyhTB.Text) & "',性别 ='" & SqlText(XbCB.Text) & "',年龄 ='" & SqlText(NlTB.Text) & "',床号 ='" & SqlText(ChTB.Text) & "',医疗组 ='" & SqlText(YlzCBB.Text) & "',
+入科日期 ='" & RkrqDTP.Value.ToString("yyyy-MM-dd") & "',出科日期 ='" & CkrqDTP.Value.ToString("yyyy-MM-dd") & "',住院天数 ='" & SqlText(ZytsTB.Text) & "',入科科室 ='" & SqlText(RkksCBB.Text) & "',出科科室 ='" & SqlText(CkqxCBB.Text) & "',
+APACHEII评分 ='" & SqlText(ApacheTB.Text) & "',R ='" & SqlText(RTB.Text) & "',SOFA ='" & SqlText(SofaTB.Text) & "',VTE ='" & tsVTE & "',人工气道 ='" & ssRgqdll & "',拔管 ='" & ssBgll & "',非计划拔管 ='" & ssFjhbgll & "',48h再插管='" & ssZcg48 & "',非计划转入ICU ='" & ssFjhzr & "',48h重返ICU='" & ssCxg48 & "',
+抗菌药物 ='" & kjywtext & "',药物数 ='" & SqlText(ssyws) & "',DDDs ='" & SqlText(ssDDDs) & "',AUD ='" & SqlText(ssAUD) & "',抗菌药目的 ='" & kjywmd & "',
+病原送检 ='" & onlybysj & "',培养 ='" & bysj1 & "',显微镜检查 ='" & bysj2 & "',免疫学检测 ='" & bysj3 & "',分子快速诊断 ='" & bysj4 & "',相关标志物 ='" & bysj5 & "',其他 ='" & SqlText(bysj6TB.Text) & "',
 是否感染 ='" & iSgrzd & "',院感 ='" & iSgr & "',耐药 ='" & inySgr & "',VAP ='" & ivap & "',CRBSI ='" & icrbsi & "',CAUTI ='" & icauti & "',感染性休克 ='" & grxxkText & "',
 1hBundle='" & bundle1_c1 & "',3hBundle='" & bundle3_c1 & "',6hBundle='" & bundle6_c1 & "',
-入科诊断='" & EscSql(RkzdTB.Text) & "',出科诊断 ='" & EscSql(CkzdTB.Text) & "',
-有创机械通气时间='" & EscSql(strTqsj) & "',有创机械通气天数='" & EscSql(strTqts) & "',留置尿管天数='" & EscSql(strNgts) & "',留置血管内导管天数='" & EscSql(strDgts) & "',住院次数='" & EscSql(ZycsTB.Text) & "',用户名='" & EscSql(yhm) & "',
-DVT='" & tsDVT & "',PE='" & tsPE & "',特殊记录='" & EscSql(TsjlRTB.Text) & "',ARDS='" & strBun0 & "',ARDS小潮气量='" & strBun1 & "',ARDS俯卧位通气='" & strBun2 & "',自定义='" & EscSql(qtCTV.Text) & "',
-NUTRIC ='" & EscSql(NUTRICTB.Text) & "',NRS ='" & EscSql(NRSTB.Text) & "',CPOT ='" & EscSql(CPOTTB.Text) & "',BPS ='" & EscSql(BPSTB.Text) & "',RASS ='" & EscSql(RASSTB.Text) & "',SAS ='" & EscSql(SASTB.Text) & "',
-48h内EN='" & strEN48 & "',急性脑损伤='" & strECMO & "',GCS='" & EscSql(GCSTB.Text) & "',FOUR='" & EscSql(FOURTB.Text) & "' WHERE 唯一值='" & EscSql(HC3TB.Text) & "'"
+入科诊断='" & SqlText(RkzdTB.Text) & "',出科诊断 ='" & SqlText(CkzdTB.Text) & "',
+有创机械通气时间='" & SqlText(strTqsj) & "',有创机械通气天数='" & SqlText(strTqts) & "',留置尿管天数='" & SqlText(strNgts) & "',留置血管内导管天数='" & SqlText(strDgts) & "',住院次数='" & SqlText(ZycsTB.Text) & "',用户名='" & SqlText(yhm) & "',
+DVT='" & tsDVT & "',PE='" & tsPE & "',特殊记录='" & SqlText(TsjlRTB.Text) & "',ARDS='" & strBun0 & "',ARDS小潮气量='" & strBun1 & "',ARDS俯卧位通气='" & strBun2 & "',自定义='" & SqlText(qtCTV.Text) & "',
+NUTRIC ='" & SqlText(NUTRICTB.Text) & "',NRS ='" & SqlText(NRSTB.Text) & "',CPOT ='" & SqlText(CPOTTB.Text) & "',BPS ='" & SqlText(BPSTB.Text) & "',RASS ='" & SqlText(RASSTB.Text) & "',SAS ='" & SqlText(SASTB.Text) & "',
+48h内EN='" & strEN48 & "',急性脑损伤='" & strECMO & "',GCS='" & SqlText(GCSTB.Text) & "',FOUR='" & SqlText(FOURTB.Text) & "' WHERE 唯一值='" & SqlText(HC3TB.Text) & "'"
 
             Dim dtUpdate As DataTable
             dtUpdate = DBOperate(ssql)
 
-            ssql = "delete FROM Bundle WHERE 唯一值='" & EscSql(HC3TB.Text) & "'"
+            ssql = "delete FROM Bundle WHERE 唯一值='" & SqlText(HC3TB.Text) & "'"
             Dim bdt As DataTable
             bdt = DBOperate(ssql)
             ssql = "INSERT INTO Bundle(感染性休克,1hBundle,测定乳酸,留取血培养,广谱抗菌药物,开始液体复苏,血管活性药物,3hBundle,容量评估,病程记录,6hBundle,复测乳酸,CVP监测,ScVO2或SVO2监测,
-唯一值) VALUES('" & grxxkText & "','" & bundle1_c1 & "','" & bundle1_c2 & "','" & bundle1_c3 & "','" & bundle1_c4 & "','" & bundle1_c5 & "','" & bundle1_c6 & "','" & bundle3_c1 & "','" & bundle3_c2 & "','" & bundle3_c3 & "','" & bundle6_c1 & "','" & bundle6_c2 & "','" & bundle6_c3 & "','" & bundle6_c4 & "','" & EscSql(HC3TB.Text) & "')"
+唯一值) VALUES('" & grxxkText & "','" & bundle1_c1 & "','" & bundle1_c2 & "','" & bundle1_c3 & "','" & bundle1_c4 & "','" & bundle1_c5 & "','" & bundle1_c6 & "','" & bundle3_c1 & "','" & bundle3_c2 & "','" & bundle3_c3 & "','" & bundle6_c1 & "','" & bundle6_c2 & "','" & bundle6_c3 & "','" & bundle6_c4 & "','" & SqlText(HC3TB.Text) & "')"
 
             Dim bdtbun As DataTable
             bdtbun = DBOperate(ssql)
 
-            ssql = "delete FROM 感染 WHERE 唯一值='" & EscSql(HC3TB.Text) & "'"
+            ssql = "delete FROM 感染 WHERE 唯一值='" & SqlText(HC3TB.Text) & "'"
             Dim sDs As DataTable
             sDs = DBOperate(ssql)
 
             For i = 0 To GrwswDGV.Rows.GetRowCount(DataGridViewElementStates.Visible) - 1
                 Dim GrwswArr As String
-                GrwswArr = "INSERT INTO 感染(诊断名称,院感,耐药,微生物1,微生物2,微生物3,微生物4,唯一值,感染性休克) VALUES('" & EscSql(GrwswDGV.Rows(i).Cells(0).Value) & "','" & EscSql(GrwswDGV.Rows(i).Cells(1).Value) & "','" & EscSql(GrwswDGV.Rows(i).Cells(2).Value) & "','" & EscSql(GrwswDGV.Rows(i).Cells(3).Value) & "','" & EscSql(GrwswDGV.Rows(i).Cells(4).Value) & "','" & EscSql(GrwswDGV.Rows(i).Cells(5).Value) & "','" & EscSql(GrwswDGV.Rows(i).Cells(6).Value) & "','" & EscSql(HC3TB.Text) & "','" & grxxkText & "')"
+                GrwswArr = "INSERT INTO 感染(诊断名称,院感,耐药,微生物1,微生物2,微生物3,微生物4,唯一值,感染性休克) VALUES('" & SqlText(GrwswDGV.Rows(i).Cells(0).Value) & "','" & SqlText(GrwswDGV.Rows(i).Cells(1).Value) & "','" & SqlText(GrwswDGV.Rows(i).Cells(2).Value) & "','" & SqlText(GrwswDGV.Rows(i).Cells(3).Value) & "','" & SqlText(GrwswDGV.Rows(i).Cells(4).Value) & "','" & SqlText(GrwswDGV.Rows(i).Cells(5).Value) & "','" & SqlText(GrwswDGV.Rows(i).Cells(6).Value) & "','" & SqlText(HC3TB.Text) & "','" & grxxkText & "')"
 
                 Dim ICUGrwswDT As DataTable
                 ICUGrwswDT = DBOperate(GrwswArr)
 
             Next
 
-            ssql = "delete FROM 药物 WHERE 唯一值='" & EscSql(HC3TB.Text) & "'"
+            ssql = "delete FROM 药物 WHERE 唯一值='" & SqlText(HC3TB.Text) & "'"
             Dim yDs As DataTable
             yDs = DBOperate(ssql)
 
@@ -169,13 +169,13 @@ NUTRIC ='" & EscSql(NUTRICTB.Text) & "',NRS ='" & EscSql(NRSTB.Text) & "',CPOT =
             For i = 0 To YwDGV2.Rows.GetRowCount(DataGridViewElementStates.Visible) - 1
 
                 Dim ywDTsvv As String
-                ywDTsvv = "INSERT INTO 药物(药物名称,单剂量,DDD值,总支数,DDDs,唯一值) VALUES('" & EscSql(YwDGV2.Rows(i).Cells(0).Value) & "','" & EscSql(YwDGV2.Rows(i).Cells(1).Value) & "','" & EscSql(YwDGV2.Rows(i).Cells(2).Value) & "','" & EscSql(YwDGV2.Rows(i).Cells(3).Value) & "','" & EscSql(YwDGV2.Rows(i).Cells(4).Value) & "','" & EscSql(HC3TB.Text) & "')"
+                ywDTsvv = "INSERT INTO 药物(药物名称,单剂量,DDD值,总支数,DDDs,唯一值) VALUES('" & SqlText(YwDGV2.Rows(i).Cells(0).Value) & "','" & SqlText(YwDGV2.Rows(i).Cells(1).Value) & "','" & SqlText(YwDGV2.Rows(i).Cells(2).Value) & "','" & SqlText(YwDGV2.Rows(i).Cells(3).Value) & "','" & SqlText(YwDGV2.Rows(i).Cells(4).Value) & "','" & SqlText(HC3TB.Text) & "')"
                 Dim ywDT As DataTable
                 ywDT = DBOperate(ywDTsvv)
 
             Next
 
-            ssql = "delete FROM VTE数据 WHERE 唯一值='" & EscSql(HC3TB.Text) & "'"
+            ssql = "delete FROM VTE数据 WHERE 唯一值='" & SqlText(HC3TB.Text) & "'"
             Dim unoe_vten As DataTable
             unoe_vten = DBOperate(ssql)
 
@@ -187,12 +187,12 @@ NUTRIC ='" & EscSql(NUTRICTB.Text) & "',NRS ='" & EscSql(NRSTB.Text) & "',CPOT =
                          基础预防,物理预防,药物预防,
                          Wells评分DVT,Wells结果DVT,Wells评分PE,Wells结果PE,
                          辅助检查,VTE,DVT新发,DVT带入,PE新发,PE带入,
-                         治疗措施,事件,唯一值) VALUES('" & EscSql(VTEDGV.Rows(intn).Cells(0).Value) & "',
-                         '" & EscSql(VTEDGV.Rows(intn).Cells(1).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(2).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(3).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(4).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(5).Value) & "',
-                         '" & EscSql(VTEDGV.Rows(intn).Cells(6).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(7).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(8).Value) & "',
-                         '" & EscSql(VTEDGV.Rows(intn).Cells(9).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(10).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(11).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(12).Value) & "',
-                         '" & EscSql(VTEDGV.Rows(intn).Cells(13).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(14).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(15).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(16).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(17).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(18).Value) & "',
-                         '" & EscSql(VTEDGV.Rows(intn).Cells(19).Value) & "','" & EscSql(VTEDGV.Rows(intn).Cells(20).Value) & "','" & EscSql(HC3TB.Text) & "')"
+                         治疗措施,事件,唯一值) VALUES('" & SqlText(VTEDGV.Rows(intn).Cells(0).Value) & "',
+                         '" & SqlText(VTEDGV.Rows(intn).Cells(1).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(2).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(3).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(4).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(5).Value) & "',
+                         '" & SqlText(VTEDGV.Rows(intn).Cells(6).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(7).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(8).Value) & "',
+                         '" & SqlText(VTEDGV.Rows(intn).Cells(9).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(10).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(11).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(12).Value) & "',
+                         '" & SqlText(VTEDGV.Rows(intn).Cells(13).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(14).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(15).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(16).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(17).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(18).Value) & "',
+                         '" & SqlText(VTEDGV.Rows(intn).Cells(19).Value) & "','" & SqlText(VTEDGV.Rows(intn).Cells(20).Value) & "','" & SqlText(HC3TB.Text) & "')"
 
                 Dim sendBTths As DataTable
 
@@ -208,7 +208,7 @@ NUTRIC ='" & EscSql(NUTRICTB.Text) & "',NRS ='" & EscSql(NRSTB.Text) & "',CPOT =
     End Sub
 
 
-    Private Function EscSql(v As Object) As String
+    Private Function SqlText(v As Object) As String
         Return Convert.ToString(v).Replace("'", "''")
     End Function
 
