@@ -83,7 +83,7 @@ CREATE TABLE VTE辅助检查 (VTE辅助检查 TEXT);
 CREATE TABLE VTE治疗措施 (VTE治疗措施 TEXT);
 CREATE TABLE VTE事件 (VTE事件 TEXT);
 CREATE TABLE 其他 (其他 TEXT);
--- The other version's 数据录入 (src/ICU____/____.vb) lists DVT预防措施 from here.
+-- The other version's 数据录入 (src/ICU质控软件/数据录入.vb) lists DVT预防措施 from here.
 CREATE TABLE DVT (DVT预防措施 TEXT);
 -- 登录: 权限 管理员 may change and delete every user's rows.
 CREATE TABLE 用户 (用户名 TEXT, 密码 TEXT, 权限 TEXT);
