@@ -1,8 +1,72 @@
 Imports unvell.ReoGrid
 Namespace Sunny.UI.Demo
 Partial Class 录入
-    Inherits UIPage
+    Inherits Sunny.UI.UIPage
 
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents yw1 As UITextBox
+    Friend WithEvents UiGroupBox7 As UIGroupBox
+    Friend WithEvents YwDGV1 As UIDataGridView
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents UiGroupBox6 As UIGroupBox
+    Friend WithEvents UiLabel15 As UILabel
+    Friend WithEvents TqsjTB As UITextBox
+    Friend WithEvents DgtsTB As UITextBox
+    Friend WithEvents UiLabel12 As UILabel
+    Friend WithEvents UiLabel13 As UILabel
+    Friend WithEvents NgtsTB As UITextBox
+    Friend WithEvents UiLabel11 As UILabel
+    Friend WithEvents UiLabel16 As UILabel
+    Friend WithEvents UiLabel14 As UILabel
+    Friend WithEvents UiGroupBox5 As UIGroupBox
+    Friend WithEvents Zcg48CB As UICheckBox
+    Friend WithEvents BgCB As UICheckBox
+    Friend WithEvents FjhbgCB As UICheckBox
+    Friend WithEvents RgqdCB As UICheckBox
+    Friend WithEvents UiLabel10 As UILabel
+    Friend WithEvents UiLabel17 As UILabel
+    Friend WithEvents Cf48CB As UICheckBox
+    Friend WithEvents FjhzrCB As UICheckBox
+    Friend WithEvents UiGroupBox2 As UIGroupBox
+    Friend WithEvents SofaTB As UITextBox
+    Friend WithEvents ApacheTB As UITextBox
+    Friend WithEvents RTB As UITextBox
+    Friend WithEvents UiLabel7 As UILabel
+    Friend WithEvents UiLabel9 As UILabel
+    Friend WithEvents UiLabel8 As UILabel
+    Friend WithEvents UiGroupBox1 As UIGroupBox
+    Friend WithEvents UiLabel19 As UILabel
+    Friend WithEvents TqtsTB As UITextBox
+    Friend WithEvents UiLabel20 As UILabel
+    Friend WithEvents UiLabel1 As UILabel
+    Friend WithEvents UiLabel2 As UILabel
+    Friend WithEvents UiLabel3 As UILabel
+    Friend WithEvents UiLabel4 As UILabel
+    Friend WithEvents RkrqDTP As UIDatePicker
+    Friend WithEvents ZycsTB As UITextBox
+    Friend WithEvents CkrqDTP As UIDatePicker
+    Friend WithEvents UiLabel6 As UILabel
+    Friend WithEvents RkksCBB As UIComboBox
+    Friend WithEvents CkqxCBB As UIComboBox
+    Friend WithEvents UiLabel5 As UILabel
+    Friend WithEvents UiTabControl1 As UITabControl
+    Friend WithEvents ZytsTB As UITextBox
+    Friend WithEvents L103 As UILabel
+    Friend WithEvents L102 As UILabel
+    Friend WithEvents L101 As UILabel
+    Friend WithEvents L100 As UILabel
+    Friend WithEvents HC2TB As UITextBox
+    Friend WithEvents HC3TB As UITextBox
+    Friend WithEvents WswDGV As UIDataGridView
+    Friend WithEvents GrzdDGV As UIDataGridView
+    Friend WithEvents YlzCBB As UIComboBox
+    Friend WithEvents TP2sxButton As UIButton
+    Friend WithEvents GrzdButton As UIButton
+    Friend WithEvents wswzdButton As UIButton
+    Friend WithEvents TP3sxButton As UIButton
     Friend WithEvents Button2 As UIButton
     Friend WithEvents HC1TB As UITextBox
     Friend WithEvents CkzdRB As UIRadioButton
