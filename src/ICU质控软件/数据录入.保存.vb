@@ -8,7 +8,7 @@ Partial Public Class 数据录入
     ''' </summary>
     Private Sub CheckBox2_Click(sender As Object, e As EventArgs) Handles CheckBox2.Click
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
-            MsgBox("请先输入姓名、住院号", 48, "消息框")
+            MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             ' Undo the toggle so no infection data can be started before the patient is
             ' identified.
             CheckBox2.Checked = False
@@ -84,7 +84,7 @@ Partial Public Class 数据录入
     ''' </summary>
     Private Sub CheckBox10_Click(sender As Object, e As EventArgs) Handles CheckBox10.Click
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
-            MsgBox("请先输入姓名、住院号", 48, "消息框")
+            MsgBox("请先输入姓名、住院号", MsgBoxStyle.Exclamation, "消息框")
             CheckBox10.Checked = False
         Else
             If CheckBox10.Checked = True Then
@@ -509,7 +509,7 @@ Partial Public Class 数据录入
             sql = "SELECT * FROM 基本信息 WHERE 住院号='" & SqlText(str) & "'" '住院号是患者的个人身份的唯一标示，不能相同
             Dim dd = DBOperation.DBOperate(sql)
             If dd.Rows.Count >= 1 Then
-                MsgBox("你输入的住院号已经存在,如果该患者多次住院，建议住院号后加02标示为第2次住院，如住院号为123456，则加后为12345602", 48, "消息框")
+                MsgBox("你输入的住院号已经存在,如果该患者多次住院，建议住院号后加02标示为第2次住院，如住院号为123456，则加后为12345602", MsgBoxStyle.Exclamation, "消息框")
                 Return False
 
             End If
@@ -518,14 +518,14 @@ Partial Public Class 数据录入
             ' branch below both end without a Return, so the function returns False, the Boolean
             ' default.
             If TextBox3.Text = "" Or TextBox4.Text = "" Or TextBox5.Text = "" Or ComboBox3.Text = "" Then
-                MsgBox("关键数据未输入，如：年龄、APACHE II评分、R值、入科科室", 48, "消息框")
+                MsgBox("关键数据未输入，如：年龄、APACHE II评分、R值、入科科室", MsgBoxStyle.Exclamation, "消息框")
 
 
             Else
                 ' The save depends on the button caption being exactly 已录诊断; any other caption
                 ' text blocks every save.
                 If Button2.Text <> "已录诊断" Then
-                    MsgBox("请先录入诊断，再做保存数据", 48, "消息框")
+                    MsgBox("请先录入诊断，再做保存数据", MsgBoxStyle.Exclamation, "消息框")
                 Else
                     ' The column list and the VALUES list are matched by position only. Any column
                     ' added, removed or moved here needs the same change in the values below. The
@@ -571,7 +571,7 @@ Partial Public Class 数据录入
                     "'" & SqlText(zd1.Text) & "','" & SqlText(zd2.Text) & "','" & SqlText(zd3.Text) & "','" & SqlText(zd4.Text) & "','" & SqlText(zd5.Text) & "','" & SqlText(zd6.Text) & "','" & SqlText(zd7.Text) & "','" & SqlText(zd8.Text) & "'," & vbCrLf &
                     "'" & SqlText(zd9.Text) & "','" & SqlText(zd10.Text) & "','" & SqlText(zd11.Text) & "','" & SqlText(zd12.Text) & "','" & SqlText(tempstr40) & "','" & SqlText(tempstr41) & "','" & SqlText(tempstr42) & "','" & SqlText(tempstr43) & "')"
                     Dim dt31 = DBOperation.DBOperate(sql)
-                    MsgBox("保存成功", 48, "消息框")
+                    MsgBox("保存成功", MsgBoxStyle.Exclamation, "消息框")
                     ' True is returned only on this path, after the insert is issued; every
                     ' refusal above returns False.
                     Return True
