@@ -51,8 +51,7 @@ Public Class DBOperation2
                 If SQLCon.State Then
                     SQLCon.Close()
                 End If
-                ' Changes return Nothing, as errors do, so the return value cannot tell them
-                ' apart.
+                ' Changes return Nothing; errors are passed on to the caller.
                 Return Nothing
                 '不是查询的数据库操作则跳出
             End If
@@ -77,9 +76,8 @@ Public Class DBOperation2
             If SQLCon IsNot Nothing Then
                 SQLCon.Close()
             End If
-            ' Any failure is swallowed here; callers must check for Nothing.
-            Return Nothing
-            '出现错误则返回空值
+            Throw
+            '出现错误则关闭连接，把错误交给调用者
         End Try
     End Function
 End Class
@@ -136,8 +134,8 @@ Public Class DBOperation3
             If SQLCon IsNot Nothing Then
                 SQLCon.Close()
             End If
-            Return Nothing
-            '出现错误则返回空值
+            Throw
+            '出现错误则关闭连接，把错误交给调用者
         End Try
     End Function
 End Class

@@ -33,7 +33,8 @@ Public Module DBOperation
             End Using
 
         Catch
-            Return Nothing
+            ' A failure is passed on to the caller; only a change statement returns Nothing.
+            Throw
         End Try
     End Function
 

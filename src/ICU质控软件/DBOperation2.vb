@@ -32,7 +32,8 @@ Public Class DBOperation2
             End Using
 
         Catch
-            Return Nothing
+            ' A failure is passed on to the caller; only a change statement returns Nothing.
+            Throw
         End Try
     End Function
 End Class

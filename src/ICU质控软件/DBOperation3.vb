@@ -32,9 +32,8 @@ Public Class DBOperation3
             End Using
 
         Catch
-            ' Any failure returns Nothing, the same value a change statement returns, so callers
-            ' cannot tell the two apart.
-            Return Nothing
+            ' A failure is passed on to the caller; only a change statement returns Nothing.
+            Throw
         End Try
     End Function
 End Class
