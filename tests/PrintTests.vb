@@ -135,6 +135,14 @@ Public Class PrintTests
         Assert.Equal({"王五", "A003", "80岁", "9"}, Cells(report, "B3", "D3", "H3", "J3"))
         Assert.Equal({"80", "2", "22", "2", "7", "1"}, Cells(report, "C7", "D7", "C8", "D8", "C9", "D9"))
         Assert.Equal({"NUTRIC总分", "5", today}, Cells(report, "B21", "C21", "G24"))
+        For i = 1 To 10
+            DBOperate("INSERT INTO NUTRIC评分(姓名,时间戳) VALUES('p" & i & "','N" & i & "')")
+        Next
+        Fill(page, "Z5TB", "0")
+        C(page, "Hbz1CB").Checked = True
+        C(page, "Hbz3CB").Checked = True
+        Assert.Equal({"未注册版本，无法保存超过10条记录"}, Ui.Answering(True, Sub() C(page, "BcButton").PerformClick()))
+        Assert.Equal({"心肌梗塞；心绞痛；"}, Cells(Print(page, "Grid"), "B16"))
     End Sub
 
     <Fact>

@@ -407,6 +407,7 @@ Public Class NUTRIC
         Else
             Dim arrCB = {Hbz1CB, Hbz2CB, Hbz3CB, Hbz4CB, Hbz5CB, Hbz6CB, Hbz7CB, Hbz8CB, Hbz9CB, Hbz10CB, Hbz11CB, Hbz12CB, Hbz13CB, Hbz14CB, Hbz15CB, Hbz16CB, Hbz17CB, Hbz18CB,
                 Hbz19CB, Hbz20CB, Hbz21CB, Hbz22CB, Hbz23CB, Hbz24CB, Hbz25CB, Hbz26CB, Hbz27CB, Hbz28CB}
+            HbznrTB.Text = ""
             For i As Integer = 0 To 27
                 If arrCB(i).Checked = True Then
                     HbznrTB.Text = arrCB(i).Text & "；" & HbznrTB.Text
